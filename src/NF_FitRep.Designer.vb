@@ -1,5 +1,25 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class NF_FitRep
     Inherits System.Windows.Forms.Form
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
 
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
@@ -996,5 +1016,274 @@ Partial Class NF_FitRep
         InitializeComponentPart6()
 
     End Sub
+
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewFitRepToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaveFitRepToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PrintToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PrintFrontPageToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PrintBackPageToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CloseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EditToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CopyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PasteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DeleteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SpellCheckToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ValidateReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SupportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InternetHelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AboutNavFit98AToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tabFBack As System.Windows.Forms.TabPage
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents tbFRate2 As System.Windows.Forms.TextBox
+    Friend WithEvents tbFDesig2 As System.Windows.Forms.TextBox
+    Friend WithEvents tbFName2 As System.Windows.Forms.TextBox
+    Friend WithEvents tbFSSN2 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents Label383 As System.Windows.Forms.Label
+    Friend WithEvents Label405 As System.Windows.Forms.Label
+    Friend WithEvents Label406 As System.Windows.Forms.Label
+    Friend WithEvents Label407 As System.Windows.Forms.Label
+    Friend WithEvents Label408 As System.Windows.Forms.Label
+    Friend WithEvents Label409 As System.Windows.Forms.Label
+    Friend WithEvents ShapeContainer2 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents LineShape47 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape46 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape45 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape44 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape43 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents tabFFront As System.Windows.Forms.TabPage
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label430 As System.Windows.Forms.Label
+    Friend WithEvents Label429 As System.Windows.Forms.Label
+    Friend WithEvents Label428 As System.Windows.Forms.Label
+    Friend WithEvents Label425 As System.Windows.Forms.Label
+    Friend WithEvents Label424 As System.Windows.Forms.Label
+    Friend WithEvents Label423 As System.Windows.Forms.Label
+    Friend WithEvents Label422 As System.Windows.Forms.Label
+    Friend WithEvents Label421 As System.Windows.Forms.Label
+    Friend WithEvents Label420 As System.Windows.Forms.Label
+    Friend WithEvents Label419 As System.Windows.Forms.Label
+    Friend WithEvents Label418 As System.Windows.Forms.Label
+    Friend WithEvents Label417 As System.Windows.Forms.Label
+    Friend WithEvents Label416 As System.Windows.Forms.Label
+    Friend WithEvents Label415 As System.Windows.Forms.Label
+    Friend WithEvents Label414 As System.Windows.Forms.Label
+    Friend WithEvents Label413 As System.Windows.Forms.Label
+    Friend WithEvents Label412 As System.Windows.Forms.Label
+    Friend WithEvents Label411 As System.Windows.Forms.Label
+    Friend WithEvents Label203 As System.Windows.Forms.Label
+    Friend WithEvents Label204 As System.Windows.Forms.Label
+    Friend WithEvents Label205 As System.Windows.Forms.Label
+    Friend WithEvents Label206 As System.Windows.Forms.Label
+    Friend WithEvents Label207 As System.Windows.Forms.Label
+    Friend WithEvents Label208 As System.Windows.Forms.Label
+    Friend WithEvents Label209 As System.Windows.Forms.Label
+    Friend WithEvents Label210 As System.Windows.Forms.Label
+    Friend WithEvents Label211 As System.Windows.Forms.Label
+    Friend WithEvents Label212 As System.Windows.Forms.Label
+    Friend WithEvents Label213 As System.Windows.Forms.Label
+    Friend WithEvents Label214 As System.Windows.Forms.Label
+    Friend WithEvents Label215 As System.Windows.Forms.Label
+    Friend WithEvents Label216 As System.Windows.Forms.Label
+    Friend WithEvents Label217 As System.Windows.Forms.Label
+    Friend WithEvents Label218 As System.Windows.Forms.Label
+    Friend WithEvents Label219 As System.Windows.Forms.Label
+    Friend WithEvents Label220 As System.Windows.Forms.Label
+    Friend WithEvents Label221 As System.Windows.Forms.Label
+    Friend WithEvents Label222 As System.Windows.Forms.Label
+    Friend WithEvents Label223 As System.Windows.Forms.Label
+    Friend WithEvents Label224 As System.Windows.Forms.Label
+    Friend WithEvents Label225 As System.Windows.Forms.Label
+    Friend WithEvents Label226 As System.Windows.Forms.Label
+    Friend WithEvents Label227 As System.Windows.Forms.Label
+    Friend WithEvents Label228 As System.Windows.Forms.Label
+    Friend WithEvents Label229 As System.Windows.Forms.Label
+    Friend WithEvents Label230 As System.Windows.Forms.Label
+    Friend WithEvents Label231 As System.Windows.Forms.Label
+    Friend WithEvents Label232 As System.Windows.Forms.Label
+    Friend WithEvents cbFMIS2 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label234 As System.Windows.Forms.Label
+    Friend WithEvents cbFMIS5 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label235 As System.Windows.Forms.Label
+    Friend WithEvents cbFMIS4 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label236 As System.Windows.Forms.Label
+    Friend WithEvents cbFMIS3 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label237 As System.Windows.Forms.Label
+    Friend WithEvents cbFMIS1 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label238 As System.Windows.Forms.Label
+    Friend WithEvents Label239 As System.Windows.Forms.Label
+    Friend WithEvents Label240 As System.Windows.Forms.Label
+    Friend WithEvents cbFMISNOB As System.Windows.Forms.CheckBox
+    Friend WithEvents Label241 As System.Windows.Forms.Label
+    Friend WithEvents Label242 As System.Windows.Forms.Label
+    Friend WithEvents Label243 As System.Windows.Forms.Label
+    Friend WithEvents Label244 As System.Windows.Forms.Label
+    Friend WithEvents Label245 As System.Windows.Forms.Label
+    Friend WithEvents Label246 As System.Windows.Forms.Label
+    Friend WithEvents Label247 As System.Windows.Forms.Label
+    Friend WithEvents Label248 As System.Windows.Forms.Label
+    Friend WithEvents Label249 As System.Windows.Forms.Label
+    Friend WithEvents Label250 As System.Windows.Forms.Label
+    Friend WithEvents Label251 As System.Windows.Forms.Label
+    Friend WithEvents Label252 As System.Windows.Forms.Label
+    Friend WithEvents Label253 As System.Windows.Forms.Label
+    Friend WithEvents Label254 As System.Windows.Forms.Label
+    Friend WithEvents Label255 As System.Windows.Forms.Label
+    Friend WithEvents cbFTeam2 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label256 As System.Windows.Forms.Label
+    Friend WithEvents cbFTeam5 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label257 As System.Windows.Forms.Label
+    Friend WithEvents cbFTeam4 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label258 As System.Windows.Forms.Label
+    Friend WithEvents cbFTeam3 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label259 As System.Windows.Forms.Label
+    Friend WithEvents cbFTeam1 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label260 As System.Windows.Forms.Label
+    Friend WithEvents Label261 As System.Windows.Forms.Label
+    Friend WithEvents Label262 As System.Windows.Forms.Label
+    Friend WithEvents cbFTeamNOB As System.Windows.Forms.CheckBox
+    Friend WithEvents Label263 As System.Windows.Forms.Label
+    Friend WithEvents Label264 As System.Windows.Forms.Label
+    Friend WithEvents Label266 As System.Windows.Forms.Label
+    Friend WithEvents Label267 As System.Windows.Forms.Label
+    Friend WithEvents Label268 As System.Windows.Forms.Label
+    Friend WithEvents Label269 As System.Windows.Forms.Label
+    Friend WithEvents Label270 As System.Windows.Forms.Label
+    Friend WithEvents Label271 As System.Windows.Forms.Label
+    Friend WithEvents Label272 As System.Windows.Forms.Label
+    Friend WithEvents Label273 As System.Windows.Forms.Label
+    Friend WithEvents Label274 As System.Windows.Forms.Label
+    Friend WithEvents Label276 As System.Windows.Forms.Label
+    Friend WithEvents Label277 As System.Windows.Forms.Label
+    Friend WithEvents cbFMIL2 As System.Windows.Forms.CheckBox
+    Friend WithEvents cbFMIL5 As System.Windows.Forms.CheckBox
+    Friend WithEvents cbFMIL4 As System.Windows.Forms.CheckBox
+    Friend WithEvents cbFMIL3 As System.Windows.Forms.CheckBox
+    Friend WithEvents cbFMIL1 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label278 As System.Windows.Forms.Label
+    Friend WithEvents cbFMILNOB As System.Windows.Forms.CheckBox
+    Friend WithEvents Label279 As System.Windows.Forms.Label
+    Friend WithEvents Label280 As System.Windows.Forms.Label
+    Friend WithEvents Label281 As System.Windows.Forms.Label
+    Friend WithEvents Label282 As System.Windows.Forms.Label
+    Friend WithEvents Label283 As System.Windows.Forms.Label
+    Friend WithEvents Label284 As System.Windows.Forms.Label
+    Friend WithEvents Label285 As System.Windows.Forms.Label
+    Friend WithEvents Label286 As System.Windows.Forms.Label
+    Friend WithEvents Label287 As System.Windows.Forms.Label
+    Friend WithEvents Label291 As System.Windows.Forms.Label
+    Friend WithEvents cbFEO2 As System.Windows.Forms.CheckBox
+    Friend WithEvents cbFProf2 As System.Windows.Forms.CheckBox
+    Friend WithEvents cbFEO5 As System.Windows.Forms.CheckBox
+    Friend WithEvents cbFEO4 As System.Windows.Forms.CheckBox
+    Friend WithEvents cbFEO3 As System.Windows.Forms.CheckBox
+    Friend WithEvents cbFEO1 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label292 As System.Windows.Forms.Label
+    Friend WithEvents cbFEONOB As System.Windows.Forms.CheckBox
+    Friend WithEvents Label297 As System.Windows.Forms.Label
+    Friend WithEvents Label298 As System.Windows.Forms.Label
+    Friend WithEvents Label299 As System.Windows.Forms.Label
+    Friend WithEvents Label304 As System.Windows.Forms.Label
+    Friend WithEvents Label305 As System.Windows.Forms.Label
+    Friend WithEvents Label306 As System.Windows.Forms.Label
+    Friend WithEvents Label310 As System.Windows.Forms.Label
+    Friend WithEvents Label311 As System.Windows.Forms.Label
+    Friend WithEvents Label312 As System.Windows.Forms.Label
+    Friend WithEvents Label313 As System.Windows.Forms.Label
+    Friend WithEvents cbFProf5 As System.Windows.Forms.CheckBox
+    Friend WithEvents cbFProf4 As System.Windows.Forms.CheckBox
+    Friend WithEvents cbFProf3 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label384 As System.Windows.Forms.Label
+    Friend WithEvents cbFSpecial As System.Windows.Forms.CheckBox
+    Friend WithEvents cbFFrocking As System.Windows.Forms.CheckBox
+    Friend WithEvents Label385 As System.Windows.Forms.Label
+    Friend WithEvents Label386 As System.Windows.Forms.Label
+    Friend WithEvents Label387 As System.Windows.Forms.Label
+    Friend WithEvents cbFDetInd As System.Windows.Forms.CheckBox
+    Friend WithEvents Label388 As System.Windows.Forms.Label
+    Friend WithEvents Label389 As System.Windows.Forms.Label
+    Friend WithEvents Label390 As System.Windows.Forms.Label
+    Friend WithEvents lblFPeriodic As System.Windows.Forms.Label
+    Friend WithEvents cbFPeriodic As System.Windows.Forms.CheckBox
+    Friend WithEvents lblFRptType As System.Windows.Forms.Label
+    Friend WithEvents lblFDateReported As System.Windows.Forms.Label
+    Friend WithEvents coFPromotionStatus As System.Windows.Forms.ComboBox
+    Friend WithEvents lblFPromotionStatus As System.Windows.Forms.Label
+    Friend WithEvents lblFType2 As System.Windows.Forms.Label
+    Friend WithEvents lblFShipStation As System.Windows.Forms.Label
+    Friend WithEvents lblFUIC As System.Windows.Forms.Label
+    Friend WithEvents cbFATADSW As System.Windows.Forms.CheckBox
+    Friend WithEvents cbFInactive As System.Windows.Forms.CheckBox
+    Friend WithEvents cbFTAR As System.Windows.Forms.CheckBox
+    Friend WithEvents cbFActive As System.Windows.Forms.CheckBox
+    Friend WithEvents lblFType1 As System.Windows.Forms.Label
+    Friend WithEvents tbFSSN1 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents lblFSSN1 As System.Windows.Forms.Label
+    Friend WithEvents lblFDesig1 As System.Windows.Forms.Label
+    Friend WithEvents lblFRate1 As System.Windows.Forms.Label
+    Friend WithEvents lblFName1 As System.Windows.Forms.Label
+    Friend WithEvents Label403 As System.Windows.Forms.Label
+    Friend WithEvents lblFRpt1 As System.Windows.Forms.Label
+    Friend WithEvents ShapeContainer1 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents LineShape42 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape41 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape40 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape39 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape38 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape37 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape36 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape35 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape34 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape33 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape32 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape31 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape30 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape29 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape28 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape27 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape26 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape25 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape24 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape23 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape22 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape21 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape20 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape19 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape18 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape17 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape16 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape15 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape14 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape13 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape12 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape11 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape10 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape9 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape8 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape7 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape6 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape5 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape4 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape3 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape2 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape1 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents tabFitRep As System.Windows.Forms.TabControl
+
 
 End Class
