@@ -7,9 +7,9 @@ Partial Public Class NF_Eval
     ''' </summary>
     Dim bIsDirty As Boolean
     ''' <summary>
-    ''' Sends edit-control messages so the multiline boxes can count and locate their wrapped lines.
+    ''' True when the last rate check found the rate invalid; kept on the form between checks.
     ''' </summary>
-    Private Declare Auto Function SendMessage Lib "user32.dll" (ByVal hWnd As IntPtr, ByVal Msg As UInt32, ByVal wParam As IntPtr, ByVal lParam As IntPtr) As IntPtr
+    Private ValFlag As Boolean
 
     Friend WithEvents AutoSummaryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents dteEToDate As System.Windows.Forms.DateTimePicker

@@ -12,9 +12,8 @@ Partial Public Class NF_FitRep
     Private Const EM_GETLINECOUNT As UInteger = 186
     Private Const EM_LINEINDEX As UInteger = 187
 
-    <DllImport("user32.dll", EntryPoint:="SendMessage", CharSet:=CharSet.Auto, SetLastError:=True)>
-    Private Shared Function SendMessage(hWnd As IntPtr, Msg As UInteger, wParam As IntPtr, lParam As IntPtr) As IntPtr
-    End Function
+    ' True when the last grade/rate check found it invalid; kept on the form between checks.
+    Private ValFlag As Boolean
 
     Friend WithEvents AutoSummaryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents dteFDateReported As System.Windows.Forms.DateTimePicker

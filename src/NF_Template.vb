@@ -1,5 +1,8 @@
 Partial Public Class NF_Template
     Inherits System.Windows.Forms.Form
+    ' True when the last rate check found the rate invalid; kept on the form between checks.
+    Private ValFlag As Boolean
+
 
     ''' <summary>
     ''' Each list is cleared before it is filled, so calling this again rebuilds the items instead

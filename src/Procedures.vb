@@ -38,7 +38,7 @@ Partial Module Procedures
             End If
 
             'Create an instance of the Microsoft Word application program object
-            WordApplication = Activator.CreateInstance(Type.GetTypeFromProgID("Word.Application"))
+            WordApplication = CreateObject("Word.Application")
             If IsNothing(WordApplication) Then
                 MsgBox("MS Word must be installed to perform spelling checks", , "Spell check is not available")
                 SPELLWORKING = False
