@@ -189,63 +189,63 @@ Partial Module Procedures
                 ' Each rating group is read top-down and the first checked box wins. NOB gives 0,
                 ' boxes 1-5 give 1-5, and no checked box gives null. The same pattern repeats for
                 ' the groups and the promotion recommendation below.
-                If NF_Chief.cbCLeadNOB.Checked = True Then
+                If NF_Chief.cbCProfNOB.Checked = True Then
                     command.Parameters.AddWithValue("PROF", 0)
-                ElseIf NF_Chief.cbCLead1.Checked = True Then
+                ElseIf NF_Chief.cbCProf1.Checked = True Then
                     command.Parameters.AddWithValue("PROF", 1)
-                ElseIf NF_Chief.cbCLead2.Checked = True Then
+                ElseIf NF_Chief.cbCProf2.Checked = True Then
                     command.Parameters.AddWithValue("PROF", 2)
-                ElseIf NF_Chief.cbCLead3.Checked = True Then
+                ElseIf NF_Chief.cbCProf3.Checked = True Then
                     command.Parameters.AddWithValue("PROF", 3)
-                ElseIf NF_Chief.cbCLead4.Checked = True Then
+                ElseIf NF_Chief.cbCProf4.Checked = True Then
                     command.Parameters.AddWithValue("PROF", 4)
-                ElseIf NF_Chief.cbCLead5.Checked = True Then
+                ElseIf NF_Chief.cbCProf5.Checked = True Then
                     command.Parameters.AddWithValue("PROF", 5)
                 Else
                     command.Parameters.AddWithValue("PROF", DBNull.Value)
                 End If
 
-                If NF_Chief.cbCTacNOB.Checked = True Then
+                If NF_Chief.cbCEONOB.Checked = True Then
                     command.Parameters.AddWithValue("EO", 0)
-                ElseIf NF_Chief.cbCTac1.Checked = True Then
+                ElseIf NF_Chief.cbCEO1.Checked = True Then
                     command.Parameters.AddWithValue("EO", 1)
-                ElseIf NF_Chief.cbCTac2.Checked = True Then
+                ElseIf NF_Chief.cbCEO2.Checked = True Then
                     command.Parameters.AddWithValue("EO", 2)
-                ElseIf NF_Chief.cbCTac3.Checked = True Then
+                ElseIf NF_Chief.cbCEO3.Checked = True Then
                     command.Parameters.AddWithValue("EO", 3)
-                ElseIf NF_Chief.cbCTac4.Checked = True Then
+                ElseIf NF_Chief.cbCEO4.Checked = True Then
                     command.Parameters.AddWithValue("EO", 4)
-                ElseIf NF_Chief.cbCTac5.Checked = True Then
+                ElseIf NF_Chief.cbCEO5.Checked = True Then
                     command.Parameters.AddWithValue("EO", 5)
                 Else
                     command.Parameters.AddWithValue("EO", DBNull.Value)
                 End If
-                If NF_Chief.cbCProfNOB.Checked = True Then
+                If NF_Chief.cbCMILNOB.Checked = True Then
                     command.Parameters.AddWithValue("MIL", 0)
-                ElseIf NF_Chief.cbCProf1.Checked = True Then
+                ElseIf NF_Chief.cbCMIL1.Checked = True Then
                     command.Parameters.AddWithValue("MIL", 1)
-                ElseIf NF_Chief.cbCProf2.Checked = True Then
+                ElseIf NF_Chief.cbCMIL2.Checked = True Then
                     command.Parameters.AddWithValue("MIL", 2)
-                ElseIf NF_Chief.cbCProf3.Checked = True Then
+                ElseIf NF_Chief.cbCMIL3.Checked = True Then
                     command.Parameters.AddWithValue("MIL", 3)
-                ElseIf NF_Chief.cbCProf4.Checked = True Then
+                ElseIf NF_Chief.cbCMIL4.Checked = True Then
                     command.Parameters.AddWithValue("MIL", 4)
-                ElseIf NF_Chief.cbCProf5.Checked = True Then
+                ElseIf NF_Chief.cbCMIL5.Checked = True Then
                     command.Parameters.AddWithValue("MIL", 5)
                 Else
                     command.Parameters.AddWithValue("MIL", DBNull.Value)
                 End If
-                If NF_Chief.cbCMisNOB.Checked = True Then
+                If NF_Chief.cbCTeamNOB.Checked = True Then
                     command.Parameters.AddWithValue("TEAM", 0)
-                ElseIf NF_Chief.cbCMis1.Checked = True Then
+                ElseIf NF_Chief.cbCTeam1.Checked = True Then
                     command.Parameters.AddWithValue("TEAM", 1)
-                ElseIf NF_Chief.cbCMis2.Checked = True Then
+                ElseIf NF_Chief.cbCTeam2.Checked = True Then
                     command.Parameters.AddWithValue("TEAM", 2)
-                ElseIf NF_Chief.cbCMis3.Checked = True Then
+                ElseIf NF_Chief.cbCTeam3.Checked = True Then
                     command.Parameters.AddWithValue("TEAM", 3)
-                ElseIf NF_Chief.cbCMis4.Checked = True Then
+                ElseIf NF_Chief.cbCTeam4.Checked = True Then
                     command.Parameters.AddWithValue("TEAM", 4)
-                ElseIf NF_Chief.cbCMis5.Checked = True Then
+                ElseIf NF_Chief.cbCTeam5.Checked = True Then
                     command.Parameters.AddWithValue("TEAM", 5)
                 Else
                     command.Parameters.AddWithValue("TEAM", DBNull.Value)
@@ -265,32 +265,32 @@ Partial Module Procedures
                 Else
                     command.Parameters.AddWithValue("MIS", DBNull.Value)
                 End If
-                If NF_Chief.cbCEONOB.Checked = True Then
+                If NF_Chief.cbCLeadNOB.Checked = True Then
                     command.Parameters.AddWithValue("LEAD", 0)
-                ElseIf NF_Chief.cbCEO1.Checked = True Then
+                ElseIf NF_Chief.cbCLead1.Checked = True Then
                     command.Parameters.AddWithValue("LEAD", 1)
-                ElseIf NF_Chief.cbCEO2.Checked = True Then
+                ElseIf NF_Chief.cbCLead2.Checked = True Then
                     command.Parameters.AddWithValue("LEAD", 2)
-                ElseIf NF_Chief.cbCEO3.Checked = True Then
+                ElseIf NF_Chief.cbCLead3.Checked = True Then
                     command.Parameters.AddWithValue("LEAD", 3)
-                ElseIf NF_Chief.cbCEO4.Checked = True Then
+                ElseIf NF_Chief.cbCLead4.Checked = True Then
                     command.Parameters.AddWithValue("LEAD", 4)
-                ElseIf NF_Chief.cbCEO5.Checked = True Then
+                ElseIf NF_Chief.cbCLead5.Checked = True Then
                     command.Parameters.AddWithValue("LEAD", 5)
                 Else
                     command.Parameters.AddWithValue("LEAD", DBNull.Value)
                 End If
-                If NF_Chief.cbCTeamNOB.Checked = True Then
+                If NF_Chief.cbCTacNOB.Checked = True Then
                     command.Parameters.AddWithValue("TAC", 0)
-                ElseIf NF_Chief.cbCTeam1.Checked = True Then
+                ElseIf NF_Chief.cbCTac1.Checked = True Then
                     command.Parameters.AddWithValue("TAC", 1)
-                ElseIf NF_Chief.cbCTeam2.Checked = True Then
+                ElseIf NF_Chief.cbCTac2.Checked = True Then
                     command.Parameters.AddWithValue("TAC", 2)
-                ElseIf NF_Chief.cbCTeam3.Checked = True Then
+                ElseIf NF_Chief.cbCTac3.Checked = True Then
                     command.Parameters.AddWithValue("TAC", 3)
-                ElseIf NF_Chief.cbCTeam4.Checked = True Then
+                ElseIf NF_Chief.cbCTac4.Checked = True Then
                     command.Parameters.AddWithValue("TAC", 4)
-                ElseIf NF_Chief.cbCTeam5.Checked = True Then
+                ElseIf NF_Chief.cbCTac5.Checked = True Then
                     command.Parameters.AddWithValue("TAC", 5)
                 Else
                     command.Parameters.AddWithValue("TAC", DBNull.Value)

@@ -152,6 +152,8 @@ Partial Module Validation
             ' the first row without testing and rely on the folder having at least one report.
             If rs.HasRows Then
                 LogLine("Checking field values")
+                FolderCheckName(rs)
+                rs = cmdObj.ExecuteReader
                 FolderCheckRate(rs)
                 rs = cmdObj.ExecuteReader
                 FolderCheckDesig(rs)

@@ -94,6 +94,8 @@ Partial Module Validation
         txt = "Check field values"
         LogLine(txt)
 
+        ReportCheckName(rdr("Name"))
+
         ReportCheckRate(rdr("Rate"))
 
         ReportCheckDesig(rdr("Rate"), rdr("Desig"), RptType)
