@@ -53,13 +53,13 @@ Partial Public Class NF_Eval
     ''' Runs on every activation, not only the first. Filling fields during Load fires TextChanged
     ''' handlers that set bIsDirty, so clearing it here, after Load, starts the form clean.
     ''' </summary>
-    Private Sub NF_Eval_Activated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub NF_Eval_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
         bIsDirty = False
         tbEName1.Focus()
 
     End Sub
 
-    Private Sub NF_Eval_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub NF_Eval_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'start with the form maximized- usefull for debugging
         Me.WindowState = FormWindowState.Maximized
         '''''''''''''''''''''''''''''''''''''''''
@@ -233,7 +233,7 @@ Partial Public Class NF_Eval
     ''' <summary>
     ''' The SSN is copied as typed, with no trim or upper-casing.
     ''' </summary>
-    Private Sub tbESSN1_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub tbESSN1_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbESSN1.Leave
         bIsDirty = True
         tbESSN2.Text = tbESSN1.Text
     End Sub
@@ -241,7 +241,7 @@ Partial Public Class NF_Eval
     '''''''''''''''''''''''''''''''''''
     ' EVALUATION BLOCK 5
     ''''''''''''''''''''''''''''''''''
-    Private Sub cbEActive_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbEActive_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbEActive.Click
         Dim res As String
         bIsDirty = True
         cbETAR.Checked = False
@@ -266,7 +266,7 @@ Partial Public Class NF_Eval
 
     End Sub
 
-    Private Sub cbEATADSW_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbEATADSW_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbEATADSW.Click
         Dim res As String
         bIsDirty = True
         cbEActive.Checked = False
@@ -286,7 +286,7 @@ Partial Public Class NF_Eval
 
     End Sub
 
-    Private Sub cbEInactive_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbEInactive_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbEInactive.Click
         Dim res As String
         bIsDirty = True
         cbEActive.Checked = False
@@ -306,7 +306,7 @@ Partial Public Class NF_Eval
 
     End Sub
 
-    Private Sub cbETAR_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbETAR_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbETAR.Click
         Dim res As String
         bIsDirty = True
         cbEActive.Checked = False
@@ -340,7 +340,7 @@ Partial Public Class NF_Eval
     ''' Periodic and Special exclude each other. An invalid grade unchecks Periodic, but an empty
     ''' rate or a missing duty status leaves it checked with no ToDate set.
     ''' </summary>
-    Private Sub cbEPeriodic_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbEPeriodic_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbEPeriodic.Click
         Dim payGrade As String = Nothing
         Dim reportEndDate As String = Nothing
         bIsDirty = True
@@ -389,13 +389,13 @@ Partial Public Class NF_Eval
 
     End Sub
 
-    Private Sub cbEDetInd_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbEDetInd_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbEDetInd.Click
         bIsDirty = True
         cbESpecial.Checked = False
 
     End Sub
 
-    Private Sub cbEFrocking_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbEFrocking_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbEFrocking.Click
         bIsDirty = True
         cbESpecial.Checked = False
     End Sub
@@ -404,7 +404,7 @@ Partial Public Class NF_Eval
     ''' Special clears Periodic, DetInd and Frocking, and each of those clears Special. Programmatic
     ''' Checked changes raise no Click, so this does not cascade.
     ''' </summary>
-    Private Sub cbESpecial_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbESpecial_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbESpecial.Click
         bIsDirty = True
         cbEPeriodic.Checked = False
         cbEDetInd.Checked = False

@@ -9,7 +9,7 @@ Partial Public Class NF_Eval
     ''' asks for confirmation and changes other blocks. Unchecking leaves the traits and Blocks 41,
     ''' 46 and 47 as they are.
     ''' </summary>
-    Private Sub cbENOB_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub cbENOB_Click(sender As System.Object, e As System.EventArgs) Handles cbENOB.Click
         'Blks 16 & 45  Breakout Section, NOB - Not Observed By Reporting Senior
 
         Dim retVal As Integer
@@ -304,7 +304,7 @@ Partial Public Class NF_Eval
         tbEIndTraitAvg.Text = CalcEvalIndTrait()
     End Sub
 
-    Private Sub cbEProf2_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub cbEProf2_Click(sender As System.Object, e As System.EventArgs) Handles cbEProf2.Click
         bIsDirty = True
 
         cbEProfNOB.Checked = False
@@ -356,7 +356,7 @@ Partial Public Class NF_Eval
     ''' <summary>
     ''' Same rule as cbEProfNOB_Click, applied to this row.
     ''' </summary>
-    Private Sub cbEQualNOB_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub cbEQualNOB_Click(sender As System.Object, e As System.EventArgs) Handles cbEQualNOB.Click
         bIsDirty = True
 
         cbEQual1.Checked = False
@@ -368,7 +368,7 @@ Partial Public Class NF_Eval
         tbEIndTraitAvg.Text = CalcEvalIndTrait()
     End Sub
 
-    Private Sub cbEQual1_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub cbEQual1_Click(sender As System.Object, e As System.EventArgs) Handles cbEQual1.Click
         bIsDirty = True
 
         cbEQualNOB.Checked = False
@@ -380,7 +380,7 @@ Partial Public Class NF_Eval
         tbEIndTraitAvg.Text = CalcEvalIndTrait()
     End Sub
 
-    Private Sub cbEQual2_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub cbEQual2_Click(sender As System.Object, e As System.EventArgs) Handles cbEQual2.Click
         bIsDirty = True
 
         cbEQualNOB.Checked = False
@@ -392,7 +392,7 @@ Partial Public Class NF_Eval
         tbEIndTraitAvg.Text = CalcEvalIndTrait()
     End Sub
 
-    Private Sub cbEQual3_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub cbEQual3_Click(sender As System.Object, e As System.EventArgs) Handles cbEQual3.Click
         bIsDirty = True
 
         cbEQualNOB.Checked = False
@@ -404,7 +404,7 @@ Partial Public Class NF_Eval
         tbEIndTraitAvg.Text = CalcEvalIndTrait()
     End Sub
 
-    Private Sub cbEQual4_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub cbEQual4_Click(sender As System.Object, e As System.EventArgs) Handles cbEQual4.Click
         bIsDirty = True
 
         cbEQualNOB.Checked = False
@@ -416,7 +416,7 @@ Partial Public Class NF_Eval
         tbEIndTraitAvg.Text = CalcEvalIndTrait()
     End Sub
 
-    Private Sub cbEQual5_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub cbEQual5_Click(sender As System.Object, e As System.EventArgs) Handles cbEQual5.Click
         bIsDirty = True
 
         cbEQualNOB.Checked = False
@@ -431,7 +431,7 @@ Partial Public Class NF_Eval
     ''' <summary>
     ''' Same rule as cbEProfNOB_Click, applied to this row.
     ''' </summary>
-    Private Sub cbEEONOB_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub cbEEONOB_Click(sender As System.Object, e As System.EventArgs) Handles cbEEONOB.Click
         bIsDirty = True
 
         cbEEO1.Checked = False
@@ -443,7 +443,7 @@ Partial Public Class NF_Eval
         tbEIndTraitAvg.Text = CalcEvalIndTrait()
     End Sub
 
-    Private Sub cbEEO1_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub cbEEO1_Click(sender As System.Object, e As System.EventArgs) Handles cbEEO1.Click
         bIsDirty = True
 
         cbEEONOB.Checked = False
@@ -455,7 +455,7 @@ Partial Public Class NF_Eval
         tbEIndTraitAvg.Text = CalcEvalIndTrait()
     End Sub
 
-    Private Sub cbEEO2_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub cbEEO2_Click(sender As System.Object, e As System.EventArgs) Handles cbEEO2.Click
         bIsDirty = True
 
         cbEEONOB.Checked = False
@@ -466,7 +466,7 @@ Partial Public Class NF_Eval
         tbEIndTraitAvg.Text = CalcEvalIndTrait()
     End Sub
 
-    Private Sub cbEEO3_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub cbEEO3_Click(sender As System.Object, e As System.EventArgs) Handles cbEEO3.Click
         bIsDirty = True
 
         cbEEONOB.Checked = False
@@ -477,7 +477,7 @@ Partial Public Class NF_Eval
         tbEIndTraitAvg.Text = CalcEvalIndTrait()
     End Sub
 
-    Private Sub cbEEO4_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub cbEEO4_Click(sender As System.Object, e As System.EventArgs) Handles cbEEO4.Click
         bIsDirty = True
 
         cbEEONOB.Checked = False
@@ -488,7 +488,7 @@ Partial Public Class NF_Eval
         tbEIndTraitAvg.Text = CalcEvalIndTrait()
     End Sub
 
-    Private Sub cbEEO5_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub cbEEO5_Click(sender As System.Object, e As System.EventArgs) Handles cbEEO5.Click
         bIsDirty = True
 
         cbEEONOB.Checked = False
@@ -502,7 +502,7 @@ Partial Public Class NF_Eval
     ''' <summary>
     ''' Same rule as cbEProfNOB_Click, applied to this row.
     ''' </summary>
-    Private Sub cbEMilNOB_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub cbEMilNOB_Click(sender As System.Object, e As System.EventArgs) Handles cbEMilNOB.Click
         bIsDirty = True
 
         cbEMil1.Checked = False
@@ -513,7 +513,7 @@ Partial Public Class NF_Eval
         tbEIndTraitAvg.Text = CalcEvalIndTrait()
     End Sub
 
-    Private Sub cbEMil1_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub cbEMil1_Click(sender As System.Object, e As System.EventArgs) Handles cbEMil1.Click
         bIsDirty = True
 
         cbEMilNOB.Checked = False
@@ -524,7 +524,7 @@ Partial Public Class NF_Eval
         tbEIndTraitAvg.Text = CalcEvalIndTrait()
     End Sub
 
-    Private Sub cbEMil2_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub cbEMil2_Click(sender As System.Object, e As System.EventArgs) Handles cbEMil2.Click
         bIsDirty = True
 
         cbEMilNOB.Checked = False
@@ -535,7 +535,7 @@ Partial Public Class NF_Eval
         tbEIndTraitAvg.Text = CalcEvalIndTrait()
     End Sub
 
-    Private Sub cbEMil3_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub cbEMil3_Click(sender As System.Object, e As System.EventArgs) Handles cbEMil3.Click
         bIsDirty = True
 
         cbEMilNOB.Checked = False
@@ -546,7 +546,7 @@ Partial Public Class NF_Eval
         tbEIndTraitAvg.Text = CalcEvalIndTrait()
     End Sub
 
-    Private Sub cbEMil4_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub cbEMil4_Click(sender As System.Object, e As System.EventArgs) Handles cbEMil4.Click
         bIsDirty = True
 
         cbEMilNOB.Checked = False
@@ -557,7 +557,7 @@ Partial Public Class NF_Eval
         tbEIndTraitAvg.Text = CalcEvalIndTrait()
     End Sub
 
-    Private Sub cbEMil5_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub cbEMil5_Click(sender As System.Object, e As System.EventArgs) Handles cbEMil5.Click
         bIsDirty = True
 
         cbEMilNOB.Checked = False
@@ -571,7 +571,7 @@ Partial Public Class NF_Eval
     ''' <summary>
     ''' Same rule as cbEProfNOB_Click, applied to this row.
     ''' </summary>
-    Private Sub cbEPANOB_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub cbEPANOB_Click(sender As System.Object, e As System.EventArgs) Handles cbEPANOB.Click
         bIsDirty = True
 
         cbEPA1.Checked = False
@@ -582,7 +582,7 @@ Partial Public Class NF_Eval
         tbEIndTraitAvg.Text = CalcEvalIndTrait()
     End Sub
 
-    Private Sub cbEPA1_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub cbEPA1_Click(sender As System.Object, e As System.EventArgs) Handles cbEPA1.Click
         bIsDirty = True
 
         cbEPANOB.Checked = False
@@ -593,7 +593,7 @@ Partial Public Class NF_Eval
         tbEIndTraitAvg.Text = CalcEvalIndTrait()
     End Sub
 
-    Private Sub cbEPA2_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub cbEPA2_Click(sender As System.Object, e As System.EventArgs) Handles cbEPA2.Click
         bIsDirty = True
 
         cbEPANOB.Checked = False
@@ -604,7 +604,7 @@ Partial Public Class NF_Eval
         tbEIndTraitAvg.Text = CalcEvalIndTrait()
     End Sub
 
-    Private Sub cbEPA3_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub cbEPA3_Click(sender As System.Object, e As System.EventArgs) Handles cbEPA3.Click
         bIsDirty = True
 
         cbEPANOB.Checked = False
@@ -615,7 +615,7 @@ Partial Public Class NF_Eval
         tbEIndTraitAvg.Text = CalcEvalIndTrait()
     End Sub
 
-    Private Sub cbEPA4_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub cbEPA4_Click(sender As System.Object, e As System.EventArgs) Handles cbEPA4.Click
         bIsDirty = True
 
         cbEPANOB.Checked = False
@@ -626,7 +626,7 @@ Partial Public Class NF_Eval
         tbEIndTraitAvg.Text = CalcEvalIndTrait()
     End Sub
 
-    Private Sub cbEPA5_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub cbEPA5_Click(sender As System.Object, e As System.EventArgs) Handles cbEPA5.Click
         bIsDirty = True
 
         cbEPANOB.Checked = False

@@ -341,13 +341,13 @@ Partial Public Class NF_Eval
         End If
     End Sub
 
-    Private Sub dteEDateReported_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub dteEDateReported_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dteEDateReported.ValueChanged
         bIsDirty = True
         ' The custom format shows a two-digit year, an abbreviated month name and a two-digit day.
         dteEDateReported.CustomFormat = "yyMMMdd"
     End Sub
 
-    Private Sub dteEFromDate_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub dteEFromDate_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dteEFromDate.ValueChanged
         bIsDirty = True
         dteEFromDate.CustomFormat = "yyMMMdd"
     End Sub
@@ -362,7 +362,7 @@ Partial Public Class NF_Eval
         dteESeniorRaterDate.CustomFormat = "yyMMMdd"
     End Sub
 
-    Private Sub dteEToDate_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub dteEToDate_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dteEToDate.ValueChanged
         bIsDirty = True
         dteEToDate.CustomFormat = "yyMMMdd"
     End Sub
@@ -472,6 +472,35 @@ Partial Public Class NF_Eval
         ClearEval()
         NF_Eval_Load(sender, e)
         Me.Activate()
+    End Sub
+
+    ''' <summary>
+    ''' Blanks every field on both pages for a new report. Date pickers go back to the blank
+    ''' CustomFormat " " that InsertEvaluation and UpdateEvaluation read as no date; the Value is
+    ''' set first because its ValueChanged handler sets the visible format.
+    ''' </summary>
+    Private Sub ClearEval()
+        For Each page As TabPage In tabEval.TabPages
+            For Each ctl As Control In page.Controls
+                If TypeOf ctl Is TextBoxBase Then
+                    ctl.Text = ""
+                ElseIf TypeOf ctl Is CheckBox Then
+                    CType(ctl, CheckBox).Checked = False
+                ElseIf TypeOf ctl Is ComboBox Then
+                    CType(ctl, ComboBox).SelectedIndex = -1
+                    ctl.Text = ""
+                ElseIf TypeOf ctl Is DateTimePicker Then
+                    CType(ctl, DateTimePicker).Value = Now
+                    CType(ctl, DateTimePicker).CustomFormat = " "
+                End If
+            Next
+        Next
+        lblBlock28.Visible = False
+        lblBlock29.Visible = False
+        lblBlock43.Visible = False
+        lblBlock44.Visible = False
+        tabEval.SelectedTab = tabEFront
+        bIsDirty = False
     End Sub
 
     Private Sub SpellCheckToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SpellCheckToolStripMenuItem.Click

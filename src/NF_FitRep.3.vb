@@ -11,6 +11,8 @@ Partial Public Class NF_FitRep
     ''' </summary>
     Private Const EM_GETLINECOUNT As UInteger = 186
     Private Const EM_LINEINDEX As UInteger = 187
+    ' WM_SETREDRAW (&HB); the designer uses its value as cbFLeadNOB's tab stop.
+    Private Const WM_SETREDRAW As Integer = &HB
 
     ' True when the last grade/rate check found it invalid; kept on the form between checks.
     Private ValFlag As Boolean
@@ -311,7 +313,7 @@ Partial Public Class NF_FitRep
 
 #Region "Not Yet Sorted"
 
-    Private Sub dteFDateReported_ValueChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub dteFDateReported_ValueChanged(sender As System.Object, e As System.EventArgs) Handles dteFDateReported.ValueChanged
         bIsDirty = True
         ' The format shows a two-digit year, a three-letter month and a two-digit day.
         dteFDateReported.CustomFormat = "yyMMMdd"
@@ -431,6 +433,67 @@ Partial Public Class NF_FitRep
         Call ClearFitRep()
         NF_FitRep_Load(sender, e)
         Activate()
+    End Sub
+
+    ''' <summary>
+    ''' Empties the form for a new report: every text box and choice blank, every box unticked, the
+    ''' dates back to the blank " " format that InsertFitRep and UpdateFitRep store as no date, and
+    ''' the line-limit warnings hidden. The form is left unchanged (not dirty).
+    ''' </summary>
+    Private Sub ClearFitRep()
+        Dim ctl As Control
+
+        tbFName1.Text = ""
+        tbFRate1.Text = ""
+        tbFDesig1.Text = ""
+        tbFSSN1.Text = ""
+        tbFUIC.Text = ""
+        tbFShipStation.Text = ""
+        coFPromotionStatus.Text = ""
+        tbFPhysicalReadiness.Text = ""
+        coFBilletSubcat.Text = ""
+        tbFReportingSenior.Text = ""
+        tbFRSGrade.Text = ""
+        tbFRSDesig.Text = ""
+        tbFRSTitle.Text = ""
+        tbFRSUIC.Text = ""
+        tbFRSSSN.Text = ""
+        tbFAchievements.Text = ""
+        tbFPrimaryDuty.Text = ""
+        tbFDuties.Text = ""
+        coFDateCounseled.Text = ""
+        tbFCounselor.Text = ""
+        tbFName2.Text = ""
+        tbFRate2.Text = ""
+        tbFDesig2.Text = ""
+        tbFSSN2.Text = ""
+        tbFRecommendA.Text = ""
+        tbFRecommendB.Text = ""
+        coFCommentsPitch.Text = ""
+        tbFComments.Text = ""
+        tbFRSAddress.Text = ""
+        tbFRSInfo.Text = ""
+        tbFSummarySP.Text = ""
+        tbFSummaryProg.Text = ""
+        tbFSummaryProm.Text = ""
+        tbFSummaryMP.Text = ""
+        tbFSummaryEP.Text = ""
+        tbFIndTraitAvg.Text = ""
+        tbFSumGrpAvg.Text = ""
+        dteFDateReported.CustomFormat = " "
+        dteFFromDate.CustomFormat = " "
+        dteFToDate.CustomFormat = " "
+        ' Setting Checked from code raises no Click, so no rule handler runs here.
+        For Each ctl In tabFFront.Controls
+            If TypeOf ctl Is CheckBox Then CType(ctl, CheckBox).Checked = False
+        Next
+        For Each ctl In tabFBack.Controls
+            If TypeOf ctl Is CheckBox Then CType(ctl, CheckBox).Checked = False
+        Next
+        lblBlock28.Visible = False
+        lblBlock29.Visible = False
+        lblBlock41.Visible = False
+        bIsDirty = False
     End Sub
 
     Private Sub SpellCheckToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles SpellCheckToolStripMenuItem.Click

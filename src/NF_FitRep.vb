@@ -51,7 +51,7 @@ Partial Public Class NF_FitRep
         End Get
     End Property
 
-    Private Sub NF_FitRep_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub NF_FitRep_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Activated
         ' Activated runs after Load on first show and again on every reactivation. It clears any
         ' dirty flag raised while Load filled the fields, so an unedited report does not prompt on
         ' close.
@@ -59,7 +59,7 @@ Partial Public Class NF_FitRep
         tbFName1.Focus()
     End Sub
 
-    Private Sub NF_FitRep_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub NF_FitRep_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim DefaultConnect As Int32
 
         Me.WindowState = FormWindowState.Maximized
@@ -255,12 +255,12 @@ Partial Public Class NF_FitRep
         tbFDesig2.Text = tbFDesig1.Text
     End Sub
 
-    Private Sub tbFSSN1_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tbFSSN1_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbFSSN1.Leave
         bIsDirty = True
         tbFSSN2.Text = tbFSSN1.Text
     End Sub
 
-    Private Sub cbFActive_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cbFActive_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbFActive.Click
         Dim sPayGrade As String
         Dim sToDate As String
         bIsDirty = True
@@ -288,7 +288,7 @@ Partial Public Class NF_FitRep
         End If
     End Sub
 
-    Private Sub cbFATADSW_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cbFATADSW_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbFATADSW.Click
         Dim sPayGrade As String
         Dim sToDate As String
         bIsDirty = True
@@ -309,7 +309,7 @@ Partial Public Class NF_FitRep
         End If
     End Sub
 
-    Private Sub cbFInactive_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cbFInactive_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbFInactive.Click
         Dim sPayGrade As String
         Dim sToDate As String
         bIsDirty = True
@@ -329,7 +329,7 @@ Partial Public Class NF_FitRep
         End If
     End Sub
 
-    Private Sub cbFTAR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cbFTAR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbFTAR.Click
         Dim sPayGrade As String
         Dim sToDate As String
         bIsDirty = True
@@ -359,7 +359,7 @@ Partial Public Class NF_FitRep
         tbFShipStation.Text = UCase(Trim(tbFShipStation.Text))
     End Sub
 
-    Private Sub cbFPeriodic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cbFPeriodic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbFPeriodic.Click
         Dim sPayGrade As String = Nothing
         Dim sToDate As String = Nothing
         bIsDirty = True
@@ -406,18 +406,18 @@ Partial Public Class NF_FitRep
         End If
     End Sub
 
-    Private Sub cbFDetInd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cbFDetInd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbFDetInd.Click
         bIsDirty = True
         ' Detachment and frocking reports cannot also be special reports.
         cbFSpecial.Checked = False
     End Sub
 
-    Private Sub cbFFrocking_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cbFFrocking_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbFFrocking.Click
         bIsDirty = True
         cbFSpecial.Checked = False
     End Sub
 
-    Private Sub cbFSpecial_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cbFSpecial_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbFSpecial.Click
         bIsDirty = True
         ' Special excludes Periodic, detachment and frocking; a ToDate already set by Periodic is
         ' not cleared.

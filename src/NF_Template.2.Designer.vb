@@ -62,4 +62,45 @@ Partial Class NF_Template
     Friend WithEvents cbTQual2 As System.Windows.Forms.CheckBox
     Friend WithEvents cbTQUAL1 As System.Windows.Forms.CheckBox
     Friend WithEvents cbTQUALNOB As System.Windows.Forms.CheckBox
+    Friend WithEvents coTDateCounseled As System.Windows.Forms.ComboBox
+    Friend WithEvents cbTPROFNOB As System.Windows.Forms.CheckBox
+    Friend WithEvents cbTPROF1 As System.Windows.Forms.CheckBox
+    Friend WithEvents cbTPROF2 As System.Windows.Forms.CheckBox
+    Friend WithEvents cbTPROF3 As System.Windows.Forms.CheckBox
+    Friend WithEvents cbTPROF4 As System.Windows.Forms.CheckBox
+    Friend WithEvents cbTPROF5 As System.Windows.Forms.CheckBox
+    Friend WithEvents coTCommentsPitch As System.Windows.Forms.ComboBox
+    Friend WithEvents Label48 As System.Windows.Forms.Label
+    Friend WithEvents Label49 As System.Windows.Forms.Label
+    Friend WithEvents Label50 As System.Windows.Forms.Label
+    Friend WithEvents Label51 As System.Windows.Forms.Label
+    Friend WithEvents Label52 As System.Windows.Forms.Label
+    Friend WithEvents Label53 As System.Windows.Forms.Label
+    Friend WithEvents Label54 As System.Windows.Forms.Label
+    Friend WithEvents Label55 As System.Windows.Forms.Label
+    Friend WithEvents Label56 As System.Windows.Forms.Label
+    Friend WithEvents cbTPromRecNOB As System.Windows.Forms.CheckBox
+    Friend WithEvents cbTPromRecSP As System.Windows.Forms.CheckBox
+    Friend WithEvents cbTPromRecProg As System.Windows.Forms.CheckBox
+    Friend WithEvents cbTPromRecProm As System.Windows.Forms.CheckBox
+    Friend WithEvents cbTPromRecMP As System.Windows.Forms.CheckBox
+    Friend WithEvents cbTPromRecEP As System.Windows.Forms.CheckBox
+    Friend WithEvents Label57 As System.Windows.Forms.Label
+    Friend WithEvents tbTSummarySP As System.Windows.Forms.TextBox
+    Friend WithEvents tbTSummaryProg As System.Windows.Forms.TextBox
+    Friend WithEvents tbTSummaryProm As System.Windows.Forms.TextBox
+    Friend WithEvents tbTSummaryMP As System.Windows.Forms.TextBox
+    Friend WithEvents tbTSummaryEP As System.Windows.Forms.TextBox
+    Friend WithEvents Label58 As System.Windows.Forms.Label
+    Friend WithEvents cbTRetentionNo As System.Windows.Forms.CheckBox
+    Friend WithEvents cbTRetentionYes As System.Windows.Forms.CheckBox
+    Friend WithEvents Label59 As System.Windows.Forms.Label
+    Friend WithEvents tbTRSAddress As System.Windows.Forms.TextBox
+    Friend WithEvents Label60 As System.Windows.Forms.Label
+    Friend WithEvents Label61 As System.Windows.Forms.Label
+    Friend WithEvents cbTStatementYes As System.Windows.Forms.CheckBox
+    Friend WithEvents cbTStatementNo As System.Windows.Forms.CheckBox
+    Friend WithEvents Label62 As System.Windows.Forms.Label
+    Friend WithEvents tbTRSInfo As System.Windows.Forms.TextBox
+    Friend WithEvents cbTAutoSummary As System.Windows.Forms.CheckBox
 End Class

@@ -401,7 +401,7 @@ Partial Public Class NF_Template
 
     End Sub
 
-    Private Sub tbTSeniorRater_Leave(sender As Object, e As EventArgs)
+    Private Sub tbTSeniorRater_Leave(sender As Object, e As EventArgs) Handles tbTSeniorRater.Leave
 
         bIsDirty = True
         tbTSeniorRater.Text = UCase(Trim(tbTSeniorRater.Text))

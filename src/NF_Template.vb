@@ -140,6 +140,25 @@ Partial Public Class NF_Template
     End Sub
 
     ''' <summary>
+    ''' Cancel, Save and the title-bar close all end here: the main form hid itself before opening
+    ''' this one, so it is shown again.
+    ''' </summary>
+    Private Sub NF_Template_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        NF_Main.Visible = True
+    End Sub
+
+    ''' <summary>
+    ''' Fills the lists, and for Edit Folder ("Load") fills the form from the selected folder, which
+    ''' also switches ScreenAction to "Update" for Save.
+    ''' </summary>
+    Private Sub NF_Template_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        FillComboBoxes()
+        If My.Settings.ScreenAction = "Load" Then
+            LoadTemplateForm(NF_Main.tbFolderSelection.Text)
+        End If
+    End Sub
+
+    ''' <summary>
     ''' Checks the rank or rate when focus leaves the box. An empty box is skipped entirely and does
     ''' not mark the form as changed.
     ''' </summary>
@@ -369,7 +388,7 @@ Partial Public Class NF_Template
     ''' Same trimming as Qualifications, limited to 4 lines, then the remaining text is trimmed and
     ''' upper-cased.
     ''' </summary>
-    Private Sub tbTRSAddress_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub tbTRSAddress_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbTRSAddress.Leave
         Dim result As Long = 0
         Dim lNumOfLines As Integer = 0
         Dim lLenOfLastLine As Integer = 0
@@ -404,7 +423,7 @@ Partial Public Class NF_Template
     ''' <summary>
     ''' Same as the address block, limited to 2 lines, then trimmed and upper-cased.
     ''' </summary>
-    Private Sub tbTRSInfo_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub tbTRSInfo_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbTRSInfo.Leave
         Dim result As Long = 0
         Dim lNumOfLines As Integer = 0
         Dim lLenOfLastLine As Integer = 0
@@ -658,7 +677,7 @@ Partial Public Class NF_Template
     ''' Within each trait row, NOB and the grades 1 to 5 are mutually exclusive; each handler clears
     ''' only the other boxes of its own row.
     ''' </summary>
-    Private Sub cbTPROFNOB_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbTPROFNOB_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbTPROFNOB.Click
         'CheckBox - Professional NOB
         'Turn Off all other Prof checkboxes
         cbTPROF1.Checked = False
@@ -668,7 +687,7 @@ Partial Public Class NF_Template
         cbTPROF5.Checked = False
     End Sub
 
-    Private Sub cbTPROF1_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbTPROF1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbTPROF1.Click
         cbTPROFNOB.Checked = False
         cbTPROF2.Checked = False
         cbTPROF3.Checked = False
@@ -676,7 +695,7 @@ Partial Public Class NF_Template
         cbTPROF5.Checked = False
     End Sub
 
-    Private Sub cbTPROF2_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbTPROF2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbTPROF2.Click
         cbTPROFNOB.Checked = False
         cbTPROF1.Checked = False
         cbTPROF3.Checked = False
@@ -684,7 +703,7 @@ Partial Public Class NF_Template
         cbTPROF5.Checked = False
     End Sub
 
-    Private Sub cbTPROF3_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbTPROF3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbTPROF3.Click
         cbTPROFNOB.Checked = False
         cbTPROF1.Checked = False
         cbTPROF2.Checked = False
@@ -692,7 +711,7 @@ Partial Public Class NF_Template
         cbTPROF5.Checked = False
     End Sub
 
-    Private Sub cbTProf4_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbTProf4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbTPROF4.Click
         bIsDirty = True
         cbTPROFNOB.Checked = False
         cbTPROF1.Checked = False
@@ -701,7 +720,7 @@ Partial Public Class NF_Template
         cbTPROF5.Checked = False
     End Sub
 
-    Private Sub cbTProf5_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbTProf5_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbTPROF5.Click
         bIsDirty = True
         cbTPROFNOB.Checked = False
         cbTPROF1.Checked = False

@@ -22,6 +22,7 @@ Partial Module Print
         ' Name document
         prt_doc.DocumentName = "NAVFIT98A Evaluation Page 1"
         ' Link to the print event handler
+        AddHandler prt_doc.PrintPage, AddressOf NF_PrtUnits
         AddHandler prt_doc.PrintPage, AddressOf NF_PrtEvalPg1
         ' Print document
         result = prt_dlg.ShowDialog()
@@ -44,6 +45,7 @@ Partial Module Print
         ' Name document
         prt_doc.DocumentName = "NAVFIT98A Evaluation Page 2"
         ' Link to the print event handler
+        AddHandler prt_doc.PrintPage, AddressOf NF_PrtUnits
         AddHandler prt_doc.PrintPage, AddressOf NF_PrtEvalPg2
         ' Print document
         result = prt_dlg.ShowDialog()
@@ -63,6 +65,7 @@ Partial Module Print
         ' Name document
         prt_doc.DocumentName = "NAVFIT98A Chief Evaluation Report Page 1"
         ' Link to the print event handler
+        AddHandler prt_doc.PrintPage, AddressOf NF_PrtUnits
         AddHandler prt_doc.PrintPage, AddressOf NF_PrtChiefPg1
         ' Print document
         result = prt_dlg.ShowDialog()
@@ -82,6 +85,7 @@ Partial Module Print
         ' Name document
         prt_doc.DocumentName = "NAVFIT98A Chief Evaluation Report Page 2"
         ' Link to the print event handler
+        AddHandler prt_doc.PrintPage, AddressOf NF_PrtUnits
         AddHandler prt_doc.PrintPage, AddressOf NF_PrtChiefPg2
         ' Print document
         result = prt_dlg.ShowDialog()
@@ -101,6 +105,7 @@ Partial Module Print
         ' Name document
         prt_doc.DocumentName = "NAVFIT98A Fitness Report Page 1"
         ' Link to the print event handler
+        AddHandler prt_doc.PrintPage, AddressOf NF_PrtUnits
         AddHandler prt_doc.PrintPage, AddressOf NF_PrtFitRepPg1
         ' Print document
         result = prt_dlg.ShowDialog()
@@ -120,6 +125,7 @@ Partial Module Print
         ' Name document
         prt_doc.DocumentName = "NAVFIT98A Fitness Report Page 2"
         ' Link to the print event handler
+        AddHandler prt_doc.PrintPage, AddressOf NF_PrtUnits
         AddHandler prt_doc.PrintPage, AddressOf NF_PrtFitRepPg2
         ' Print document
         result = prt_dlg.ShowDialog()
@@ -141,6 +147,7 @@ Partial Module Print
         ' Name document
         prt_doc.DocumentName = "NAVFIT98A Blank Fitness Report"
         ' Link to the print event handler
+        AddHandler prt_doc.PrintPage, AddressOf NF_PrtUnits
         AddHandler prt_doc.PrintPage, AddressOf NF_PrtBlankFitRep
         ' Print document
         result = prt_dlg.ShowDialog()
@@ -208,6 +215,7 @@ Partial Module Print
         ' Name document
         prt_doc.DocumentName = "NAVFIT98A Chief Evaluation Report"
         ' Link to the print event handler
+        AddHandler prt_doc.PrintPage, AddressOf NF_PrtUnits
         AddHandler prt_doc.PrintPage, AddressOf NF_PrtChief
         ' Print document
         result = prt_dlg.ShowDialog()
@@ -226,6 +234,7 @@ Partial Module Print
         ' Name document
         prt_doc.DocumentName = "NAVFIT98A Fitness Report"
         ' Link to the print event handler
+        AddHandler prt_doc.PrintPage, AddressOf NF_PrtUnits
         AddHandler prt_doc.PrintPage, AddressOf NF_PrtFitRep
         ' Print document
         result = prt_dlg.ShowDialog()
@@ -295,6 +304,7 @@ Partial Module Print
         ' Name document
         prt_doc.DocumentName = "NAVFIT98A Evaluation"
         ' Link to the print event handler
+        AddHandler prt_doc.PrintPage, AddressOf NF_PrtUnits
         AddHandler prt_doc.PrintPage, AddressOf NF_PrtEval
         ' Print document
         result = prt_dlg.ShowDialog()

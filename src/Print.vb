@@ -42,6 +42,21 @@ Partial Module Print
     Public bNOB As Boolean = False
 
     ''' <summary>
+    ''' Attached ahead of every job's page handler. The layouts are in hundredths of an inch (the
+    ''' printer's Display unit), but Mono's printer Graphics draws text in points while lines
+    ''' follow the page unit, so text lands 100/72 too far out and too large. Point units scaled by
+    ''' 0.72 give both hundredths of an inch there; elsewhere nothing changes.
+    ''' </summary>
+    Public Sub NF_PrtUnits(ByVal sender As System.Object, ByVal ev As System.Drawing.Printing.PrintPageEventArgs)
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then
+            ev.Graphics.PageUnit = GraphicsUnit.Point
+            ' Mono hands every page of a job the same Graphics, so the scale is set, not added.
+            ev.Graphics.ResetTransform()
+            ev.Graphics.ScaleTransform(0.72, 0.72)
+        End If
+    End Sub
+
+    ''' <summary>
     ''' FirstPass and the counters must be reset before Print, because the page handler relies on
     ''' them to track progress across pages.
     ''' </summary>
@@ -63,6 +78,7 @@ Partial Module Print
         printDocument1.DefaultPageSettings.Margins.Right = 25
 
         printDocument1.DocumentName = "NAVFIT98A Validation Results"
+        AddHandler printDocument1.PrintPage, AddressOf NF_PrtUnits
         AddHandler printDocument1.PrintPage, AddressOf NF_PrtValidation
         If PrintDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then printDocument1.Print()
     End Sub
@@ -83,7 +99,9 @@ Partial Module Print
         Dim Problem_Data = NF_Validate.tbProblems.Text
         objReader = New StringReader(Problem_Data)
         'Number of lines
-        linesPerPage = ev.MarginBounds.Height / PrintLvlVal.GetHeight(ev.Graphics)
+        ' The line height at 100 dpi is in hundredths of an inch, the unit of the margins and of
+        ' every position here, whatever units NF_PrtUnits has given the Graphics.
+        linesPerPage = ev.MarginBounds.Height / PrintLvlVal.GetHeight(100)
 
         ' Starting at 1 with a "<=" test reads exactly iPrintRow lines.
         iAdvCnt = 1
@@ -105,7 +123,7 @@ Partial Module Print
             If strCurrLine Is Nothing Then Exit Do
 
             ' Calculate the position of the current line
-            yPos = stdMarginTop + (intCurrLine * PrintLvlVal.GetHeight(ev.Graphics))
+            yPos = stdMarginTop + (intCurrLine * PrintLvlVal.GetHeight(100))
 
             ev.Graphics.DrawString(strCurrLine, PrintLvlVal, Brushes.Black, stdMarginLeft, yPos, New StringFormat())
 
@@ -131,6 +149,7 @@ Partial Module Print
 
         PrintDialog1.Document = printDocument1
         printDocument1.DocumentName = "NAVFIT98A Blank Evaluation"
+        AddHandler printDocument1.PrintPage, AddressOf NF_PrtUnits
         AddHandler printDocument1.PrintPage, AddressOf NF_PrtBlankEval
         If PrintDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then printDocument1.Print()
     End Sub
@@ -170,11 +189,16 @@ Partial Module Print
 
         PrintPage = 1
         iFolderCur = 1
+        HoldRptId = NF_Main.tbRptId.Text
+        HoldRptType = NF_Main.tbRptType.Text
 
         PrintDialog1.Document = printDocument1
         printDocument1.DocumentName = "Printing NAVFIT98A Folder"
+        AddHandler printDocument1.PrintPage, AddressOf NF_PrtUnits
         AddHandler printDocument1.PrintPage, AddressOf NF_PrtFolder
         If PrintDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then printDocument1.Print()
+        NF_Main.tbRptId.Text = HoldRptId
+        NF_Main.tbRptType.Text = HoldRptType
     End Sub
 
     ''' <summary>
@@ -202,8 +226,8 @@ Partial Module Print
 
         iAdvCnt = 1
         Do While rdr1.Read()
-            ' These boxes are written for every row, not just the one printed, so after the loop
-            ' they hold the last report in the folder.
+            ' These boxes are written for every row, not just the one printed; Print_Folder puts
+            ' the selected report back once the job is done.
             NF_Main.tbRptType.Text = rdr1!ReportType
             NF_Main.tbRptId.Text = rdr1!ReportId
 
@@ -275,6 +299,7 @@ Partial Module Print
 
         PrintDialog1.Document = printDocument1
         printDocument1.DocumentName = "NAVFIT98A Blank Chief Evaluation"
+        AddHandler printDocument1.PrintPage, AddressOf NF_PrtUnits
         AddHandler printDocument1.PrintPage, AddressOf NF_PrtBlankChief
         If PrintDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then printDocument1.Print()
     End Sub
@@ -327,6 +352,7 @@ Partial Module Print
 
         PrintDialog1.Document = printDocument1
         printDocument1.DocumentName = "NAVFIT98A Summary Letter"
+        AddHandler printDocument1.PrintPage, AddressOf NF_PrtUnits
         AddHandler printDocument1.PrintPage, AddressOf NF_PrtSummary
         If PrintDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then printDocument1.Print()
     End Sub
@@ -414,6 +440,7 @@ Partial Module Print
 
         PrintDialog1.Document = printDocument1
         printDocument1.DocumentName = "NAVFIT98A Blank Summary Letter"
+        AddHandler printDocument1.PrintPage, AddressOf NF_PrtUnits
         AddHandler printDocument1.PrintPage, AddressOf NF_PrtBlankSumLtr
         If PrintDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then printDocument1.Print()
     End Sub

@@ -103,8 +103,7 @@ Partial Module Procedures
                 DBCommand.Parameters.AddWithValue("PrimaryDuty", ImportReader.Item("PrimaryDuty"))
                 DBCommand.Parameters.AddWithValue("Duties", ImportReader.Item("Duties"))
                 DBCommand.Parameters.AddWithValue("DateCounseled", ImportReader.Item("DateCounseled"))
-                ' The counselor comes from the template form, not from the imported row.
-                DBCommand.Parameters.AddWithValue("Counseler", Trim(NF_Template.tbTCounseler.Text))
+                DBCommand.Parameters.AddWithValue("Counseler", ImportReader.Item("Counseler"))
                 DBCommand.Parameters.AddWithValue("PROF", ImportReader.Item("prof"))
                 DBCommand.Parameters.AddWithValue("QUAL", ImportReader.Item("qual"))
                 DBCommand.Parameters.AddWithValue("EO", ImportReader.Item("eo"))

@@ -23,6 +23,8 @@ Namespace Global.Microsoft.VisualBasic.PowerPacks
         End Property
 
         Friend MustOverride Sub Draw(g As System.Drawing.Graphics)
+
+        Friend MustOverride Sub Scale(factor As System.Drawing.SizeF)
     End Class
 
     Public Class LineShape
@@ -37,6 +39,11 @@ Namespace Global.Microsoft.VisualBasic.PowerPacks
             Using p As New System.Drawing.Pen(BorderColor, BorderWidth)
                 g.DrawLine(p, X1, Y1, X2, Y2)
             End Using
+        End Sub
+
+        Friend Overrides Sub Scale(factor As System.Drawing.SizeF)
+            X1 = CInt(X1 * factor.Width) : X2 = CInt(X2 * factor.Width)
+            Y1 = CInt(Y1 * factor.Height) : Y2 = CInt(Y2 * factor.Height)
         End Sub
     End Class
 
@@ -71,6 +78,14 @@ Namespace Global.Microsoft.VisualBasic.PowerPacks
             Shapes = New ShapeCollection(Me)
             SetStyle(System.Windows.Forms.ControlStyles.SupportsTransparentBackColor, True)
             BackColor = System.Drawing.Color.Transparent
+        End Sub
+
+        ' The lines follow the container when the form scales its controls to the screen's font.
+        Protected Overrides Sub ScaleControl(factor As System.Drawing.SizeF, specified As System.Windows.Forms.BoundsSpecified)
+            MyBase.ScaleControl(factor, specified)
+            For Each s As Shape In Shapes
+                s.Scale(factor)
+            Next
         End Sub
 
         Protected Overrides Sub OnPaint(e As System.Windows.Forms.PaintEventArgs)

@@ -1,0 +1,52 @@
+Partial Class NF_Chief
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents LineShape48 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents cbCMIL5 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents cbCMIL2 As System.Windows.Forms.CheckBox
+    Friend WithEvents cbCMIL4 As System.Windows.Forms.CheckBox
+    Friend WithEvents cbCMIL3 As System.Windows.Forms.CheckBox
+    Friend WithEvents cbCMIL1 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label48 As System.Windows.Forms.Label
+    Friend WithEvents cbCMILNOB As System.Windows.Forms.CheckBox
+    Friend WithEvents Label51 As System.Windows.Forms.Label
+    Friend WithEvents Label54 As System.Windows.Forms.Label
+    Friend WithEvents Label57 As System.Windows.Forms.Label
+    Friend WithEvents Label61 As System.Windows.Forms.Label
+    Friend WithEvents Label107 As System.Windows.Forms.Label
+    Friend WithEvents Label110 As System.Windows.Forms.Label
+    Friend WithEvents cbCTeam5 As System.Windows.Forms.CheckBox
+    Friend WithEvents cbCTeam2 As System.Windows.Forms.CheckBox
+    Friend WithEvents cbCTeam4 As System.Windows.Forms.CheckBox
+    Friend WithEvents cbCTeam3 As System.Windows.Forms.CheckBox
+    Friend WithEvents cbCTeam1 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label104 As System.Windows.Forms.Label
+    Friend WithEvents cbCTeamNOB As System.Windows.Forms.CheckBox
+    Friend WithEvents Label98 As System.Windows.Forms.Label
+    Friend WithEvents Label79 As System.Windows.Forms.Label
+    Friend WithEvents Label80 As System.Windows.Forms.Label
+    Friend WithEvents Label81 As System.Windows.Forms.Label
+    Friend WithEvents Label82 As System.Windows.Forms.Label
+    Friend WithEvents Label83 As System.Windows.Forms.Label
+    Friend WithEvents Label84 As System.Windows.Forms.Label
+    Friend WithEvents Label85 As System.Windows.Forms.Label
+    Friend WithEvents Label86 As System.Windows.Forms.Label
+    Friend WithEvents Label87 As System.Windows.Forms.Label
+    Friend WithEvents Label88 As System.Windows.Forms.Label
+    Friend WithEvents Label69 As System.Windows.Forms.Label
+    Friend WithEvents Label70 As System.Windows.Forms.Label
+    Friend WithEvents Label71 As System.Windows.Forms.Label
+    Friend WithEvents Label72 As System.Windows.Forms.Label
+    Friend WithEvents Label73 As System.Windows.Forms.Label
+    Friend WithEvents Label74 As System.Windows.Forms.Label
+    Friend WithEvents Label75 As System.Windows.Forms.Label
+    Friend WithEvents Label76 As System.Windows.Forms.Label
+    Friend WithEvents Label77 As System.Windows.Forms.Label
+    Friend WithEvents Label78 As System.Windows.Forms.Label
+    Friend WithEvents Label68 As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+End Class
