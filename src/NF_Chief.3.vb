@@ -266,7 +266,7 @@ Partial Public Class NF_Chief
     End Sub
 
     Private Sub AboutNavFit98AToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles AboutNavFit98AToolStripMenuItem.Click
-        NF_About.ShowDialog()
+        NF_About.Show()
     End Sub
 
     Private Sub AutoSummaryToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles AutoSummaryToolStripMenuItem.Click

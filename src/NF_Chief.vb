@@ -19,7 +19,7 @@ Partial Public Class NF_Chief
         End Get
     End Property
 
-    Private Sub NF_Chief_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Activated
+    Private Sub NF_Chief_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Activated
         ' Activated runs after Load on first show and again on every reactivation. It clears any
         ' dirty flag raised while Load filled the fields, so an unedited report does not prompt on
         ' close.
@@ -27,7 +27,7 @@ Partial Public Class NF_Chief
         tbCName1.Focus()
     End Sub
 
-    Private Sub NF_Chief_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub NF_Chief_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim DefaultConnect As Int32
 
         Me.WindowState = FormWindowState.Maximized

@@ -204,6 +204,7 @@ Partial Class NF_Main
         '
         'EditReportToolStripMenuItem
         '
+        Me.EditReportToolStripMenuItem.Enabled = False
         Me.EditReportToolStripMenuItem.Name = "EditReportToolStripMenuItem"
         Me.EditReportToolStripMenuItem.Size = New System.Drawing.Size(159, 22)
         Me.EditReportToolStripMenuItem.Text = "Edit Report"
@@ -414,6 +415,7 @@ Partial Class NF_Main
         'EditReport
         '
         Me.EditReport.Anchor = System.Windows.Forms.AnchorStyles.None
+        Me.EditReport.Enabled = False
         Me.EditReport.Location = New System.Drawing.Point(190, 72)
         Me.EditReport.Name = "EditReport"
         Me.EditReport.Size = New System.Drawing.Size(140, 23)
@@ -444,6 +446,7 @@ Partial Class NF_Main
         'ExportReport
         '
         Me.ExportReport.Anchor = System.Windows.Forms.AnchorStyles.None
+        Me.ExportReport.Enabled = False
         Me.ExportReport.Location = New System.Drawing.Point(377, 95)
         Me.ExportReport.Name = "ExportReport"
         Me.ExportReport.Size = New System.Drawing.Size(140, 23)

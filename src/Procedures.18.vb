@@ -255,10 +255,7 @@ Partial Module Procedures
                 OleDbCmdUpdateFolder.Parameters.AddWithValue("PrimaryDuty", OleDbRdr.Item("PrimaryDuty"))
                 OleDbCmdUpdateFolder.Parameters.AddWithValue("Duties", OleDbRdr.Item("Duties"))
                 OleDbCmdUpdateFolder.Parameters.AddWithValue("DateCounseled", OleDbRdr.Item("DateCounseled"))
-                ' Counseler is not read from the source row. It comes from the text box on the
-                ' NF_Template form, trimmed, so whatever that box holds at export time is written
-                ' to the target folder.
-                OleDbCmdUpdateFolder.Parameters.AddWithValue("Counseler", Trim(NF_Template.tbTCounseler.Text))
+                OleDbCmdUpdateFolder.Parameters.AddWithValue("Counseler", OleDbRdr.Item("Counseler"))
                 OleDbCmdUpdateFolder.Parameters.AddWithValue("PROF", OleDbRdr.Item("prof"))
                 OleDbCmdUpdateFolder.Parameters.AddWithValue("QUAL", OleDbRdr.Item("qual"))
                 OleDbCmdUpdateFolder.Parameters.AddWithValue("EO", OleDbRdr.Item("eo"))

@@ -18,28 +18,9 @@ Namespace Global.System.Data.OleDb
         Private mConnectionString As String
         Private mSqlite As SqliteConnection
 
-        Public Sub New()
-        End Sub
-
         Public Sub New(ByVal connectionString As String)
             mConnectionString = connectionString
         End Sub
-
-        Public Property ConnectionString As String
-            Get
-                Return mConnectionString
-            End Get
-            Set(ByVal value As String)
-                mConnectionString = value
-            End Set
-        End Property
-
-        Public ReadOnly Property State As ConnectionState
-            Get
-                If mSqlite Is Nothing Then Return ConnectionState.Closed
-                Return ConnectionState.Open
-            End Get
-        End Property
 
         Friend ReadOnly Property Sqlite As SqliteConnection
             Get
