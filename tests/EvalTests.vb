@@ -26,16 +26,6 @@ Public Class EvalTests
         Main.Hide()
     End Sub
 
-    ' What a mouse click and leaving a box raise on the control.
-    Private Shared Sub Click(ByVal c As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
-    End Sub
-
-    Private Shared Sub Type(ByVal c As Control, ByVal text As String)
-        c.Text = text
-        GetType(Control).GetMethod("OnLeave", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
-    End Sub
-
     Private Shared Function Scalar(ByVal file As String, ByVal sql As String) As Object
         Using cn As New SqliteConnection("Data Source=" & file)
             cn.Open()

@@ -30,16 +30,6 @@ Public Class FitRepTests
         Main.Hide()
     End Sub
 
-    ' What a mouse click and leaving a box raise on the control.
-    Private Shared Sub Click(ByVal c As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
-    End Sub
-
-    Private Shared Sub Type(ByVal c As Control, ByVal text As String)
-        c.Text = text
-        GetType(Control).GetMethod("OnLeave", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
-    End Sub
-
     Private Shared Sub Reopen(ByVal row As Integer)
         Main.ListView1.Items(row).Selected = True
         Main.EditReport.PerformClick()

@@ -26,15 +26,6 @@ Public Class TemplateTests
         Main.Hide()
     End Sub
 
-    Private Shared Sub Click(ByVal c As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
-    End Sub
-
-    Private Shared Sub Type(ByVal c As Control, ByVal text As String)
-        c.Text = text
-        GetType(Control).GetMethod("OnLeave", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
-    End Sub
-
     Private Shared Function Count(ByVal file As String, ByVal sql As String) As Long
         Using cn As New SqliteConnection("Data Source=" & file)
             cn.Open()
