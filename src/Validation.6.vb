@@ -213,23 +213,25 @@ Partial Module Validation
                 End If
             Else
                 ' Reports other than "Eval" use a different trait set with its own block numbers:
-                ' PROF 33, EO 34, MIL 35, TEAM 36, MIS 37, LEAD 38, TAC 39.
+                ' PROF 33, EO 34, MIL 35, TEAM 36, MIS 37, LEAD 38, TAC 39; a "Chief" report has
+                ' LEAD 33, TAC 34, PROF 35, MIS 36, EO 37, TEAM 38, MIL 39.
+                Dim chief As Boolean = rs("reporttype") = "Chief"
                 If rs("NOB") Then
-                    If rs("PROF") <> 0 Then LogMsg("33", "Failed", rs("SSN"), rs("Name"), "Trait marked on NOB report")
-                    If rs("EO") <> 0 Then LogMsg("34", "Failed", rs("SSN"), rs("Name"), "Trait marked on NOB report")
-                    If rs("MIL") <> 0 Then LogMsg("35", "Failed", rs("SSN"), rs("Name"), "Trait marked on NOB report")
-                    If rs("TEAM") <> 0 Then LogMsg("36", "Failed", rs("SSN"), rs("Name"), "Trait marked on NOB report")
-                    If rs("MIS") <> 0 Then LogMsg("37", "Failed", rs("SSN"), rs("Name"), "Trait marked on NOB report")
-                    If rs("LEAD") <> 0 Then LogMsg("38", "Failed", rs("SSN"), rs("Name"), "Trait marked on NOB report")
-                    If rs("TAC") <> 0 Then LogMsg("39", "Failed", rs("SSN"), rs("Name"), "Trait marked on NOB report")
+                    If rs("PROF") <> 0 Then LogMsg(IIf(chief, "35", "33"), "Failed", rs("SSN"), rs("Name"), "Trait marked on NOB report")
+                    If rs("EO") <> 0 Then LogMsg(IIf(chief, "37", "34"), "Failed", rs("SSN"), rs("Name"), "Trait marked on NOB report")
+                    If rs("MIL") <> 0 Then LogMsg(IIf(chief, "39", "35"), "Failed", rs("SSN"), rs("Name"), "Trait marked on NOB report")
+                    If rs("TEAM") <> 0 Then LogMsg(IIf(chief, "38", "36"), "Failed", rs("SSN"), rs("Name"), "Trait marked on NOB report")
+                    If rs("MIS") <> 0 Then LogMsg(IIf(chief, "36", "37"), "Failed", rs("SSN"), rs("Name"), "Trait marked on NOB report")
+                    If rs("LEAD") <> 0 Then LogMsg(IIf(chief, "33", "38"), "Failed", rs("SSN"), rs("Name"), "Trait marked on NOB report")
+                    If rs("TAC") <> 0 Then LogMsg(IIf(chief, "34", "39"), "Failed", rs("SSN"), rs("Name"), "Trait marked on NOB report")
                 Else
-                    If IsDBNull(rs("PROF")) Then LogMsg("33", "Failed", rs("SSN"), rs("Name"), "Must have a grade or mark as NOB")
-                    If IsDBNull(rs("EO")) Then LogMsg("34", "Failed", rs("SSN"), rs("Name"), "Must have a grade or mark as NOB")
-                    If IsDBNull(rs("MIL")) Then LogMsg("35", "Failed", rs("SSN"), rs("Name"), "Must have a grade or mark as NOB")
-                    If IsDBNull(rs("TEAM")) Then LogMsg("36", "Failed", rs("SSN"), rs("Name"), "Must have a grade or mark as NOB")
-                    If IsDBNull(rs("MIS")) Then LogMsg("37", "Failed", rs("SSN"), rs("Name"), "Must have a grade or mark as NOB")
-                    If IsDBNull(rs("LEAD")) Then LogMsg("38", "Failed", rs("SSN"), rs("Name"), "Must have a grade or mark as NOB")
-                    If IsDBNull(rs("TAC")) Then LogMsg("39", "Failed", rs("SSN"), rs("Name"), "Must have a grade or mark as NOB")
+                    If IsDBNull(rs("PROF")) Then LogMsg(IIf(chief, "35", "33"), "Failed", rs("SSN"), rs("Name"), "Must have a grade or mark as NOB")
+                    If IsDBNull(rs("EO")) Then LogMsg(IIf(chief, "37", "34"), "Failed", rs("SSN"), rs("Name"), "Must have a grade or mark as NOB")
+                    If IsDBNull(rs("MIL")) Then LogMsg(IIf(chief, "39", "35"), "Failed", rs("SSN"), rs("Name"), "Must have a grade or mark as NOB")
+                    If IsDBNull(rs("TEAM")) Then LogMsg(IIf(chief, "38", "36"), "Failed", rs("SSN"), rs("Name"), "Must have a grade or mark as NOB")
+                    If IsDBNull(rs("MIS")) Then LogMsg(IIf(chief, "36", "37"), "Failed", rs("SSN"), rs("Name"), "Must have a grade or mark as NOB")
+                    If IsDBNull(rs("LEAD")) Then LogMsg(IIf(chief, "33", "38"), "Failed", rs("SSN"), rs("Name"), "Must have a grade or mark as NOB")
+                    If IsDBNull(rs("TAC")) Then LogMsg(IIf(chief, "34", "39"), "Failed", rs("SSN"), rs("Name"), "Must have a grade or mark as NOB")
                 End If
             End If
         Loop

@@ -144,14 +144,14 @@ Partial Module Validation
 
         ReportCheckCounselor(rdr("DateCounseled"), rdr("Counseler"), rdr("NOB"))
 
-        ' FitRep and Chief pass the same trait columns. Any other RptType skips the trait check,
-        ' but later checks still use the non-Eval columns.
+        ' Each report type passes its trait columns in its own block order (33 to 39). Any other
+        ' RptType skips the trait check, but later checks still use the non-Eval columns.
         If Trim(RptType) = "Eval" Then
           ReportCheckTraits(rdr("NOB"), rdr("Rate"), rdr("PROF"), rdr("QUAL"), rdr("EO"), rdr("MIL"), rdr("PA"), rdr("TEAM"), rdr("LEAD"), rdr("PhysicalReadiness"))
         ElseIf Trim(RptType) = "FitRep" Then
           ReportCheckTraits(rdr("NOB"), rdr("Rate"), rdr("PROF"), rdr("EO"), rdr("MIL"), rdr("TEAM"), rdr("MIS"), rdr("LEAD"), rdr("TAC"), rdr("PhysicalReadiness"))
         ElseIf Trim(RptType) = "Chief" Then
-          ReportCheckTraits(rdr("NOB"), rdr("Rate"), rdr("PROF"), rdr("EO"), rdr("MIL"), rdr("TEAM"), rdr("MIS"), rdr("LEAD"), rdr("TAC"), rdr("PhysicalReadiness"))
+          ReportCheckTraits(rdr("NOB"), rdr("Rate"), rdr("LEAD"), rdr("TAC"), rdr("PROF"), rdr("MIS"), rdr("EO"), rdr("TEAM"), rdr("MIL"), rdr("PhysicalReadiness"))
         End If
 
         ReportCheckRecommendations(rdr("NOB"), rdr("Rate"), rdr("RecommendA"), rdr("RecommendB"), RptType)

@@ -81,8 +81,11 @@ Namespace Global.Microsoft.VisualBasic.PowerPacks
         End Sub
 
         ' The lines follow the container when the form scales its controls to the screen's font.
+        ' Mono calls this twice, for the location and then for the size, each with the whole
+        ' factor (.NET once, for both), so the lines are scaled with the size alone.
         Protected Overrides Sub ScaleControl(factor As System.Drawing.SizeF, specified As System.Windows.Forms.BoundsSpecified)
             MyBase.ScaleControl(factor, specified)
+            If (specified And System.Windows.Forms.BoundsSpecified.Size) = 0 Then Return
             For Each s As Shape In Shapes
                 s.Scale(factor)
             Next

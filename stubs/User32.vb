@@ -12,13 +12,19 @@ Public Module User32
         If box Is Nothing Then Return 0
         Select Case Msg
             Case EM_GETLINECOUNT
-                Return box.GetLineFromCharIndex(box.TextLength) + 1
+                Return LineOf(box, box.TextLength) + 1
             Case EM_LINEINDEX
-                If wParam < 0 Then wParam = box.GetLineFromCharIndex(box.SelectionStart)
-                If wParam > box.GetLineFromCharIndex(box.TextLength) Then Return -1
+                If wParam < 0 Then wParam = LineOf(box, box.SelectionStart)
+                If wParam > LineOf(box, box.TextLength) Then Return -1
                 Return box.GetFirstCharIndexFromLine(wParam)
         End Select
         Return 0
+    End Function
+
+    ' The zero-based line that holds character index. GetLineFromCharIndex counts from 0 on .NET
+    ' but from 1 under Mono, so the line of the first character is taken off.
+    Private Function LineOf(ByVal box As TextBoxBase, ByVal index As Integer) As Integer
+        Return box.GetLineFromCharIndex(index) - box.GetLineFromCharIndex(0)
     End Function
 
 End Module

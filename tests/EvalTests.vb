@@ -168,6 +168,45 @@ Public Class EvalTests
         End Try
     End Sub
 
+    ' Block 28 takes 3 lines: 3 show no warning and are kept on leaving; a 4th shows the warning
+    ' and leaving cuts it.
+    <Fact>
+    Public Sub LineLimitWarnsAndCutsOnlyPastTheLimit()
+        StartOnNewDatabase()
+        Try
+            Main.AddEval.PerformClick()
+            Dim f As NF_Eval = Ev
+            Dim three As String = "ONE" & vbCrLf & "TWO" & vbCrLf & "THREE"
+            Type(f.tbEAchievements, three)
+            Assert.Equal(three, f.tbEAchievements.Text)
+            f.tbEAchievements.Text = three & vbCrLf & "FOUR"
+            Assert.True(f.lblBlock28.Visible)
+            Type(f.tbEAchievements, f.tbEAchievements.Text)
+            Assert.StartsWith(three, f.tbEAchievements.Text)
+            Assert.DoesNotContain("FOUR", f.tbEAchievements.Text)
+            f.tbEAchievements.Text = three
+            Assert.False(f.lblBlock28.Visible)
+            Answering({"No"}, Sub() f.CloseToolStripMenuItem.PerformClick())
+        Finally
+            Finish()
+        End Try
+    End Sub
+
+    ' The ruled lines are scaled to the screen's font once, as their container is.
+    <Fact>
+    Public Sub RuledLinesScaleWithTheirContainer()
+        StartOnNewDatabase()
+        Try
+            Main.AddEval.PerformClick()
+            Dim f As NF_Eval = Ev
+            ' Designed: ShapeContainer1 980 wide, LineShape1 from x 0 to 958.
+            Assert.InRange(f.LineShape1.X2, CInt(958 * f.ShapeContainer1.Width / 980) - 1, CInt(958 * f.ShapeContainer1.Width / 980) + 1)
+            Answering({"No"}, Sub() f.CloseToolStripMenuItem.PerformClick())
+        Finally
+            Finish()
+        End Try
+    End Sub
+
     ' New asks to save and empties the form; Close with unsaved changes asks, and Yes saves.
     <Fact>
     Public Sub NewEmptiesAndCloseAsksToSaveChanges()

@@ -86,12 +86,15 @@ Public Class PrintValidationTests
                                  End Sub, f.SaveFitRepToolStripMenuItem, f.CloseToolStripMenuItem)
     End Function
 
-    Private Shared Function SaveChief(ByVal name As String) As String
+    ' A chief evaluation graded 3 in the traits named (LEAD, TAC, PROF, MIS, EO, TEAM, MIL).
+    Private Shared Function SaveChief(ByVal name As String, Optional ByVal graded As String() = Nothing) As String
         Dim f As NF_Chief = Forms.NF_Chief
         Return Save("Chief", f, Sub()
                                     f.tbCName1.Text = name
                                     f.tbCRate1.Text = "ETC"
-                                    f.cbCLead3.Checked = True
+                                    For Each trait As String In If(graded, {"Lead"})
+                                        DirectCast(f.Controls.Find("cbC" & trait & "3", True).Single(), CheckBox).Checked = True
+                                    Next
                                 End Sub, f.SaveChiefToolStripMenuItem, f.CloseToolStripMenuItem)
     End Function
 
@@ -322,6 +325,30 @@ Public Class PrintValidationTests
         Assert.Contains("Block 1:  ROE JANE B (123-45-6789) Requires a comma following the last name", result)
         Assert.Contains("Block 6:  ROE JANE B (123-45-6789) Not consistent within group", result)
         Assert.DoesNotContain("Block 1:  DOE", result)
+    End Sub
+
+    ' A chief evaluation's traits are blocks 33 LEAD to 39 MIL; a fitness report's 33 PROF to 39 TAC.
+    <Fact>
+    Public Sub ValidationNamesTheChiefTraitBlocks()
+        OpenNewDatabase()
+        Dim noLead As String = SaveChief("POE, EDGAR A", {"Tac", "Prof", "Mis", "EO", "Team", "Mil"})
+        Dim noMil As String = SaveChief("POE, ALLAN B", {"Lead", "Tac", "Prof", "Mis", "EO", "Team"})
+        SaveFitRep("ROE, JANE B")
+        Const Ungraded As String = ": Must have a grade or mark as NOB"
+        Dim result As String = Validate(noLead)
+        Forms.NF_Validate.cmdDone.PerformClick()
+        Assert.Contains("Block 33" & Ungraded, result)
+        Assert.Equal(1, result.Split({Ungraded}, StringSplitOptions.None).Length - 1)
+        result = Validate(noMil)
+        Forms.NF_Validate.cmdDone.PerformClick()
+        Assert.Contains("Block 39" & Ungraded, result)
+        Assert.Equal(1, result.Split({Ungraded}, StringSplitOptions.None).Length - 1)
+        Dim lines As String() = Validate().Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Forms.NF_Validate.cmdDone.PerformClick()
+        Dim blocks = Function(name As String) lines.Where(Function(l) l.Contains(name) AndAlso l.EndsWith("Must have a grade or mark as NOB")).Select(Function(l) l.Substring(0, 8)).ToArray()
+        Assert.Equal({"Block 33"}, blocks("POE, EDGAR A"))
+        Assert.Equal({"Block 39"}, blocks("POE, ALLAN B"))
+        Assert.Equal({"Block 34", "Block 35", "Block 36", "Block 37", "Block 38", "Block 39"}, blocks("ROE, JANE B"))
     End Sub
 
 End Class
