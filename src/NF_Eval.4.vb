@@ -7,6 +7,11 @@ Partial Public Class NF_Eval
     ''' </summary>
     Dim bIsDirty As Boolean
     ''' <summary>
+    ''' Font set on the comments box by the pitch selector. It is kept so it can be disposed when
+    ''' the pitch changes again.
+    ''' </summary>
+    Dim fCommentsPitch As System.Drawing.Font
+    ''' <summary>
     ''' True when the last rate check found the rate invalid; kept on the form between checks.
     ''' </summary>
     Private ValFlag As Boolean
@@ -370,14 +375,15 @@ Partial Public Class NF_Eval
     Private Sub coECommentsPitch_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles coECommentsPitch.SelectedIndexChanged
         ' Courier New is fixed-width, so the number of characters that fit on a wrapped line
         ' depends only on the point size. Index 0 selects 12 point, any other index selects 14.
-        Dim font1 As New System.Drawing.Font("Courier New", 12)
-        Dim font2 As New System.Drawing.Font("Courier New", 14)
+        Dim oldFont As System.Drawing.Font = fCommentsPitch
 
         If coECommentsPitch.SelectedIndex = 0 Then
-            tbEComments.Font = font1
+            fCommentsPitch = New System.Drawing.Font("Courier New", 12)
         Else
-            tbEComments.Font = font2
+            fCommentsPitch = New System.Drawing.Font("Courier New", 14)
         End If
+        tbEComments.Font = fCommentsPitch
+        If oldFont IsNot Nothing Then oldFont.Dispose()
         tbEComments.Refresh()
         ' A font change alters how the comments text wraps, so the comments leave handling runs
         ' again at the new pitch.
