@@ -246,8 +246,8 @@ Partial Public Class NF_Chief
 		'reformat page to indent the text with leading spaces
 		
 		tbCDuties.Text = Space(21) & Trim(tbCDuties.Text)
-		' This puts the caret at offset 20, inside the run of leading spaces.
-		tbCDuties.SelectionStart = 20
+		' This puts the caret at offset 21, right after the run of leading spaces.
+		tbCDuties.SelectionStart = 21
 		
 	End Sub
 	

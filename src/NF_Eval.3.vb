@@ -223,8 +223,8 @@ Partial Public Class NF_Eval
     Private Sub tbEDuties_Enter(sender As Object, e As System.EventArgs) Handles tbEDuties.Enter
         'blocks out any assuming responsibilty stuff and just shows the duties listed by the RS
         tbEDuties.Text = Space(21) & Trim(tbEDuties.Text)
-        ' The caret lands inside the padding, at position 20 of 21.
-        tbEDuties.SelectionStart = 20
+        ' The caret lands right after the padding of 21 spaces.
+        tbEDuties.SelectionStart = 21
     End Sub
 
     Private Sub tbEDuties_Leave(sender As Object, e As System.EventArgs) Handles tbEDuties.Leave

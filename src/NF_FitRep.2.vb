@@ -246,8 +246,8 @@ Partial Public Class NF_FitRep
 		'reformat page to indent the text with leading spaces
 		
 		tbFDuties.Text = Space(21) & Trim(tbFDuties.Text)
-		' This puts the caret at offset 20, inside the run of leading spaces.
-		tbFDuties.SelectionStart = 20
+		' This puts the caret at offset 21, right after the run of leading spaces.
+		tbFDuties.SelectionStart = 21
 		
 	End Sub
 	
