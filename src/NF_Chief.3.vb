@@ -2,6 +2,7 @@ Partial Public Class NF_Chief
     Inherits System.Windows.Forms.Form
 
     Private bIsDirty As Boolean
+    Private fntComments As Font
 
     ''' <summary>
     ''' These are the standard Win32 edit-control messages: the line count of a multiline box and
@@ -326,13 +327,16 @@ Partial Public Class NF_Chief
     End Sub
 
     Private Sub coCCommentsPitch_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles coCCommentsPitch.SelectedIndexChanged
-        Dim fnt12 As New Font("Courier New", 12)
-        Dim fnt14 As New Font("Courier New", 14)
+        Dim oldFnt As Font = fntComments
         ' Index 0 gives 12 point; any other choice, including no selection, gives 14 point.
         If coCCommentsPitch.SelectedIndex = 0 Then
-            tbCComments.Font = fnt12
+            fntComments = New Font("Courier New", 12)
         Else
-            tbCComments.Font = fnt14
+            fntComments = New Font("Courier New", 14)
+        End If
+        tbCComments.Font = fntComments
+        If oldFnt IsNot Nothing Then
+            oldFnt.Dispose()
         End If
         tbCComments.Refresh()
         ' A new pitch changes how the lines wrap, so the 18-line cut is run again at the new size.

@@ -4,6 +4,7 @@ Partial Public Class NF_FitRep
     Inherits System.Windows.Forms.Form
 
     Private bIsDirty As Boolean
+    Private fntComments As Font
 
     ''' <summary>
     ''' These are the standard Win32 edit-control messages: the line count of a multiline box and
@@ -330,13 +331,16 @@ Partial Public Class NF_FitRep
     End Sub
 
     Private Sub coFCommentsPitch_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles coFCommentsPitch.SelectedIndexChanged
-        Dim fnt12 As New Font("Courier New", 12)
-        Dim fnt14 As New Font("Courier New", 14)
+        Dim oldFnt As Font = fntComments
         ' Index 0 gives 12 point; any other choice, including no selection, gives 14 point.
         If coFCommentsPitch.SelectedIndex = 0 Then
-            tbFComments.Font = fnt12
+            fntComments = New Font("Courier New", 12)
         Else
-            tbFComments.Font = fnt14
+            fntComments = New Font("Courier New", 14)
+        End If
+        tbFComments.Font = fntComments
+        If oldFnt IsNot Nothing Then
+            oldFnt.Dispose()
         End If
         tbFComments.Refresh()
         ' A new pitch changes how the lines wrap, so the 18-line cut is run again at the new size.
