@@ -29,9 +29,13 @@ Public Class NF_Import
         'Code does not work in Win7 without cursor flag.  Error thrown otherwise
         Me.Cursor = Cursors.WaitCursor
 
-        ' Both the import tree and the main folder tree must have a selected node, or these lines
-        ' throw.
-        intSelection = TreeView1.SelectedNode.Tag
+        ' The main folder tree must have a selected node, and the import tree too when no report
+        ' is selected; otherwise nothing is imported.
+        If NF_Main.tvFolders.SelectedNode Is Nothing OrElse (TreeView1.SelectedNode Is Nothing AndAlso ListView1.SelectedItems.Count = 0) Then
+            Me.Cursor = Cursors.Default
+            Exit Sub
+        End If
+        If TreeView1.SelectedNode IsNot Nothing Then intSelection = TreeView1.SelectedNode.Tag
         intFolderLevel = NF_Main.tvFolders.SelectedNode.Level
 
         If ListView1.SelectedItems.Count > 0 Then
