@@ -405,11 +405,16 @@ Public Class NF_Main
         Dim selection As ListView.SelectedListViewItemCollection = Me.ListView1.SelectedItems
 
         ' This event also fires when an item is deselected. The loop then runs zero times and the
-        ' previous type and id stay in the boxes.
+        ' report actions are switched off, so the previous type and id cannot be acted on.
         For Each lvItem As ListViewItem In selection
             tbRptType.Text = lvItem.SubItems(3).Text
             tbRptId.Text = lvItem.SubItems(5).Text
         Next
+
+        If selection.Count = 0 Then
+            NF_Main_Activated(sender, e)
+            Exit Sub
+        End If
 
         EditReport.Enabled = True
         EditReportToolStripMenuItem.Enabled = True

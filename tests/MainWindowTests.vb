@@ -96,6 +96,9 @@ Public Class MainWindowTests
             SelectRow(Main.ListView1, "DOE, JANE")
             Assert.Equal(1, Answering({"No"}, Sub() Main.DeleteReport.PerformClick()))
             Assert.Equal({"DOE, JANE", "ROE, RICHARD"}, Column(Main.ListView1, 1))
+            ' A click on the list's empty area drops the selection, and the report actions with it.
+            Main.ListView1.SelectedItems.Clear()
+            Assert.False(Main.DeleteReport.Enabled)
 
             SelectRow(Main.ListView1, "DOE, JANE")
             Assert.Equal(1, Answering({"Yes"}, Sub() Main.DeleteReport.PerformClick()))
