@@ -44,7 +44,7 @@ Public Class NF_Summary
     Private Sub CboSProfile_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CboSProfile.SelectedIndexChanged
         Dim myConnString As String
         Dim oConnection As System.Data.OleDb.OleDbConnection
-        Dim mDataReader As System.Data.OleDb.OleDbDataReader
+        Dim mDataReader As System.Data.OleDb.OleDbDataReader = Nothing
         Dim mCommand As New OleDbCommand
         Dim mCommandString As String
 
@@ -58,36 +58,41 @@ Public Class NF_Summary
 
             oConnection = New System.Data.OleDb.OleDbConnection(myConnString)
             oConnection.Open()
-            mCommand.Connection = oConnection
-            mCommand.CommandText = mCommandString
-            ' OLE DB binds "?" parameters by position, not by name, so this must stay the only
-            ' parameter and match the single placeholder.
-            mCommand.Parameters.AddWithValue("ProfileName", Me.CboSProfile.Text)
-            mDataReader = mCommand.ExecuteReader()
+            Try
+                mCommand.Connection = oConnection
+                mCommand.CommandText = mCommandString
+                ' OLE DB binds "?" parameters by position, not by name, so this must stay the only
+                ' parameter and match the single placeholder.
+                mCommand.Parameters.AddWithValue("ProfileName", Me.CboSProfile.Text)
+                mDataReader = mCommand.ExecuteReader()
 
-            If mDataReader.HasRows Then
-                While mDataReader.Read()
-                    If mDataReader.Item("OnTimeYes") = True Then
-                        Me.cbSOnTimeYes.CheckState = CheckState.Checked
-                    Else
-                        Me.cbSOnTimeYes.CheckState = CheckState.Unchecked
-                    End If
-                    If mDataReader.Item("OnTimeNo") = True Then
-                        Me.cbSOnTimeNo.CheckState = CheckState.Checked
-                    Else
-                        Me.cbSOnTimeNo.CheckState = CheckState.Unchecked
-                    End If
-                    Me.tbSAddress.Text = mDataReader.Item("ISICAddress")
-                    Me.tbSEMail.Text = mDataReader.Item("EMail")
-                    Me.tbSPhone.Text = mDataReader.Item("Phone")
-                    ' Picking a saved profile switches Save to the replace path. When no row
-                    ' matches, the fields and the mode keep their previous values.
-                    My.Settings.ScreenAction = "Update"
-                End While
-            End If
+                If mDataReader.HasRows Then
+                    While mDataReader.Read()
+                        If mDataReader.Item("OnTimeYes") = True Then
+                            Me.cbSOnTimeYes.CheckState = CheckState.Checked
+                        Else
+                            Me.cbSOnTimeYes.CheckState = CheckState.Unchecked
+                        End If
+                        If mDataReader.Item("OnTimeNo") = True Then
+                            Me.cbSOnTimeNo.CheckState = CheckState.Checked
+                        Else
+                            Me.cbSOnTimeNo.CheckState = CheckState.Unchecked
+                        End If
+                        Me.tbSAddress.Text = mDataReader.Item("ISICAddress")
+                        Me.tbSEMail.Text = mDataReader.Item("EMail")
+                        Me.tbSPhone.Text = mDataReader.Item("Phone")
+                        ' Picking a saved profile switches Save to the replace path. When no row
+                        ' matches, the fields and the mode keep their previous values.
+                        My.Settings.ScreenAction = "Update"
+                    End While
+                End If
 
-            mDataReader.Close()
-            oConnection.Close()
+            Finally
+                If mDataReader IsNot Nothing Then
+                    mDataReader.Close()
+                End If
+                oConnection.Close()
+            End Try
         End If
 
     End Sub
