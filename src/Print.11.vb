@@ -22,7 +22,7 @@ Partial Module Print
         Dim s As String
         Dim myCn As OleDbConnection
         Dim myCmd As New OleDbCommand
-        Dim myReader As OleDbDataReader
+        Dim myReader As OleDbDataReader = Nothing
         ' With no database path set, nothing is drawn and the page prints blank.
         If Len(My.Settings.DBPath) > 0 Then
             s = "Provider=" & My.Settings.DBProvider & ";Data Source=" & My.Settings.DBPath
@@ -31,6 +31,7 @@ Partial Module Print
             ' even, so "12.5" becomes 12.
             Dim str As String = "Select * from Reports where ReportId = " & CStr(CInt(NF_Main.tbRptId.Text))
             myCn = New OleDbConnection(s)
+            Try
             myCn.Open()
             myCmd.Connection = myCn
             myCmd.CommandText = str
@@ -79,7 +80,7 @@ Partial Module Print
                 If Not IsDBNull(myReader("primaryduty")) Then ev.Graphics.DrawString(CStr(myReader("primaryduty")), PrintLblData, Brushes.Black, 35, 279, New StringFormat)
                 ' The 21 leading spaces push the first line of duties right, clear of the primary
                 ' duty text drawn just above at y = 279.
-                PrintMemo(sender, ev, 28, 285, Space(21) & Trim(CStr(myReader("duties"))), PrintLblMulti, 92, "Eval", 4)
+                If Not IsDBNull(myReader("duties")) Then PrintMemo(sender, ev, 28, 285, Space(21) & Trim(CStr(myReader("duties"))), PrintLblMulti, 92, "Eval", 4)
                 ' Printed in its default string form, not in the yyMMMdd layout used for the other
                 ' dates.
                 If Not IsDBNull(myReader("datecounseled")) Then ev.Graphics.DrawString(CStr(myReader("datecounseled")), PrintLblData, Brushes.Black, 276, 363, New StringFormat)
@@ -168,10 +169,12 @@ Partial Module Print
                     End Select
                 End If
             End While
+            Finally
             ' The reader is closed before its connection, which it holds open while in use.
-            myReader.Close()
+            If myReader IsNot Nothing Then myReader.Close()
             myCn.Close()
             myCn.Dispose()
+            End Try
         End If
         ' Runs even when no connection was created, so myCn always ends as Nothing.
         myCn = Nothing
