@@ -340,7 +340,7 @@ Partial Module Print
         ev.Graphics.DrawString("NOB", PrintLblTrait, Brushes.Black, 69, 900, New StringFormat)
         ev.Graphics.DrawString("-", PrintLblTrait, Brushes.Black, 128, 809, New StringFormat)
         ev.Graphics.DrawString("Creates conflict, unwilling to work", PrintLblTrait, Brushes.Black, 132, 809, New StringFormat)
-        ev.Graphics.DrawString("with others, puts self above team.", PrintLblTrait, Brushes.Black, 131, 820, New StringFormat)
+        ev.Graphics.DrawString("with others, puts self above team.", PrintLblTrait, Brushes.Black, 132, 820, New StringFormat)
         ev.Graphics.DrawString("-", PrintLblTrait, Brushes.Black, 128, 831, New StringFormat)
         ev.Graphics.DrawString("Fails to understand team goals or", PrintLblTrait, Brushes.Black, 132, 831, New StringFormat)
         ev.Graphics.DrawString("teamwork techniques.", PrintLblTrait, Brushes.Black, 132, 842, New StringFormat)

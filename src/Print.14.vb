@@ -362,7 +362,7 @@ Partial Module Print
             .DrawString("NOB", PrintLblTrait, Brushes.Black, 74, 1018)
             .DrawString("-", PrintLblTrait, Brushes.Black, 128, 922)
             .DrawString("Does not consistently demonstrate loyalty", PrintLblTrait, Brushes.Black, 132, 922)
-            .DrawString("to mission, seniors, peers or subordinates.", PrintLblTrait, Brushes.Black, 131, 933)
+            .DrawString("to mission, seniors, peers or subordinates.", PrintLblTrait, Brushes.Black, 132, 933)
             .DrawString("-", PrintLblTrait, Brushes.Black, 128, 955)
             .DrawString("Not concerned about Sailor success.", PrintLblTrait, Brushes.Black, 132, 955)
             .DrawString("-", PrintLblTrait, Brushes.Black, 128, 988)
