@@ -13,7 +13,7 @@ Partial Module Print
         Dim cn As OleDb.OleDbConnection
         Dim sDBProvider = My.Settings.DBProvider
         Dim sDBPath = My.Settings.DBPath
-        Dim rdr As OleDb.OleDbDataReader
+        Dim rdr As OleDb.OleDbDataReader = Nothing
         Dim cm As New OleDb.OleDbCommand
         Dim strConn As String
         Dim strQuery As String
@@ -26,6 +26,7 @@ Partial Module Print
         strQuery = "Select * from Reports where ReportId = " & CInt(NF_Main.tbRptId.Text)
 
         cn = New OleDb.OleDbConnection(strConn)
+        Try
         cn.Open()
         cm.Connection = cn
         cm.CommandText = strQuery
@@ -75,7 +76,7 @@ Partial Module Print
             If Not IsDBNull(rdr("primaryduty")) Then ev.Graphics.DrawString(CStr(rdr("primaryduty")), PrintLblData, Brushes.Black, 35, 279, New StringFormat)
             ' The 21 leading spaces push the first line of duties to the right. This leaves room
             ' for the primary duty text drawn just above it at nearly the same left edge.
-            PrintMemo(sender, ev, 29, 285, Space(21) & Trim(CStr(rdr("duties"))), PrintLblMulti, 92, "Chief", 4)
+            PrintMemo(sender, ev, 29, 285, Space(21) & Trim(rdr("duties").ToString()), PrintLblMulti, 92, "Chief", 4)
 
             ' The counseling date is printed as its plain string form, not in the yyMMMdd format
             ' used by the other dates.
@@ -149,12 +150,14 @@ Partial Module Print
                 End Select
             End If
         End While
+        Finally
         ' The reader is closed before its connection, since the connection cannot be closed
         ' cleanly while a reader is still using it.
-        rdr.Close()
+        If rdr IsNot Nothing Then rdr.Close()
         cn.Close()
         cn.Dispose()
         cn = Nothing
+        End Try
     End Sub
 
 End Module
