@@ -22,6 +22,7 @@ Partial Module Print
             SearchString = "Select * from Reports where ReportId = " & CInt(NF_Main.tbRptId.Text)
 
             DBConn = New OleDbConnection(ConString)     'Set the connection string for the Database Connection
+            Try
             DBConn.Open()        'Open the DB connection
             DBCmd.Connection = DBConn       'Setup your database connection
             DBCmd.CommandText = SearchString        'Setup your query To find the record
@@ -146,7 +147,7 @@ Partial Module Print
                 ' Trim removes any spaces already at the ends, so the text starts exactly 21
                 ' spaces in. This leaves room on the first line for the primary duty drawn just
                 ' above at (35, 279).
-                PrintMemo(sender, ev, 29, 285, Space(21) & Trim(DBReader("duties")), PrintLblMulti, 92, "FitRep", 4)
+                PrintMemo(sender, ev, 29, 285, Space(21) & Trim(DBReader("duties").ToString()), PrintLblMulti, 92, "FitRep", 4)
 
                 If Not IsDBNull(DBReader.Item("datecounseled")) Then
                     ' Drawn as stored, without the yyMMMdd formatting used for the other dates.
@@ -245,11 +246,13 @@ Partial Module Print
                 End If
 
             End While
+            Finally
             ' The reader is closed first because the connection stays busy while a reader is open
             ' on it. Dispose then releases the connection object.
-            DBReader.Close()        'Close the Reader
+            If DBReader IsNot Nothing Then DBReader.Close()        'Close the Reader
             DBConn.Close()          'Close the database connection
             DBConn.Dispose()        'Close the connection component
+            End Try
         End If
         DBConn = Nothing
     End Sub
