@@ -21,6 +21,7 @@ Partial Module Print
             ' depends on.
             Dim sql As String = "Select * from Reports where parent = 'a " & CInt(NF_Main.tbFolderSelection.Text) & "' order by name"
             conn = New OleDbConnection(connStr)
+            Try
             conn.Open()
             cmd.Connection = conn
             cmd.CommandText = sql
@@ -245,9 +246,11 @@ Partial Module Print
                 iAdvCnt = iAdvCnt + 1
             Loop
 
-            rdr.Close()                                         'close reader
+            Finally
+            If rdr IsNot Nothing Then rdr.Close() 'close reader
             conn.Close()                                        'close connection
             conn.Dispose()                                      'free memory
+            End Try
         End If
         conn = Nothing
     End Sub
@@ -265,6 +268,7 @@ Partial Module Print
             connStr = "Provider=" & My.Settings.DBProvider & ";Data Source=" & My.Settings.DBPath
             Dim sql As String = "Select * from Reports where parent = 'a " & CInt(NF_Main.tbFolderSelection.Text) & "' order by name"
             conn = New OleDbConnection(connStr)
+            Try
             conn.Open()
             cmd.Connection = conn
             cmd.CommandText = sql
@@ -312,7 +316,9 @@ Partial Module Print
                                                    Brushes.Black, 29, iPrintRow, New StringFormat)
                             ev.Graphics.DrawString(Right(rdr.Item("SSN"), 4), PrintLblData, _
                                                    Brushes.Black, 215, iPrintRow, New StringFormat)
-                            If rdr.Item("ReportType") = "Eval" Then
+                            If rdr.Item("nob") Then
+                                ev.Graphics.DrawString("NOB", PrintLblData, Brushes.Black, 322, iPrintRow, New StringFormat)
+                            ElseIf rdr.Item("ReportType") = "Eval" Then
                                 ev.Graphics.DrawString(CalcIndividualEvalTrait(rdr), PrintLblData, Brushes.Black, 322, iPrintRow, New StringFormat)
                             ElseIf rdr.Item("ReportType") = "FitRep" Then
                                 ev.Graphics.DrawString(CalcIndividualFitRepTrait(rdr), PrintLblData, Brushes.Black, 322, iPrintRow, New StringFormat)
@@ -330,7 +336,9 @@ Partial Module Print
                                                    Brushes.Black, 416, iPrintRow, New StringFormat)
                             ev.Graphics.DrawString(Right(rdr.Item("SSN"), 4), PrintLblData, _
                                                    Brushes.Black, 606, iPrintRow, New StringFormat)
-                            If rdr.Item("ReportType") = "Eval" Then
+                            If rdr.Item("nob") Then
+                                ev.Graphics.DrawString("NOB", PrintLblData, Brushes.Black, 713, iPrintRow, New StringFormat)
+                            ElseIf rdr.Item("ReportType") = "Eval" Then
                                 ev.Graphics.DrawString(CalcIndividualEvalTrait(rdr), PrintLblData, Brushes.Black, 713, iPrintRow, New StringFormat)
                             ElseIf rdr.Item("ReportType") = "FitRep" Then
                                 ev.Graphics.DrawString(CalcIndividualFitRepTrait(rdr), PrintLblData, Brushes.Black, 713, iPrintRow, New StringFormat)
@@ -351,9 +359,11 @@ Partial Module Print
                 iAdvCnt = iAdvCnt + 1
             Loop
 
-            rdr.Close()                                         'close reader
+            Finally
+            If rdr IsNot Nothing Then rdr.Close() 'close reader
             conn.Close()                                        'close connection
             conn.Dispose()                                      'free memory
+            End Try
         End If
         conn = Nothing
     End Sub

@@ -115,7 +115,9 @@ Partial Module Print
 
                             ' A report type other than these three leaves the trait column blank
                             ' but still uses a row.
-                            If sReader("ReportType") = "Eval" Then
+                            If sReader("nob") Then
+                                ev.Graphics.DrawString("NOB", PrintLblData, Brushes.Black, 322, iPrintRow, New StringFormat)
+                            ElseIf sReader("ReportType") = "Eval" Then
 
                                 ev.Graphics.DrawString(CalcIndividualEvalTrait(sReader), PrintLblData, Brushes.Black, 322, iPrintRow, New StringFormat)
 
@@ -147,7 +149,9 @@ Partial Module Print
 
                             ev.Graphics.DrawString(Microsoft.VisualBasic.Right(sReader("SSN"), 4), PrintLblData, Brushes.Black, 606, iPrintRow, New StringFormat)
 
-                            If sReader("ReportType") = "Eval" Then
+                            If sReader("nob") Then
+                                ev.Graphics.DrawString("NOB", PrintLblData, Brushes.Black, 713, iPrintRow, New StringFormat)
+                            ElseIf sReader("ReportType") = "Eval" Then
 
                                 ev.Graphics.DrawString(CalcIndividualEvalTrait(sReader), PrintLblData, Brushes.Black, 713, iPrintRow, New StringFormat)
 
@@ -286,7 +290,9 @@ Partial Module Print
 
                             ev.Graphics.DrawString(Microsoft.VisualBasic.Right(sReader("SSN"), 4), PrintLblData, Brushes.Black, 215, iPrintRow, New StringFormat)
 
-                            If sReader("ReportType") = "Eval" Then
+                            If sReader("nob") Then
+                                ev.Graphics.DrawString("NOB", PrintLblData, Brushes.Black, 322, iPrintRow, New StringFormat)
+                            ElseIf sReader("ReportType") = "Eval" Then
 
                                 ev.Graphics.DrawString(CalcIndividualEvalTrait(sReader), PrintLblData, Brushes.Black, 322, iPrintRow, New StringFormat)
 
@@ -314,7 +320,9 @@ Partial Module Print
 
                             ev.Graphics.DrawString(Microsoft.VisualBasic.Right(sReader("SSN"), 4), PrintLblData, Brushes.Black, 606, iPrintRow, New StringFormat)
 
-                            If sReader("ReportType") = "Eval" Then
+                            If sReader("nob") Then
+                                ev.Graphics.DrawString("NOB", PrintLblData, Brushes.Black, 713, iPrintRow, New StringFormat)
+                            ElseIf sReader("ReportType") = "Eval" Then
                                 ev.Graphics.DrawString(CalcIndividualEvalTrait(sReader), PrintLblData, Brushes.Black, 713, iPrintRow, New StringFormat)
 
                             ElseIf sReader("ReportType") = "FitRep" Then
@@ -447,7 +455,9 @@ Partial Module Print
 
                             ev.Graphics.DrawString(Microsoft.VisualBasic.Right(sReader("SSN"), 4), PrintLblData, Brushes.Black, 215, iPrintRow, New StringFormat)
 
-                            If sReader("ReportType") = "Eval" Then
+                            If sReader("nob") Then
+                                ev.Graphics.DrawString("NOB", PrintLblData, Brushes.Black, 322, iPrintRow, New StringFormat)
+                            ElseIf sReader("ReportType") = "Eval" Then
 
                                 ev.Graphics.DrawString(CalcIndividualEvalTrait(sReader), PrintLblData, Brushes.Black, 322, iPrintRow, New StringFormat)
 
@@ -473,7 +483,9 @@ Partial Module Print
 
                             ev.Graphics.DrawString(Microsoft.VisualBasic.Right(sReader("SSN"), 4), PrintLblData, Brushes.Black, 606, iPrintRow, New StringFormat)
 
-                            If sReader("ReportType") = "Eval" Then
+                            If sReader("nob") Then
+                                ev.Graphics.DrawString("NOB", PrintLblData, Brushes.Black, 713, iPrintRow, New StringFormat)
+                            ElseIf sReader("ReportType") = "Eval" Then
 
                                 ev.Graphics.DrawString(CalcIndividualEvalTrait(sReader), PrintLblData, Brushes.Black, 713, iPrintRow, New StringFormat)
 

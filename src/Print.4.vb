@@ -81,7 +81,9 @@ Partial Module Print
                      ev.Graphics.DrawString(Right(rdr.Item("SSN"), 4), PrintLblData, Brushes.Black, 215, iPrintRow, New StringFormat) 'SSN
                      ' Any ReportType other than Eval, FitRep or Chief leaves the trait average
                      ' blank for that row.
-                     If rdr.Item("ReportType") = "Eval" Then
+                     If rdr.Item("nob") Then
+                        ev.Graphics.DrawString("NOB", PrintLblData, Brushes.Black, 322, iPrintRow, New StringFormat)
+                     ElseIf rdr.Item("ReportType") = "Eval" Then
                         ev.Graphics.DrawString(CalcIndividualEvalTrait(rdr), PrintLblData, Brushes.Black, 322, iPrintRow, New StringFormat)
                      ElseIf rdr.Item("ReportType") = "FitRep" Then
                         ev.Graphics.DrawString(CalcIndividualFitRepTrait(rdr), PrintLblData, Brushes.Black, 322, iPrintRow, New StringFormat)
@@ -99,7 +101,9 @@ Partial Module Print
                   Else
                      ev.Graphics.DrawString(Left(rdr.Item("Name"), InStr(rdr.Item("Name"), ",") - 1), PrintLblData, Brushes.Black, 416, iPrintRow, New StringFormat) 'Name
                      ev.Graphics.DrawString(Right(rdr.Item("SSN"), 4), PrintLblData, Brushes.Black, 606, iPrintRow, New StringFormat) 'SSN
-                     If rdr.Item("ReportType") = "Eval" Then
+                     If rdr.Item("nob") Then
+                        ev.Graphics.DrawString("NOB", PrintLblData, Brushes.Black, 713, iPrintRow, New StringFormat)
+                     ElseIf rdr.Item("ReportType") = "Eval" Then
                         ev.Graphics.DrawString(CalcIndividualEvalTrait(rdr), PrintLblData, Brushes.Black, 713, iPrintRow, New StringFormat)
                      ElseIf rdr.Item("ReportType") = "FitRep" Then
                         ev.Graphics.DrawString(CalcIndividualFitRepTrait(rdr), PrintLblData, Brushes.Black, 713, iPrintRow, New StringFormat)
