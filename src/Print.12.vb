@@ -267,19 +267,19 @@ Partial Module Print
                 End If
 
                 'Summary:Special
-                ev.Graphics.DrawString(eval("summarysp"), PrintLblData, Brushes.Black, 206, 864, New StringFormat)
+                ev.Graphics.DrawString(eval("summarysp").ToString(), PrintLblData, Brushes.Black, 206, 864, New StringFormat)
 
                 'Summary:Progressed
-                ev.Graphics.DrawString(eval("summaryprog"), PrintLblData, Brushes.Black, 277, 864, New StringFormat)
+                ev.Graphics.DrawString(eval("summaryprog").ToString(), PrintLblData, Brushes.Black, 277, 864, New StringFormat)
 
                 'Summary:Promotable
-                ev.Graphics.DrawString(eval("summaryprom"), PrintLblData, Brushes.Black, 348, 864, New StringFormat)
+                ev.Graphics.DrawString(eval("summaryprom").ToString(), PrintLblData, Brushes.Black, 348, 864, New StringFormat)
 
                 'Summary:Must Promote
-                ev.Graphics.DrawString(eval("summarymp"), PrintLblData, Brushes.Black, 418, 864, New StringFormat)
+                ev.Graphics.DrawString(eval("summarymp").ToString(), PrintLblData, Brushes.Black, 418, 864, New StringFormat)
 
                 'Summary:Early Promot
-                ev.Graphics.DrawString(eval("summaryep"), PrintLblData, Brushes.Black, 488, 864, New StringFormat)
+                ev.Graphics.DrawString(eval("summaryep").ToString(), PrintLblData, Brushes.Black, 488, 864, New StringFormat)
 
                 'Reporting Senior Service, Grade and Title
                 If Not IsDBNull(eval("rsaddress")) Then

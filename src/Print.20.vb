@@ -8,7 +8,7 @@ Partial Module Print
         Dim DbString As String
         Dim cn As OleDb.OleDbConnection
         Dim cmd As New OleDb.OleDbCommand
-        Dim myReader As OleDb.OleDbDataReader
+        Dim myReader As OleDb.OleDbDataReader = Nothing
         Dim cntr As Integer
         Dim sum As Integer
         Dim average As Double
@@ -27,6 +27,7 @@ Partial Module Print
             ' integer reaches the query. Non-numeric text throws before the connection opens.
             Dim SQLString As String = "Select * from Reports where ReportId = " & CInt(NF_Main.tbRptId.Text)
             cn = New OleDb.OleDbConnection(DbString)
+            Try
             cn.Open()
             ' Create command to retrieve the record
             cmd.Connection = cn
@@ -245,11 +246,11 @@ Partial Module Print
                 End If
 
                 'Print the SummarySP
-                ev.Graphics.DrawString(myReader.Item("summarysp"), PrintLblData, Brushes.Black, 206, 864, New StringFormat)
-                ev.Graphics.DrawString(myReader.Item("summaryprog"), PrintLblData, Brushes.Black, 277, 864, New StringFormat)
-                ev.Graphics.DrawString(myReader.Item("summaryprom"), PrintLblData, Brushes.Black, 348, 864, New StringFormat)
-                ev.Graphics.DrawString(myReader.Item("summarymp"), PrintLblData, Brushes.Black, 418, 864, New StringFormat)
-                ev.Graphics.DrawString(myReader.Item("summaryep"), PrintLblData, Brushes.Black, 488, 864, New StringFormat)
+                ev.Graphics.DrawString(myReader.Item("summarysp").ToString(), PrintLblData, Brushes.Black, 206, 864, New StringFormat)
+                ev.Graphics.DrawString(myReader.Item("summaryprog").ToString(), PrintLblData, Brushes.Black, 277, 864, New StringFormat)
+                ev.Graphics.DrawString(myReader.Item("summaryprom").ToString(), PrintLblData, Brushes.Black, 348, 864, New StringFormat)
+                ev.Graphics.DrawString(myReader.Item("summarymp").ToString(), PrintLblData, Brushes.Black, 418, 864, New StringFormat)
+                ev.Graphics.DrawString(myReader.Item("summaryep").ToString(), PrintLblData, Brushes.Black, 488, 864, New StringFormat)
 
                 'Reported SeniorInformation - Address
                 If Not IsDBNull(myReader.Item("rsaddress")) Then
@@ -272,10 +273,12 @@ Partial Module Print
                 End If
             End While
 
+            Finally
             ' The reader is closed before its connection.
-            myReader.Close()
+            If myReader IsNot Nothing Then myReader.Close()
             cn.Close()
             cn.Dispose()
+            End Try
         End If
         cn = Nothing
     End Sub

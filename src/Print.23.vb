@@ -173,11 +173,11 @@ Partial Module Print
                         Case 5 : ev.Graphics.DrawString("X", PrintLblData, Brushes.Black, 489, 827, New StringFormat())
                     End Select
                 End If
-                ev.Graphics.DrawString(myReader("summarysp"), PrintLblData, Brushes.Black, 206, 864, New StringFormat())
-                ev.Graphics.DrawString(myReader("summaryprog"), PrintLblData, Brushes.Black, 277, 864, New StringFormat())
-                ev.Graphics.DrawString(myReader("summaryprom"), PrintLblData, Brushes.Black, 348, 864, New StringFormat())
-                ev.Graphics.DrawString(myReader("summarymp"), PrintLblData, Brushes.Black, 418, 864, New StringFormat())
-                ev.Graphics.DrawString(myReader("summaryep"), PrintLblData, Brushes.Black, 488, 864, New StringFormat())
+                ev.Graphics.DrawString(myReader("summarysp").ToString(), PrintLblData, Brushes.Black, 206, 864, New StringFormat())
+                ev.Graphics.DrawString(myReader("summaryprog").ToString(), PrintLblData, Brushes.Black, 277, 864, New StringFormat())
+                ev.Graphics.DrawString(myReader("summaryprom").ToString(), PrintLblData, Brushes.Black, 348, 864, New StringFormat())
+                ev.Graphics.DrawString(myReader("summarymp").ToString(), PrintLblData, Brushes.Black, 418, 864, New StringFormat())
+                ev.Graphics.DrawString(myReader("summaryep").ToString(), PrintLblData, Brushes.Black, 488, 864, New StringFormat())
 
                 If Not IsDBNull(myReader("rsaddress")) Then
                     rectF3 = New RectangleF(538, 803, 217, 75)
