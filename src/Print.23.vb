@@ -28,6 +28,7 @@ Partial Module Print
             Dim SelectCommand = "Select * from Reports where ReportId = " & CInt(NF_Main.tbRptId.Text)
 
             myConnection = New System.Data.OleDb.OleDbConnection(dbPath)
+            Try
             myConnection.Open()
 
             myCommand.Connection = myConnection
@@ -194,10 +195,12 @@ Partial Module Print
                 If myReader("statementno") = -1 Then ev.Graphics.DrawString("X", PrintLblData, Brushes.Black, 757, 911, New StringFormat())
             End While
 
+            Finally
             ' The reader is closed before the connection it reads from.
-            myReader.Close()
+            If myReader IsNot Nothing Then myReader.Close()
             myConnection.Close()
             myConnection.Dispose()
+            End Try
         End If
 
         myConnection = Nothing
