@@ -185,10 +185,9 @@ Partial Module Print
                         iPrintRow = iPrintRow + 2
                     End If
                     If iColumn = 1 Then
-                        ' The name must contain a comma, and only the text before it is printed:
-                        ' "Lastname, First" gives "Lastname". With no comma InStr returns 0 and
-                        ' Left receives -1, which throws.
-                        ev.Graphics.DrawString(Left(rdr.Item("Name"), InStr(rdr.Item("Name"), ",") - 1), PrintLblData, _
+                        ' Only the text before the first comma is printed: "Lastname, First"
+                        ' gives "Lastname". A name without a comma is printed whole.
+                        ev.Graphics.DrawString(Split(rdr.Item("Name"), ",")(0), PrintLblData, _
                                                Brushes.Black, 29, iPrintRow, New StringFormat)
                         ' Only the last four characters of the stored SSN are printed. A shorter
                         ' value prints whole.
@@ -215,7 +214,7 @@ Partial Module Print
                             iSummaryRow = 0
                         End If
                     Else
-                        ev.Graphics.DrawString(Left(rdr.Item("Name"), InStr(rdr.Item("Name"), ",") - 1), PrintLblData, _
+                        ev.Graphics.DrawString(Split(rdr.Item("Name"), ",")(0), PrintLblData, _
                                                Brushes.Black, 416, iPrintRow, New StringFormat)
                         ev.Graphics.DrawString(Right(rdr.Item("SSN"), 4), PrintLblData, _
                                                Brushes.Black, 606, iPrintRow, New StringFormat)
@@ -312,7 +311,7 @@ Partial Module Print
                             iPrintRow = iPrintRow + 1
                         End If
                         If iColumn = 1 Then
-                            ev.Graphics.DrawString(Left(rdr.Item("Name"), InStr(rdr.Item("Name"), ",") - 1), PrintLblData, _
+                            ev.Graphics.DrawString(Split(rdr.Item("Name"), ",")(0), PrintLblData, _
                                                    Brushes.Black, 29, iPrintRow, New StringFormat)
                             ev.Graphics.DrawString(Right(rdr.Item("SSN"), 4), PrintLblData, _
                                                    Brushes.Black, 215, iPrintRow, New StringFormat)
@@ -332,7 +331,7 @@ Partial Module Print
                                 iSummaryRow = 0
                             End If
                         Else
-                            ev.Graphics.DrawString(Left(rdr.Item("Name"), InStr(rdr.Item("Name"), ",") - 1), PrintLblData, _
+                            ev.Graphics.DrawString(Split(rdr.Item("Name"), ",")(0), PrintLblData, _
                                                    Brushes.Black, 416, iPrintRow, New StringFormat)
                             ev.Graphics.DrawString(Right(rdr.Item("SSN"), 4), PrintLblData, _
                                                    Brushes.Black, 606, iPrintRow, New StringFormat)

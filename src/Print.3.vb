@@ -30,6 +30,7 @@ Partial Module Print
             ' records come back in the same sequence each time.
             DBQuery = "Select * from Reports where parent = 'a " & strFSID & "' order by name"
             srcConnection = New OleDbConnection(DBPath)
+            Try
             srcConnection.Open()
             oleDBCmd.Connection = srcConnection
             oleDBCmd.CommandText = DBQuery
@@ -105,9 +106,8 @@ Partial Module Print
                         If iColumn = 1 Then
 
                             ' Prints the text before the first comma. For example, "Smith, John"
-                            ' gives InStr 6 and prints "Smith". A name without a comma makes InStr
-                            ' return 0, and Left called with -1 throws.
-                            ev.Graphics.DrawString(Microsoft.VisualBasic.Left(sReader("Name"), Microsoft.VisualBasic.InStr(sReader("Name"), ",") - 1), PrintLblData, Brushes.Black, 29, iPrintRow, New StringFormat)
+                            ' prints "Smith". A name without a comma is printed whole.
+                            ev.Graphics.DrawString(Microsoft.VisualBasic.Split(sReader("Name"), ",")(0), PrintLblData, Brushes.Black, 29, iPrintRow, New StringFormat)
 
                             ' Right returns the whole value when it is shorter than four
                             ' characters.
@@ -145,7 +145,7 @@ Partial Module Print
 
                             ' The right column uses the left column's layout shifted right: 29 to
                             ' 416, 215 to 606, and 322 to 713.
-                            ev.Graphics.DrawString(Microsoft.VisualBasic.Left(sReader("Name"), Microsoft.VisualBasic.InStr(sReader("Name"), ",") - 1), PrintLblData, Brushes.Black, 416, iPrintRow, New StringFormat)
+                            ev.Graphics.DrawString(Microsoft.VisualBasic.Split(sReader("Name"), ",")(0), PrintLblData, Brushes.Black, 416, iPrintRow, New StringFormat)
 
                             ev.Graphics.DrawString(Microsoft.VisualBasic.Right(sReader("SSN"), 4), PrintLblData, Brushes.Black, 606, iPrintRow, New StringFormat)
 
@@ -183,9 +183,11 @@ Partial Module Print
                 iAdvCnt += 1
             Loop
 
-            sReader.Close()
+            Finally
+            If sReader IsNot Nothing Then sReader.Close()
             srcConnection.Close()
             srcConnection.Dispose()
+            End Try
         End If
 
         srcConnection = Nothing
@@ -284,9 +286,8 @@ Partial Module Print
                         '---------------------
                         If iColumn = 1 Then
 
-                            ' The same precondition as page 3 applies: the name must contain a
-                            ' comma, or Left throws.
-                            ev.Graphics.DrawString(Microsoft.VisualBasic.Left(sReader("Name"), Microsoft.VisualBasic.InStr(sReader("Name"), ",") - 1), PrintLblData, Brushes.Black, 29, iPrintRow, New StringFormat)
+                            ' As on page 3, the text before the first comma is printed.
+                            ev.Graphics.DrawString(Microsoft.VisualBasic.Split(sReader("Name"), ",")(0), PrintLblData, Brushes.Black, 29, iPrintRow, New StringFormat)
 
                             ev.Graphics.DrawString(Microsoft.VisualBasic.Right(sReader("SSN"), 4), PrintLblData, Brushes.Black, 215, iPrintRow, New StringFormat)
 
@@ -316,7 +317,7 @@ Partial Module Print
                             '---------------------
                         Else
 
-                            ev.Graphics.DrawString(Microsoft.VisualBasic.Left(sReader("Name"), Microsoft.VisualBasic.InStr(sReader("Name"), ",") - 1), PrintLblData, Brushes.Black, 416, iPrintRow, New StringFormat)
+                            ev.Graphics.DrawString(Microsoft.VisualBasic.Split(sReader("Name"), ",")(0), PrintLblData, Brushes.Black, 416, iPrintRow, New StringFormat)
 
                             ev.Graphics.DrawString(Microsoft.VisualBasic.Right(sReader("SSN"), 4), PrintLblData, Brushes.Black, 606, iPrintRow, New StringFormat)
 
@@ -450,8 +451,8 @@ Partial Module Print
                         '---------------------
                         If iColumn = 1 Then
 
-                            ' The name must contain a comma, or Left is called with -1 and throws.
-                            ev.Graphics.DrawString(Microsoft.VisualBasic.Left(sReader("Name"), Microsoft.VisualBasic.InStr(sReader("Name"), ",") - 1), PrintLblData, Brushes.Black, 29, iPrintRow, New StringFormat)
+                            ' As on page 3, the text before the first comma is printed.
+                            ev.Graphics.DrawString(Microsoft.VisualBasic.Split(sReader("Name"), ",")(0), PrintLblData, Brushes.Black, 29, iPrintRow, New StringFormat)
 
                             ev.Graphics.DrawString(Microsoft.VisualBasic.Right(sReader("SSN"), 4), PrintLblData, Brushes.Black, 215, iPrintRow, New StringFormat)
 
@@ -479,7 +480,7 @@ Partial Module Print
                             '---------------------
                         Else
 
-                            ev.Graphics.DrawString(Microsoft.VisualBasic.Left(sReader("Name"), Microsoft.VisualBasic.InStr(sReader("Name"), ",") - 1), PrintLblData, Brushes.Black, 416, iPrintRow, New StringFormat)
+                            ev.Graphics.DrawString(Microsoft.VisualBasic.Split(sReader("Name"), ",")(0), PrintLblData, Brushes.Black, 416, iPrintRow, New StringFormat)
 
                             ev.Graphics.DrawString(Microsoft.VisualBasic.Right(sReader("SSN"), 4), PrintLblData, Brushes.Black, 606, iPrintRow, New StringFormat)
 

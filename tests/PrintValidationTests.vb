@@ -269,6 +269,7 @@ Public Class PrintValidationTests
         OpenNewDatabase()
         SaveEval("DOE, JOHN A")
         SaveEval("ADAMS, JOHN Q")
+        SaveEval("ZED JOHN")
         Dim s As NF_Summary = OpenSummary()
         s.cbSOnTimeYes.Checked = True
         Dim blank As List(Of Bitmap) = Printed(AddressOf Print.PrintBlankSummaryLtr, AddressOf Print.NF_PrtBlankSumLtr)
@@ -278,6 +279,8 @@ Public Class PrintValidationTests
         ' Members by name, last names only, one line apart; the on-time box marked.
         Assert.True(Shows(pages(0), blank(0), "ADAMS", 29, 267), "ADAMS")
         Assert.True(Shows(pages(0), blank(0), "DOE", 29, 282), "DOE")
+        ' A name without a comma is printed whole.
+        Assert.True(Shows(pages(0), blank(0), "ZED JOHN", 29, 297), "ZED JOHN")
         Assert.True(Shows(pages(0), blank(0), "X", 258, 631), "on time")
     End Sub
 
