@@ -14,7 +14,7 @@ Partial Module Print
 
       Dim strCn As String 'Connection String
       Dim cn As OleDb.OleDbConnection 'Connection
-      Dim rdr As OleDb.OleDbDataReader 'Reader
+      Dim rdr As OleDb.OleDbDataReader = Nothing 'Reader
       Dim cmd As New OleDb.OleDbCommand 'Command
       Dim strSQL As String
 
@@ -26,6 +26,7 @@ Partial Module Print
          ' of "a 3". Ordering by name gives the alphabetical list the page header promises.
          strSQL = "Select * from Reports where parent = 'a " & CInt(NF_Main.tbFolderSelection.Text) & "' order by name"
          cn = New OleDb.OleDbConnection(strCn)
+         Try
          cn.Open()
          cmd.Connection = cn
          cmd.CommandText = strSQL
@@ -74,8 +75,8 @@ Partial Module Print
 
                   If iColumn = 1 Then
                      ' Only the text before the first comma in Name is printed. A Name without a
-                     ' comma makes the length -1, and Left then throws.
-                     ev.Graphics.DrawString(Left(rdr.Item("Name"), InStr(rdr.Item("Name"), ",") - 1), PrintLblData, Brushes.Black, 29, iPrintRow, New StringFormat) 'Name
+                     ' comma is printed whole.
+                     ev.Graphics.DrawString(Split(rdr.Item("Name"), ",")(0), PrintLblData, Brushes.Black, 29, iPrintRow, New StringFormat) 'Name
                      ' The last four characters of SSN are printed. A shorter value is printed
                      ' whole.
                      ev.Graphics.DrawString(Right(rdr.Item("SSN"), 4), PrintLblData, Brushes.Black, 215, iPrintRow, New StringFormat) 'SSN
@@ -99,7 +100,7 @@ Partial Module Print
                         iSummaryRow = 0
                      End If
                   Else
-                     ev.Graphics.DrawString(Left(rdr.Item("Name"), InStr(rdr.Item("Name"), ",") - 1), PrintLblData, Brushes.Black, 416, iPrintRow, New StringFormat) 'Name
+                     ev.Graphics.DrawString(Split(rdr.Item("Name"), ",")(0), PrintLblData, Brushes.Black, 416, iPrintRow, New StringFormat) 'Name
                      ev.Graphics.DrawString(Right(rdr.Item("SSN"), 4), PrintLblData, Brushes.Black, 606, iPrintRow, New StringFormat) 'SSN
                      If rdr.Item("nob") Then
                         ev.Graphics.DrawString("NOB", PrintLblData, Brushes.Black, 713, iPrintRow, New StringFormat)
@@ -125,9 +126,11 @@ Partial Module Print
             ' This counts every record read, drawn or not, and it is never reset here.
             iAdvCnt += 1
          Loop
-         rdr.Close()
-         cn.Close()
-         cn.Dispose()
+         Finally
+            If rdr IsNot Nothing Then rdr.Close()
+            cn.Close()
+            cn.Dispose()
+         End Try
       End If
       cn = Nothing
    End Sub
