@@ -132,7 +132,7 @@ Partial Module Print
         Loop
 
         ' If more lines exist, print another page.
-        If Not strCurrLine Is Nothing Then
+        If objReader.Peek() <> -1 Then
             ev.HasMorePages = True
         Else
             ev.HasMorePages = False
