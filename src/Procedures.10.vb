@@ -593,7 +593,9 @@ Partial Module Procedures
             ' over 7 gives 50 / 17 = 2.94. The folder count and sum are read back from the text
             ' boxes that CalcChiefFolderTraits fills, so that routine has to run first, and CInt
             ' throws if either box holds non-numeric text.
-            tFolderAvg = (CInt(NF_Main.tbFolderTraitSum.Text) + tSum) / (CInt(NF_Main.tbFolderTraitCnt.Text) + tCnt)
+            If (CInt(NF_Main.tbFolderTraitCnt.Text) + tCnt) > 0 Then
+                tFolderAvg = (CInt(NF_Main.tbFolderTraitSum.Text) + tSum) / (CInt(NF_Main.tbFolderTraitCnt.Text) + tCnt)
+            End If
             NF_Chief.tbCSumGrpAvg.Text = tFolderAvg.ToString("f")
         Else
             NF_Chief.tbCSumGrpAvg.Text = tAvg.ToString("f")

@@ -152,7 +152,9 @@ Partial Module Procedures
             ' Adds this form's sum and count to the folder totals. With a folder sum of 80 over 20
             ' traits plus j = 28 and i = 7, this gives 108 / 27 = 4.00. In VB, / on Integers
             ' yields a Double, so nothing is truncated.
-            rawgrpavg = (CInt(NF_Main.tbFolderTraitSum.Text) + j) / (CInt(NF_Main.tbFolderTraitCnt.Text) + i)
+            If (CInt(NF_Main.tbFolderTraitCnt.Text) + i) > 0 Then
+                rawgrpavg = (CInt(NF_Main.tbFolderTraitSum.Text) + j) / (CInt(NF_Main.tbFolderTraitCnt.Text) + i)
+            End If
             NF_Eval.tbESumGrpAvg.Text = rawgrpavg.ToString("f")
         Else
             ' With no folder totals, the summary shows this report's own average.
@@ -303,7 +305,9 @@ Partial Module Procedures
             NF_FitRep.tbFSumGrpAvg.Text = "NOB"
         ElseIf (Len(Trim(NF_Main.tbFolderTraitCnt.Text)) > 0) Then
             ' Needs the same integer content in the folder boxes as the evaluation version.
-            rawgrpavg = (CInt(NF_Main.tbFolderTraitSum.Text) + j) / (CInt(NF_Main.tbFolderTraitCnt.Text) + i)
+            If (CInt(NF_Main.tbFolderTraitCnt.Text) + i) > 0 Then
+                rawgrpavg = (CInt(NF_Main.tbFolderTraitSum.Text) + j) / (CInt(NF_Main.tbFolderTraitCnt.Text) + i)
+            End If
             NF_FitRep.tbFSumGrpAvg.Text = rawgrpavg.ToString("f")
         Else
             NF_FitRep.tbFSumGrpAvg.Text = grpavg.ToString("f")

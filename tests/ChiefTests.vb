@@ -48,6 +48,7 @@ Public Class ChiefTests
             Assert.True(f.Visible)
             Assert.Equal("USS NEVERSAIL", f.tbCShipStation.Text)
             Assert.Equal("CO", f.tbCRSTitle.Text)
+            Assert.Equal("0.00", f.tbCSumGrpAvg.Text)
             Type(f.tbCName1, "doe, john q")
             Type(f.tbCRate1, "bmc")
             Type(f.tbCDesig1, "ab")

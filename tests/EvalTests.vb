@@ -116,6 +116,7 @@ Public Class EvalTests
         Try
             Main.AddEval.PerformClick()
             Dim f As NF_Eval = Ev
+            Assert.Equal("0.00", f.tbESumGrpAvg.Text)
             Click(f.cbEProf3)
             Click(f.cbEProf5)
             Assert.False(f.cbEProf3.Checked)

@@ -46,6 +46,8 @@ Public Class FitRepTests
             Assert.Equal("N12345", f.tbFUIC.Text)
             Assert.Equal("KIRK, J T", f.tbFReportingSenior.Text)
             Assert.Equal("0", f.tbFSummaryEP.Text)
+            ' An empty folder and no marks give a group average of 0.
+            Assert.Equal("0.00", f.tbFSumGrpAvg.Text)
             Type(f.tbFName1, "doe, jane a")
             Type(f.tbFRate1, "lcdr")
             Type(f.tbFSSN1, "123456789")
