@@ -106,9 +106,12 @@ Partial Module Procedures
         OleCmd1.Connection = OleCnt1
         OleCmd1.CommandText = strSQL
         OleCnt1.Open()
-        OleCmd1.ExecuteNonQuery()
-        OleCnt1.Close()
-        OleCnt1.Dispose()
+        Try
+            OleCmd1.ExecuteNonQuery()
+        Finally
+            OleCnt1.Close()
+            OleCnt1.Dispose()
+        End Try
         OleCnt1 = Nothing
 
 
@@ -199,10 +202,12 @@ Partial Module Procedures
         OleCmd1.Parameters.AddWithValue("AutoSummary", intValue)
 
         OleCnt1.Open()
-        OleCmd1.ExecuteNonQuery()
-
-        OleCnt1.Close()
-        OleCnt1.Dispose()
+        Try
+            OleCmd1.ExecuteNonQuery()
+        Finally
+            OleCnt1.Close()
+            OleCnt1.Dispose()
+        End Try
         OleCnt1 = Nothing
     End Sub
 
@@ -212,7 +217,7 @@ Partial Module Procedures
         Dim OleCnt1 As OleDbConnection
         Dim OleCmd1 As New OleDbCommand
         Dim strSQL As String
-        Dim dr1 As OleDbDataReader
+        Dim dr1 As OleDbDataReader = Nothing
         ' Stays -1 when no folder row matches. If several rows match, the last one read wins.
         Dim blnValue As Integer = -1
 
@@ -222,17 +227,19 @@ Partial Module Procedures
         OleCnt1 = New OleDbConnection(dbConnectionStr)
 
         OleCnt1.Open()
+        Try
+            OleCmd1.Connection = OleCnt1
+            OleCmd1.CommandText = strSQL
 
-        OleCmd1.Connection = OleCnt1
-        OleCmd1.CommandText = strSQL
-
-        dr1 = OleCmd1.ExecuteReader()
-        Do While dr1.Read = True
-            blnValue = dr1("AutoSummary")
-        Loop
-        dr1.Close()
-        OleCnt1.Close()
-        OleCnt1.Dispose()
+            dr1 = OleCmd1.ExecuteReader()
+            Do While dr1.Read = True
+                blnValue = dr1("AutoSummary")
+            Loop
+        Finally
+            If dr1 IsNot Nothing Then dr1.Close()
+            OleCnt1.Close()
+            OleCnt1.Dispose()
+        End Try
         OleCnt1 = Nothing
 
         Return blnValue
@@ -257,9 +264,12 @@ Partial Module Procedures
         OleCmd1.Parameters.Clear()
         OleCmd1.Parameters.AddWithValue("parent", "a " & NF_Main.tbFolderSelection.Text)
         OleCnt1.Open()
-        OleCmd1.ExecuteNonQuery()
-        OleCnt1.Close()
-        OleCnt1.Dispose()
+        Try
+            OleCmd1.ExecuteNonQuery()
+        Finally
+            OleCnt1.Close()
+            OleCnt1.Dispose()
+        End Try
 
 
         'delete the folder
@@ -271,9 +281,12 @@ Partial Module Procedures
         ' cleared. Otherwise it would still be sent with a statement that has no placeholder.
         OleCmd1.Parameters.Clear()
         OleCnt1.Open()
-        OleCmd1.ExecuteNonQuery()
-        OleCnt1.Close()
-        OleCnt1.Dispose()
+        Try
+            OleCmd1.ExecuteNonQuery()
+        Finally
+            OleCnt1.Close()
+            OleCnt1.Dispose()
+        End Try
 
 
         ' Selection moves to iParent so the folder tree and report list reload for that folder
