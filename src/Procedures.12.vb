@@ -146,9 +146,15 @@ Partial Module Procedures
                 If Not IsDBNull(rdDB("counseler")) Then NF_Template.tbTCounseler.Text = rdDB("counseler")
 
                 ' Trait grades use 0 for the NOB box and 1 through 5 for the matching grade box. A
-                ' null or any other value ticks nothing. This code only ever ticks one box and
-                ' never unticks the others in the group, so a box already ticked from an earlier
-                ' load stays ticked. The trait groups that follow use the same mapping.
+                ' null or any other value ticks nothing. Every box in the group is cleared first,
+                ' so only the stored grade ends up ticked. The trait groups that follow use the
+                ' same mapping.
+                NF_Template.cbTPROFNOB.Checked = False
+                NF_Template.cbTPROF1.Checked = False
+                NF_Template.cbTPROF2.Checked = False
+                NF_Template.cbTPROF3.Checked = False
+                NF_Template.cbTPROF4.Checked = False
+                NF_Template.cbTPROF5.Checked = False
                 If Not IsDBNull(rdDB("prof")) Then
                     If rdDB("prof") = 0 Then
                         NF_Template.cbTPROFNOB.Checked = True
@@ -164,6 +170,12 @@ Partial Module Procedures
                         NF_Template.cbTPROF5.Checked = True
                     End If
                 End If
+                NF_Template.cbTQUALNOB.Checked = False
+                NF_Template.cbTQUAL1.Checked = False
+                NF_Template.cbTQual2.Checked = False
+                NF_Template.cbTQual3.Checked = False
+                NF_Template.cbTQual4.Checked = False
+                NF_Template.cbTQual5.Checked = False
                 If Not IsDBNull(rdDB("qual")) Then
                     If rdDB("qual") = 0 Then
                         NF_Template.cbTQUALNOB.Checked = True
@@ -181,6 +193,12 @@ Partial Module Procedures
                 End If
 
 
+                NF_Template.cbTEONOB.Checked = False
+                NF_Template.cbTEO1.Checked = False
+                NF_Template.cbTEO2.Checked = False
+                NF_Template.cbTEO3.Checked = False
+                NF_Template.cbTEO4.Checked = False
+                NF_Template.cbTEO5.Checked = False
                 If Not IsDBNull(rdDB("eo")) Then
                     If rdDB("eo") = 0 Then
                         NF_Template.cbTEONOB.Checked = True
@@ -197,6 +215,12 @@ Partial Module Procedures
                     End If
                 End If
 
+                NF_Template.cbTMILNOB.Checked = False
+                NF_Template.cbTMIL1.Checked = False
+                NF_Template.cbTMIL2.Checked = False
+                NF_Template.cbTMIL3.Checked = False
+                NF_Template.cbTMIL4.Checked = False
+                NF_Template.cbTMIL5.Checked = False
                 If Not IsDBNull(rdDB("mil")) Then
                     If rdDB("mil") = 0 Then
                         NF_Template.cbTMILNOB.Checked = True
@@ -213,6 +237,12 @@ Partial Module Procedures
                     End If
                 End If
 
+                NF_Template.cbTPANOB.Checked = False
+                NF_Template.cbTPA1.Checked = False
+                NF_Template.cbTPA2.Checked = False
+                NF_Template.cbTPA3.Checked = False
+                NF_Template.cbTPA4.Checked = False
+                NF_Template.cbTPA5.Checked = False
                 If Not IsDBNull(rdDB("pa")) Then
                     If rdDB("pa") = 0 Then
                         NF_Template.cbTPANOB.Checked = True
@@ -229,6 +259,12 @@ Partial Module Procedures
                     End If
                 End If
 
+                NF_Template.cbTTeamNOB.Checked = False
+                NF_Template.cbTTeam1.Checked = False
+                NF_Template.cbTTeam2.Checked = False
+                NF_Template.cbTTeam3.Checked = False
+                NF_Template.cbTTeam4.Checked = False
+                NF_Template.cbTTeam5.Checked = False
                 If Not IsDBNull(rdDB("team")) Then
                     If rdDB("team") = 0 Then
                         NF_Template.cbTTeamNOB.Checked = True
@@ -245,6 +281,12 @@ Partial Module Procedures
                     End If
                 End If
 
+                NF_Template.cbTLeadNOB.Checked = False
+                NF_Template.cbTLead1.Checked = False
+                NF_Template.cbTLead2.Checked = False
+                NF_Template.cbTLead3.Checked = False
+                NF_Template.cbTLead4.Checked = False
+                NF_Template.cbTLead5.Checked = False
                 If Not IsDBNull(rdDB("lead")) Then
                     If rdDB("lead") = 0 Then
                         NF_Template.cbTLeadNOB.Checked = True
@@ -262,6 +304,12 @@ Partial Module Procedures
                 End If
 
 
+                NF_Template.cbTMISNOB.Checked = False
+                NF_Template.cbTMIS1.Checked = False
+                NF_Template.cbTMIS2.Checked = False
+                NF_Template.cbTMIS3.Checked = False
+                NF_Template.cbTMIS4.Checked = False
+                NF_Template.cbTMIS5.Checked = False
                 If Not IsDBNull(rdDB("mis")) Then
                     If rdDB("mis") = 0 Then
                         NF_Template.cbTMISNOB.Checked = True
@@ -279,6 +327,12 @@ Partial Module Procedures
                 End If
 
 
+                NF_Template.cbTTACNOB.Checked = False
+                NF_Template.cbTTAC1.Checked = False
+                NF_Template.cbTTAC2.Checked = False
+                NF_Template.cbTTAC3.Checked = False
+                NF_Template.cbTTAC4.Checked = False
+                NF_Template.cbTTAC5.Checked = False
                 If Not IsDBNull(rdDB("tac")) Then
                     If rdDB("tac") = 0 Then
                         NF_Template.cbTTACNOB.Checked = True
@@ -309,7 +363,13 @@ Partial Module Procedures
                 If Not IsDBNull(rdDB("summaryep")) Then NF_Template.tbTSummaryEP.Text = rdDB("summaryep")
 
                 ' Same 0 to 5 scheme: 0 is NOB, then 1 SP, 2 Prog, 3 Prom, 4 MP, 5 EP. As with the
-                ' traits, boxes are only ever ticked here, never cleared.
+                ' traits, every box is cleared before the stored choice is ticked.
+                NF_Template.cbTPromRecNOB.Checked = False
+                NF_Template.cbTPromRecSP.Checked = False
+                NF_Template.cbTPromRecProg.Checked = False
+                NF_Template.cbTPromRecProm.Checked = False
+                NF_Template.cbTPromRecMP.Checked = False
+                NF_Template.cbTPromRecEP.Checked = False
                 If Not IsDBNull(rdDB("PromotionRecom")) Then
                     If rdDB("PromotionRecom") = 0 Then
                         NF_Template.cbTPromRecNOB.Checked = True
