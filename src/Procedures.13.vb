@@ -16,13 +16,14 @@ Partial Module Procedures
         Dim strConnection As String
         Dim dbcsAccess As OleDbConnection
         Dim dbcmAccess As New OleDbCommand
-        Dim dbrsAccess As OleDbDataReader
+        Dim dbrsAccess As OleDbDataReader = Nothing
 
         If Len(My.Settings.DBPath) <= 0 Then Exit Sub
 
         strConnection = "Provider=" & My.Settings.DBProvider & ";Data Source=" & My.Settings.DBPath
         Dim strSqlQuery As String = "Select ProfileName from Summary"
         dbcsAccess = New OleDbConnection(strConnection)
+        Try
         dbcsAccess.Open()
 
         dbcmAccess.Connection = dbcsAccess
@@ -30,10 +31,9 @@ Partial Module Procedures
 
         dbrsAccess = dbcmAccess.ExecuteReader
 
-        ' The list is cleared only when the query returns rows. An empty Summary table leaves
-        ' whatever items were already in the dropdown.
+        ' The list is cleared before reading, so an empty Summary table leaves the dropdown empty.
+        NF_Summary.CboSProfile.Items.Clear()
         If dbrsAccess.HasRows Then
-            NF_Summary.CboSProfile.Items.Clear()
             While dbrsAccess.Read
                 ' NULL profile names are skipped. Duplicate names are added as separate items.
                 If IsDBNull(dbrsAccess("ProfileName")) = False Then
@@ -42,10 +42,12 @@ Partial Module Procedures
             End While
         End If
 
+        Finally
         ' The reader must be closed before the connection it uses is closed.
-        dbrsAccess.Close()
+        If dbrsAccess IsNot Nothing Then dbrsAccess.Close()
         dbcsAccess.Close()
         dbcsAccess.Dispose()
+        End Try
 
         dbcsAccess = Nothing
 
@@ -454,12 +456,15 @@ Partial Module Procedures
 
         ' The connection opens only after all parameters are built. An error while reading the
         ' form therefore never leaves an open connection behind.
+        Try
         OleDbConn.Open()
         ' The row count is not checked. If no folder has the given id, nothing changes and no
         ' error is raised.
         OleDbI.ExecuteNonQuery()
+        Finally
         OleDbConn.Close()
         OleDbConn.Dispose()
+        End Try
 
         OleDbConn = Nothing
 
