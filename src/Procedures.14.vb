@@ -373,13 +373,16 @@ Partial Module Procedures
 
             ' The connection is opened only after every parameter is built, so an exception from
             ' the form reads above leaves no connection open.
-            myConnection.Open()
-            myCommand.ExecuteNonQuery()
-            ' The screen switches to Update only after ExecuteNonQuery returns. If the insert
-            ' throws, the mode stays Create, and a later call inserts again.
-            My.Settings.ScreenAction = "Update"
-            myConnection.Close()
-            myConnection.Dispose()
+            Try
+                myConnection.Open()
+                myCommand.ExecuteNonQuery()
+                ' The screen switches to Update only after ExecuteNonQuery returns. If the insert
+                ' throws, the mode stays Create, and a later call inserts again.
+                My.Settings.ScreenAction = "Update"
+            Finally
+                myConnection.Close()
+                myConnection.Dispose()
+            End Try
         End If
 
         myConnection = Nothing
@@ -431,10 +434,13 @@ Partial Module Procedures
             myCommand.Parameters.AddWithValue("EMail", Trim(NF_Summary.tbSEMail.Text))
             myCommand.Parameters.AddWithValue("Phone", Trim(NF_Summary.tbSPhone.Text))
 
-            myConnection.Open()
-            myCommand.ExecuteNonQuery()
-            myConnection.Close()
-            myConnection.Dispose()
+            Try
+                myConnection.Open()
+                myCommand.ExecuteNonQuery()
+            Finally
+                myConnection.Close()
+                myConnection.Dispose()
+            End Try
 
         End If
 
