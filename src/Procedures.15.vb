@@ -25,26 +25,29 @@ Partial Module Procedures
         CMD.CommandText = CTString
         CMD.Parameters.Clear()
 
-        ' If the class text is none of these three, no class value is added and the three
-        ' placeholders receive only two values.
+        ' If the class text is none of these three, nothing is stored.
         If NF_PerDate.cboPClass.Text = "Active" Then
             CMD.Parameters.AddWithValue("PerCLASS", "A")
         ElseIf NF_PerDate.cboPClass.Text = "Reserve" Then
             CMD.Parameters.AddWithValue("PerCLASS", "I")
         ElseIf NF_PerDate.cboPClass.Text = "FTS" Then
             CMD.Parameters.AddWithValue("PerCLASS", "T")
+        Else
+            Exit Sub
         End If
 
         CMD.Parameters.AddWithValue("PerGRADE", NF_PerDate.cboPGrade.Text)
 
         CMD.Parameters.AddWithValue("PerDATE", NF_PerDate.cboPDate.Text)
 
-        CN.Open()
+        Try
+            CN.Open()
 
-        CMD.ExecuteNonQuery()
-
-        CN.Close()
-        CN.Dispose()
+            CMD.ExecuteNonQuery()
+        Finally
+            CN.Close()
+            CN.Dispose()
+        End Try
         CN = Nothing
 
     End Sub
@@ -71,18 +74,22 @@ Partial Module Procedures
             CMD.Parameters.AddWithValue("PerCLASS", "I")
         ElseIf NF_PerDate.cboPClass.Text = "FTS" Then
             CMD.Parameters.AddWithValue("PerCLASS", "T")
+        Else
+            Exit Sub
         End If
 
         CMD.Parameters.AddWithValue("PerGRADE", NF_PerDate.cboPGrade.Text)
 
         CMD.Parameters.AddWithValue("PerDATE", NF_PerDate.cboPDate.Text)
 
-        CN.Open()
+        Try
+            CN.Open()
 
-        CMD.ExecuteNonQuery()
-
-        CN.Close()
-        CN.Dispose()
+            CMD.ExecuteNonQuery()
+        Finally
+            CN.Close()
+            CN.Dispose()
+        End Try
         CN = Nothing
 
 
@@ -134,11 +141,12 @@ Partial Module Procedures
 				CMD.Parameters.AddWithValue("ProfileName", Trim(NF_Summary.CboSProfile.Text))
 
 				CN.Open()
-
-				CMD.ExecuteNonQuery()
-
-				CN.Close()
-				CN.Dispose()
+				Try
+					CMD.ExecuteNonQuery()
+				Finally
+					CN.Close()
+					CN.Dispose()
+				End Try
 
 			End If
 
@@ -172,11 +180,12 @@ Partial Module Procedures
 			CMD.Parameters.AddWithValue("AutoSummary", -1)
 
 			CN.Open()
-
-			CMD.ExecuteNonQuery()
-
-			CN.Close()
-			CN.Dispose()
+			Try
+				CMD.ExecuteNonQuery()
+			Finally
+				CN.Close()
+				CN.Dispose()
+			End Try
 
 		End If
 

@@ -218,6 +218,14 @@ Public Class MainWindowTests
             Assert.Contains(grid.Rows.Cast(Of DataGridViewRow), Function(r) CStr(r.Cells(0).Value) = "A" AndAlso CStr(r.Cells(1).Value) = "E7" AndAlso CStr(r.Cells(2).Value) = "SEP15")
             Assert.Empty(rowOf())
 
+            ' With no class chosen, Save stores nothing.
+            Dim rows As Integer = grid.Rows.Count
+            perDate.cmdAdd.PerformClick()
+            perDate.cboPGrade.SelectedItem = "W1"
+            perDate.cboPDate.SelectedItem = "JAN10"
+            perDate.cmdSave.PerformClick()
+            Assert.Equal(rows, grid.Rows.Count)
+
             perDate.cmdAdd.PerformClick()
             perDate.cboPClass.SelectedItem = "Active"
             perDate.cboPGrade.SelectedItem = "W1"
