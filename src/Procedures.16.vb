@@ -14,7 +14,7 @@ Partial Module Procedures
 
         Dim mySqlStr As String
         Dim myODBCConnection As OleDb.OleDbConnection
-        Dim myDataReader As OleDb.OleDbDataReader
+        Dim myDataReader As OleDb.OleDbDataReader = Nothing
 
         Dim myDBConnection As String
         Dim mySQLCmd As OleDb.OleDbCommand = New OleDb.OleDbCommand
@@ -32,6 +32,7 @@ Partial Module Procedures
             ' Open throws if the provider or file cannot be reached, and the exception leaves this
             ' method.
             myODBCConnection.Open()
+            Try
 
             mySQLCmd.Connection = myODBCConnection
             mySQLCmd.CommandText = mySqlStr
@@ -383,10 +384,12 @@ Partial Module Procedures
 
             Loop
 
+            Finally
             ' The reader is closed before its connection.
-            myDataReader.Close()
+            If myDataReader IsNot Nothing Then myDataReader.Close()
             myODBCConnection.Close()
             myODBCConnection.Dispose()
+            End Try
 
         End If
         myODBCConnection = Nothing
