@@ -12,7 +12,7 @@ Module Procedures
         Dim sSQL As String
         Dim Cn As OleDbConnection
         Dim Cmd As New OleDbCommand
-        Dim Rs As OleDbDataReader
+        Dim Rs As OleDbDataReader = Nothing
 
         ' An empty DBPath setting makes this a no-op, and no connection is created.
         If Len(My.Settings.DBPath) > 0 Then     'If db path is present then
@@ -26,6 +26,7 @@ Module Procedures
 
             'Open Connection
             Cn = New OleDbConnection(sCn)
+            Try
             Cn.Open()
 
             Cmd.Connection = Cn
@@ -355,11 +356,13 @@ Module Procedures
                     NF_FitRep.AutoSummaryToolStripMenuItem.CheckState = CheckState.Unchecked
                 End If
             End While
+            Finally
             ' The reader is closed before the connection, because it holds the connection while
             ' open.
-            Rs.Close() 'Close the recordset 
+            If Rs IsNot Nothing Then Rs.Close() 'Close the recordset 
             Cn.Close()
             Cn.Dispose()
+            End Try
         End If
         ' This runs on both paths. When DBPath is empty, Cn was never assigned.
         Cn = Nothing
