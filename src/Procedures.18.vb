@@ -39,6 +39,7 @@ Partial Module Procedures
 
             OleDbConnNF = New OleDbConnection(strConnectStringNF)
             OleDbConnNF.Open()
+            Try
             OleDbCmd.Connection = OleDbConnNF
             OleDbCmd.CommandText = strCmdString
             ' The filter is a single ReportID. If no row matches, the loop never runs and nothing
@@ -144,12 +145,17 @@ Partial Module Procedures
                 OleDbCmdInsert.Parameters.AddWithValue("SummaryEP", OleDbRdr.Item("SummaryEP"))
 
                 OleDbConnImport.Open()
-                OleDbCmdInsert.ExecuteNonQuery()
-                OleDbConnImport.Close()
+                Try
+                    OleDbCmdInsert.ExecuteNonQuery()
+                Finally
+                    OleDbConnImport.Close()
+                End Try
             Loop
 
-            OleDbRdr.Close()
-            OleDbConnNF.Close()
+            Finally
+                If OleDbRdr IsNot Nothing Then OleDbRdr.Close()
+                OleDbConnNF.Close()
+            End Try
 
         End If
 
@@ -188,6 +194,7 @@ Partial Module Procedures
 
             OleDbConnNF = New OleDbConnection(strConnectStringNF)
             OleDbConnNF.Open()
+            Try
 
             OleDbCmd.Connection = OleDbConnNF
             OleDbCmd.CommandText = strCmdStringNF
@@ -289,12 +296,17 @@ Partial Module Procedures
                 OleDbCmdUpdateFolder.Parameters.AddWithValue("AutoSummary", OleDbRdr.Item("AutoSummary"))
 
                 OleDbConnImport.Open()
-                OleDbCmdUpdateFolder.ExecuteNonQuery()
-                OleDbConnImport.Close()
+                Try
+                    OleDbCmdUpdateFolder.ExecuteNonQuery()
+                Finally
+                    OleDbConnImport.Close()
+                End Try
             Loop
 
-            OleDbRdr.Close()
-            OleDbConnNF.Close()
+            Finally
+                If OleDbRdr IsNot Nothing Then OleDbRdr.Close()
+                OleDbConnNF.Close()
+            End Try
 
         End If
 
@@ -330,6 +342,7 @@ Partial Module Procedures
 
             OleDbConnNF = New OleDbConnection(strConnectStringNF)
             OleDbConnNF.Open()
+            Try
             OleDbCmd.Connection = OleDbConnNF
             OleDbCmd.CommandText = strCmdString
             OleDbRdr = OleDbCmd.ExecuteReader
@@ -342,8 +355,10 @@ Partial Module Procedures
 
             Loop
 
-            OleDbRdr.Close()
-            OleDbConnNF.Close()
+            Finally
+                If OleDbRdr IsNot Nothing Then OleDbRdr.Close()
+                OleDbConnNF.Close()
+            End Try
 
         End If
 
@@ -377,7 +392,9 @@ Partial Module Procedures
 
             TJetObj = New JRO.JetEngine
             ' Compacting the bundled empty template writes a fresh copy to the chosen file. The
-            ' destination must not already exist when this runs.
+            ' destination must not already exist when this runs, so a file the dialog confirmed
+            ' for overwrite is removed first, unless it is the open database that an export reads.
+            If System.IO.File.Exists(SaveFD.FileName) AndAlso SaveFD.FileName <> My.Settings.DBPath Then System.IO.File.Delete(SaveFD.FileName)
             TJetObj.CompactDatabase("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & OleDbDBPath, _
                                     "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & SaveFD.FileName & _
                                     ";Jet OLEDB:Engine Type=5")
