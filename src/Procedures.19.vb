@@ -28,6 +28,7 @@ Partial Module Procedures
 
 
             ImportDBConnection = New OleDbConnection(DBPathString)
+            Try
             ImportDBConnection.Open()
 
             'Create the Command object.
@@ -141,17 +142,20 @@ Partial Module Procedures
                 ' right after the insert.
                 ImportSQLString = "Select max(FolderId) from Folders"
                 'Create the Command object.
-                ImportDBCommand.Connection = DBConnection
-                ImportDBCommand.CommandText = ImportSQLString
-                ReportID = ImportDBCommand.ExecuteScalar()
+                DBCommand.Parameters.Clear()
+                DBCommand.CommandText = ImportSQLString
+                ReportID = DBCommand.ExecuteScalar()
 
                 ' SubImportFolderReports reads this ID as the parent for the copied reports. If
                 ' several rows match, only the last ID remains.
                 NF_Import.tbImportTag.Text = ReportID
                 DBConnection.Close()
             End While
-            ImportReader.Close()
+            Finally
+            If ImportReader IsNot Nothing Then ImportReader.Close()
+            If DBConnection IsNot Nothing Then DBConnection.Close()
             ImportDBConnection.Close()
+            End Try
         End If
         ImportDBConnection = Nothing
         DBConnection = Nothing
@@ -163,7 +167,7 @@ Partial Module Procedures
     Sub SubImportFolderReports(ByVal FolderId As String)
         Dim ReportID As Integer = 0
 
-        Dim ImportReader As OleDbDataReader
+        Dim ImportReader As OleDbDataReader = Nothing
         Dim ImportDBCommand As New OleDbCommand
         Dim ImportSQLString As String
         Dim ImportDBConnection As OleDbConnection
@@ -183,20 +187,22 @@ Partial Module Procedures
 
             ImportDBConnection = New OleDbConnection(ImportConnectionString)
             ImportDBConnection.Open()
+            Try
+                'Create the Command object.
 
-            'Create the Command object.
+                ImportDBCommand.Connection = ImportDBConnection
+                ImportDBCommand.CommandText = ImportSQLString
+                ImportReader = ImportDBCommand.ExecuteReader()
 
-            ImportDBCommand.Connection = ImportDBConnection
-            ImportDBCommand.CommandText = ImportSQLString
-            ImportReader = ImportDBCommand.ExecuteReader()
+                While ImportReader.Read()
+                    ' Each matching report is copied under the folder ID left in tbImportTag.
+                    SubImportReport(ImportReader.Item("reportid"), NF_Import.tbImportTag.Text)
+                End While
 
-            While ImportReader.Read()
-                ' Each matching report is copied under the folder ID left in tbImportTag.
-                SubImportReport(ImportReader.Item("reportid"), NF_Import.tbImportTag.Text)
-            End While
-
-            ImportReader.Close()
-            ImportDBConnection.Close()
+            Finally
+                If ImportReader IsNot Nothing Then ImportReader.Close()
+                ImportDBConnection.Close()
+            End Try
         End If
         ImportDBConnection = Nothing
     End Sub
@@ -246,9 +252,9 @@ Partial Module Procedures
                             "SPECIAL19*" & _
                             "SPECIAL20*" & _
                             "INDIV AUG"
-            ' This is a substring test on the star-joined list. Any part of a listed name, such as
-            ' CO or SPECIAL, also counts as valid.
-            ValidSubcat = InStr(validsubcats, subcat) > 0
+            ' This is a whole-name test on the star-joined list. Only a complete listed name,
+            ' bounded by stars, counts as valid.
+            ValidSubcat = InStr("*" & validsubcats & "*", "*" & subcat & "*") > 0
         Else
             ValidSubcat = False
         End If
