@@ -27,6 +27,8 @@ Partial Module Procedures
             sSQL = "Select * from Reports where Parent = 'a " & iFolderTag & "' order by name"
 
             Db = New OleDbConnection(dbPath)
+            ListView1.BeginUpdate()
+            Try
             Db.Open()
             ' Set the command object to use this connection and fetch the data
             Cmd.Connection = Db
@@ -34,7 +36,6 @@ Partial Module Procedures
             Dr = Cmd.ExecuteReader
 
             With ListView1
-                .BeginUpdate()
                 .View = View.Details
                 .Columns.Clear()
                 .Items.Clear()
@@ -66,7 +67,8 @@ Partial Module Procedures
 
                         ' Only these three exact type strings are counted. Other types are listed
                         ' but not totalled.
-                        If Dr.Item("reporttype") = "Eval" Then
+                        If IsDBNull(Dr.Item("reporttype")) Then
+                        ElseIf Dr.Item("reporttype") = "Eval" Then
                             iEvals = iEvals + 1
                         ElseIf Dr.Item("reporttype") = "Chief" Then
                             iChiefEvals = iChiefEvals + 1
@@ -78,12 +80,14 @@ Partial Module Procedures
                 End If
 
                 .AutoResizeColumns(ColumnHeaderAutoResizeStyle.ColumnContent)
-                .EndUpdate()
 
             End With
-            Dr.Close()
+            Finally
+            ListView1.EndUpdate()
+            If Dr IsNot Nothing Then Dr.Close()
             Db.Close()
             Db.Dispose()
+            End Try
         Else
             ' With no database path, the columns from the last fill are kept and only the items
             ' are cleared.
@@ -254,7 +258,7 @@ Partial Module Procedures
                 sNewPayGrade = "O5"
             Case "CAPT"
                 sNewPayGrade = "O6"
-            Case "RADM"
+            Case "RDML"
                 sNewPayGrade = "O7"
             Case "RADM"
                 sNewPayGrade = "O8"
@@ -312,7 +316,7 @@ Partial Module Procedures
         Dim blnIsEnlisted As Boolean = False
 
         'Enlisted/Chief
-        Select Case Trim(Right(rate, 1))
+        Select Case If(CBool(IsOfficer(rate)), "", Trim(Right(rate, 1)))
             'Non-Rated
             Case "R"
                 blnIsEnlisted = True
@@ -379,7 +383,7 @@ Partial Module Procedures
                 blnIsOfficer = True
             Case "CAPT"
                 blnIsOfficer = True
-            Case "RADM"
+            Case "RDML"
                 blnIsOfficer = True
             Case "RADM"
                 blnIsOfficer = True
