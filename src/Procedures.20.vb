@@ -337,6 +337,7 @@ Partial Module Procedures
                 command.Parameters.AddWithValue("SummaryEP", Trim(NF_Chief.tbCSummaryEP.Text))
                 ' The connection opens only after every parameter is built, so it is never opened
                 ' for a save that fails while reading the form.
+                Try
                 dbconnect.Open()
                 command.ExecuteNonQuery()
 
@@ -381,8 +382,10 @@ Partial Module Procedures
                 ' After this, ScreenAction is no longer "Create", so calling this routine again
                 ' inserts nothing.
                 My.Settings.ScreenAction = "Update"
+                Finally
                 dbconnect.Close()
                 dbconnect.Dispose()
+                End Try
             End If
         End If
         ' This is reached on every path, including when no connection was created because of the
