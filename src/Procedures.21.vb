@@ -360,6 +360,7 @@ Partial Module Procedures
                     .Parameters.AddWithValue("SummaryMP", Trim(NF_Chief.tbCSummaryMP.Text))
                     .Parameters.AddWithValue("SummaryEP", Trim(NF_Chief.tbCSummaryEP.Text))
                     '
+                    Try
                     cn.Open()
                     ' The connection is opened only after all parameters are built, so an error
                     ' reading the form leaves no connection open. This statement commits on its
@@ -370,7 +371,7 @@ Partial Module Procedures
                         ' The folder update reuses the connection already opened above. It runs
                         ' only when the Auto Summary menu item is fully checked; an indeterminate
                         ' state skips it.
-                        Dim cmd_1 As New OleDbCommand
+                        Using cmd_1 As New OleDbCommand
                         ' Folder membership is matched on Parent text of the form "a " followed by
                         ' the folder number. For example, folder 7 gives Parent = 'a 7'. A
                         ' non-numeric folder selection throws in CInt after the report row has
@@ -394,10 +395,14 @@ Partial Module Procedures
                         ' This runs as a separate statement. If it throws, the report update above
                         ' has already been written.
                         cmd_1.ExecuteNonQuery()
+                        End Using
                     End If
-                    ' Close and Dispose run only on the normal path inside the With block.
-                    cn.Close()
-                    cn.Dispose()
+                    Finally
+                        ' Close and Dispose run on every path once the connection is opened.
+                        cn.Close()
+                        cn.Dispose()
+                        cmd.Dispose()
+                    End Try
                 End With
             End If
         End If
