@@ -15,6 +15,7 @@ Partial Module Procedures
             ' number reaches the query. A non-numeric id throws before any connection is opened.
             Dim sql As String = "Select * from Reports where reportid = " + CStr(CInt(Trim(RptId)))
             cn = New OleDb.OleDbConnection(sqlstr)
+            Try
             cn.Open()
             cmd.Connection = cn
             cmd.CommandText = sql
@@ -352,9 +353,11 @@ Partial Module Procedures
             End While
             ' The reader is closed before the connection because a connection cannot be closed
             ' cleanly while its reader is still open.
-            dr.Close()
+            Finally
+            If dr IsNot Nothing Then dr.Close()
             cn.Close()
             cn.Dispose()
+            End Try
             ' This is set whenever a path is configured, even if the query returned no row.
             My.Settings.ScreenAction = "Update"
         End If
