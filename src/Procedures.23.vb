@@ -10,7 +10,7 @@ Module Procedures
     ''' </summary>
     Public Sub LoadChiefFromTemplate(ByVal RptId As String)
         Dim Connection As OleDbConnection
-        Dim reader As OleDbDataReader
+        Dim reader As OleDbDataReader = Nothing
         Dim Command As New OleDbCommand
         Dim ConnectionString As String
         Dim CommandString As String
@@ -23,6 +23,7 @@ Module Procedures
             ' string.
             CommandString = "Select * from Folders where FolderId = " & CInt(Trim(RptId))
             Connection = New OleDbConnection(ConnectionString)
+            Try
             Connection.Open()
             Command.Connection = Connection
             Command.CommandText = CommandString
@@ -352,11 +353,13 @@ Module Procedures
                     NF_Chief.AutoSummaryToolStripMenuItem.CheckState = CheckState.Unchecked
                 End If
             End While
+            Finally
             ' The reader is closed before its connection, because the reader was opened on that
             ' connection.
-            reader.Close()
+            If reader IsNot Nothing Then reader.Close()
             Connection.Close()
             Connection.Dispose()
+            End Try
         End If
         Connection = Nothing
     End Sub
