@@ -321,6 +321,7 @@ Partial Module Procedures
             cmd.Parameters.AddWithValue("SummaryMP", Trim$(NF_Eval.tbESummaryMP.Text))
             cmd.Parameters.AddWithValue("SummaryEP", Trim$(NF_Eval.tbESummaryEP.Text))
             ' The connection opens only after every parameter has been read from the form.
+            Try
             cn.Open()
             cmd.ExecuteNonQuery()
 
@@ -340,7 +341,7 @@ Partial Module Procedures
             ' The summary fields go to every report whose Parent matches this folder, and the new
             ' row is one of them.
             If NF_Eval.AutoSummaryToolStripMenuItem.CheckState = CheckState.Checked Then
-                Dim cmdupdate As New OleDbCommand
+                Using cmdupdate As New OleDbCommand
                 ' The folder text must convert to an integer here. For example, "12" becomes 12,
                 ' which gives Parent = 'a 12', the same key used for the insert.
                 Dim strsql2 As String = "UPDATE Reports SET SummarySP=?, SummaryProg=?, SummaryProm=?, SummaryMP=?, " & _
@@ -355,12 +356,17 @@ Partial Module Procedures
                 cmdupdate.Parameters.AddWithValue("SummaryMP", Trim$(NF_Eval.tbESummaryMP.Text))
                 cmdupdate.Parameters.AddWithValue("SummaryEP", Trim$(NF_Eval.tbESummaryEP.Text))
                 cmdupdate.ExecuteNonQuery()
+                End Using
             End If
             ' After this, the Create check at the top no longer passes, so a repeat call does not
             ' insert the same evaluation again.
             My.Settings.ScreenAction = "Update"
+            Finally
             cn.Close()
             cn.Dispose()
+            cmd.Dispose()
+            cmd2.Dispose()
+            End Try
         End If
         cn = Nothing
     End Sub

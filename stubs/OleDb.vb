@@ -125,6 +125,7 @@ Namespace Global.System.Data.OleDb
     End Class
 
     Public Class OleDbCommand
+        Implements IDisposable
 
         Private ReadOnly mParameters As New OleDbParameterCollection
 
@@ -200,6 +201,10 @@ Namespace Global.System.Data.OleDb
             If TypeOf value Is Date Then Return CDate(value).ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture)
             Return value
         End Function
+
+        ' Each Execute call makes and frees its own SQLite command, so nothing is held here.
+        Public Sub Dispose() Implements IDisposable.Dispose
+        End Sub
 
     End Class
 
