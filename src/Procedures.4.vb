@@ -339,6 +339,7 @@ Partial Module Procedures
             cmdUpdate.Parameters.AddWithValue("SummaryEP", Trim(NF_Eval.tbESummaryEP.Text))
 
             '--- Execute update ---
+            Try
             cnDatabase.Open()
             ' The affected-row count is discarded. If no report has the ReportId, nothing changes
             ' and no error is raised. CInt on the report id, evaluated while building the query,
@@ -381,9 +382,11 @@ Partial Module Procedures
 
             End If
 
+            Finally
             '--- Close database connection ---
             cnDatabase.Close()
             cnDatabase.Dispose()
+            End Try
 
         End If
 
