@@ -9,7 +9,7 @@ Partial Module Procedures
     Public Sub LoadEvaluationForm(ByVal RptId As String)
         Dim ConnectionString As String, conn As OleDbConnection
         Dim comm As New OleDbCommand()
-        Dim reader As OleDbDataReader
+        Dim reader As OleDbDataReader = Nothing
 
         Dim Sql As String
 
@@ -23,6 +23,7 @@ Partial Module Procedures
 
             conn = New OleDbConnection(ConnectionString)
             conn.Open()
+            Try
 
             comm.Connection = conn
             comm.CommandText = Sql
@@ -408,12 +409,14 @@ Partial Module Procedures
 
             End While
 
+            Finally
             ' The reader is closed before the connection because an open reader keeps the
             ' connection busy.
-            reader.Close()
+            If reader IsNot Nothing Then reader.Close()
 
             conn.Close()
             conn.Dispose()
+            End Try
             ' The form is switched to update mode only after a successful read attempt, and only
             ' when a database path is configured.
             My.Settings.ScreenAction = "Update"
