@@ -24,6 +24,7 @@ Partial Module Procedures
             ' quoted text.
             strSQL = ("Select * from Reports where reportid = " & CInt(Trim(RptId)))
             con = New OleDbConnection(ConStr)
+            Try
             con.Open()
 
             cmd.Connection = con
@@ -363,10 +364,12 @@ Partial Module Procedures
                 End If
             End While
 
+            Finally
             ' The reader is closed before the connection it reads through.
-            rdr.Close()
+            If rdr IsNot Nothing Then rdr.Close()
             con.Close()
             con.Dispose()
+            End Try
 
             ' Reached only after a successful read, so ScreenAction becomes "Update" only when a
             ' database path exists.
