@@ -299,6 +299,7 @@ Partial Module Procedures
             UpdateCommand.Parameters.AddWithValue("SummaryEP", Trim(NF_FitRep.tbFSummaryEP.Text))
 
             'Open data connection and execute
+            Try
             ThisConnect.Open()
             UpdateCommand.ExecuteNonQuery()
 
@@ -327,9 +328,11 @@ Partial Module Procedures
                 FolderChildUpdateCommand.ExecuteNonQuery()
             End If
 
+            Finally
             'Close data connection
             ThisConnect.Close()
             ThisConnect.Dispose()
+            End Try
         End If
         ThisConnect = Nothing
     End Sub
