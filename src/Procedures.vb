@@ -122,6 +122,7 @@ Partial Module Procedures
         objCmd.Connection = objConnection
         objCmd.CommandText = sSelect
         objRdr = objCmd.ExecuteReader
+        Try
 
         If objRdr.HasRows Then
             Do While objRdr.Read()
@@ -199,11 +200,13 @@ Partial Module Procedures
             Next
         End If
 
+        Finally
         ' Closing an already closed reader is harmless, so this line covers both branches.
         objRdr.Close()
         objConnection.Close()
         objConnection.Dispose()
         objConnection = Nothing
+        End Try
 
     End Sub
 
@@ -215,7 +218,7 @@ Partial Module Procedures
     Public Sub FindInTreeView(ByVal tncoll As TreeNodeCollection, ByVal strNode As String)
 
         For Each tnexp As TreeNode In tncoll
-            If tnexp.Text.ToLower = strNode.ToLower Then
+            If String.Compare(tnexp.Text, strNode, True) = 0 Then
                 tnexp.TreeView.SelectedNode = tnexp
             Else
                 tnexp.BackColor = tnexp.TreeView.BackColor
@@ -292,6 +295,7 @@ Partial Module Procedures
             objCmd.Connection = objConnection
             objCmd.CommandText = sSelect
             objRdr = objCmd.ExecuteReader
+            Try
 
             ' BeginUpdate holds repainting until EndUpdate, so the tree is drawn once after all
             ' levels are added and expanded.
@@ -341,6 +345,7 @@ Partial Module Procedures
             objCmd2.Connection = objConnection2
             objCmd2.CommandText = sSelect
             objRdr2 = objCmd2.ExecuteReader
+            Try
 
             Do While objRdr2.Read()
                 Dim stChild As New TreeNode
@@ -366,6 +371,7 @@ Partial Module Procedures
                 objCmd3.Connection = objConnection3
                 objCmd3.CommandText = sSelect
                 objRdr3 = objCmd3.ExecuteReader
+                Try
 
                 Do While objRdr3.Read()
                     Dim stChild2 As New TreeNode
@@ -396,6 +402,7 @@ Partial Module Procedures
                     objCmd4.Connection = objConnection4
                     objCmd4.CommandText = sSelect
                     objRdr4 = objCmd4.ExecuteReader
+                    Try
 
                     Do While objRdr4.Read()
                         Dim stChild3 As New TreeNode
@@ -421,6 +428,7 @@ Partial Module Procedures
                         objCmd5.Connection = objConnection5
                         objCmd5.CommandText = sSelect
                         objRdr5 = objCmd5.ExecuteReader
+                        Try
 
                         Do While objRdr5.Read()
                             Dim stChild4 As New TreeNode
@@ -446,6 +454,7 @@ Partial Module Procedures
                             objCmd6.Connection = objConnection6
                             objCmd6.CommandText = sSelect
                             objRdr6 = objCmd6.ExecuteReader
+                            Try
 
                             Do While objRdr6.Read()
                                 Dim stChild5 As New TreeNode
@@ -471,6 +480,7 @@ Partial Module Procedures
                                 objCmd7.Connection = objConnection7
                                 objCmd7.CommandText = sSelect
                                 objRdr7 = objCmd7.ExecuteReader
+                                Try
 
                                 Do While objRdr7.Read()
                                     Dim stChild6 As New TreeNode
@@ -481,9 +491,11 @@ Partial Module Procedures
                                 Loop
 
                                 iFolder2 += 1
+                                Finally
                                 objRdr7.Close()
                                 objConnection7.Close()
                                 objConnection7.Dispose()
+                                End Try
                                 iFolder3 = 0
 
                             Loop
@@ -491,9 +503,11 @@ Partial Module Procedures
                             '******************************************************************************************
 
                             iFolder1 += 1
+                            Finally
                             objRdr6.Close()
                             objConnection6.Close()
                             objConnection6.Dispose()
+                            End Try
                             iFolder2 = 0
 
                         Loop
@@ -501,9 +515,11 @@ Partial Module Procedures
                         '******************************************************************************************
 
                         iChild3 += 1
+                        Finally
                         objRdr5.Close()
                         objConnection5.Close()
                         objConnection5.Dispose()
+                        End Try
                         iFolder1 = 0
 
                     Loop
@@ -511,9 +527,11 @@ Partial Module Procedures
                     '******************************************************************************************
 
                     iChild2 += 1
+                    Finally
                     objRdr4.Close()
                     objConnection4.Close()
                     objConnection4.Dispose()
+                    End Try
                     iChild3 = 0
 
                 Loop
@@ -521,19 +539,27 @@ Partial Module Procedures
                 '******************************************************************************************
 
                 iChild1 += 1
+                Finally
                 objRdr3.Close()
                 objConnection3.Close()
                 objConnection3.Dispose()
+                End Try
                 iChild2 = 0
 
             Loop
 
+            Finally
             objRdr2.Close()
             objConnection2.Close()
             objConnection2.Dispose()
+            End Try
 
             tvFolders.ExpandAll()
+            Finally
+            objRdr.Close()
+            If objConnection IsNot Nothing Then objConnection.Dispose()
             tvFolders.EndUpdate()
+            End Try
             ' A selection is made only when a root was added. With no rows, the tree is left
             ' empty.
             If bHasRoot Then
