@@ -33,7 +33,7 @@ Partial Module Validation
                 If InStr(DESIG, "/") > 0 Then
                     ' The first designator is the text before the first slash.
                     strFirstChk = Mid(DESIG, 1, InStr(DESIG, "/") - 1)
-                    If InStr(strLegalDesigs, strFirstChk) = 0 Then
+                    If InStr("*" & strLegalDesigs & "*", "*" & strFirstChk & "*") = 0 Then
                         LogMsg("3", "Failed", "", "", "First desig is invalid (" + DESIG + ")")
                     End If
                     ' Everything after the first slash. Another slash here means three or more
@@ -42,12 +42,12 @@ Partial Module Validation
                     If InStr(strFirstChk, "/") > 0 Then
                         LogMsg("3", "Failed", "", "", "Only allowed to list 2 desigs")
                     End If
-                    If InStr(strLegalDesigs, strFirstChk) = 0 Then
+                    If InStr("*" & strLegalDesigs & "*", "*" & strFirstChk & "*") = 0 Then
                         LogMsg("3", "Failed", "", "", "Second desig is invalid (" + DESIG + ")")
                     End If
                 Else
                     ' Without a slash, the whole value is checked as a single designator.
-                    If InStr(strLegalDesigs, DESIG) = 0 Then
+                    If InStr("*" & strLegalDesigs & "*", "*" & DESIG & "*") = 0 Then
                         LogMsg("3", "Failed", "", "", "Desig is invalid (" + DESIG + ")")
                     End If
                 End If
@@ -260,12 +260,12 @@ Partial Module Validation
                 If InStr(strLastName, " ") > 0 Then
                     LogMsg("22", "Failed", "", "", "Last name contains a space")
                 End If
-                If InStr(rs, ", ") = 0 Then
+                If Mid(rs, InStr(rs, ",") + 1, 1) <> " " Then
                     LogMsg("22", "Failed", "", "", "A space is required following the comma")
                 End If
-                ' The first and middle part starts after the first ", ". For "ABC, D E" it is "D
+                ' The first and middle part starts after the first comma. For "ABC, D E" it is "D
                 ' E".
-                strFirstMiddle = Mid(rs, InStr(rs, ", ") + 2)
+                strFirstMiddle = Trim(Mid(rs, InStr(rs, ",") + 1))
                 ' With no space, the whole remainder must be a single initial. For example, "ABC,
                 ' DEF" is rejected.
                 If InStr(strFirstMiddle, " ") = 0 Then
@@ -273,8 +273,10 @@ Partial Module Validation
                         LogMsg("22", "Failed", "", "", "Only the initial of the first and middle name is allowed")
                     End If
                 Else
-                    ' Only the first token after the comma is length-checked here.
+                    ' Both the first token and the rest after it are length-checked here.
                     If Len(Mid(strFirstMiddle, 1, InStr(strFirstMiddle, " ") - 1)) > 1 Then
+                        LogMsg("22", "Failed", "", "", "Only the initial of the first and middle name is allowed")
+                    ElseIf Len(Trim(Mid(strFirstMiddle, InStr(strFirstMiddle, " ") + 1))) > 1 Then
                         LogMsg("22", "Failed", "", "", "Only the initial of the first and middle name is allowed")
                     End If
                 End If
@@ -328,6 +330,8 @@ Partial Module Validation
                         ElseIf chkGrade = "CWO2" Then
                         ElseIf chkGrade = "CIV" Then
                         ElseIf Mid(rsg, 1, 3) = "SES" Then
+                        ElseIf Len(rsg) < 2 Then
+                            LogMsg("23", "Failed", "", "", "Grade is not valid")
                         ElseIf Mid(rsg, Len(rsg) - 1, 1) = "R" Then
                         ElseIf Mid(rsg, Len(rsg) - 1, 1) = "A" Then
                         ElseIf Mid(rsg, Len(rsg) - 1, 1) = "N" Then
