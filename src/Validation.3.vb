@@ -32,37 +32,39 @@ Partial Module Validation
                     If InStr(LName, " ") > 0 Then
                         Call LogMsg("31", "Failed", "", "", "Last name contains a space")
                     End If
-                    If InStr(Counselor, ", ") = 0 Then
+                    If Mid(Counselor, InStr(Counselor, ",") + 1, 1) <> " " Then
                         Call LogMsg("31", "Failed", "", "", "A space is required following the comma")
                     End If
-                    ' When ", " is missing, InStr returns 0, so tmpStr starts at the second
-                    ' character of the name.
-                    Dim tmpStr As String = Mid(Counselor, InStr(Counselor, ", ") + 2)
+                    ' tmpStr is the text after the first comma, with surrounding spaces removed,
+                    ' up to a second comma and the rate/grade after it.
+                    Dim tmpStr As String = Trim(Mid(Counselor, InStr(Counselor, ",") + 1))
+                    If InStr(tmpStr, ",") > 0 Then tmpStr = Trim(Mid(tmpStr, 1, InStr(tmpStr, ",") - 1))
                     If InStr(tmpStr, " ") = 0 Then
                         If Len(tmpStr) > 1 Then
                             Call LogMsg("31", "Failed", "", "", "Only the initial of the first and middle name is allowed")
                         End If
                     Else
-                        ' Only the first token after ", " is checked here. Example: "DOE, JOHN Q"
-                        ' fails, while "DOE, J QUINCY" passes.
+                        ' Both the first token and the rest after it are checked. Example: "DOE, JOHN Q"
+                        ' and "DOE, J QUINCY" both fail.
                         If Len(Mid(tmpStr, 1, InStr(tmpStr, " ") - 1)) > 1 Then
+                            Call LogMsg("31", "Failed", "", "", "Only the initial of the first and middle name is allowed")
+                        ElseIf Len(Trim(Mid(tmpStr, InStr(tmpStr, " ") + 1))) > 1 Then
                             Call LogMsg("31", "Failed", "", "", "Only the initial of the first and middle name is allowed")
                         End If
                     End If
                 End If
             End If
-        Else
-            ' This branch runs only when the counselor is DBNull, so a missing counselor fails
-            ' only when Block 30 is "NOT PERF".
-            If dc = "NOT PERF" Then
-                If IsDBNull(Counselor) Then
-                    Call LogMsg("31", "Failed", "", "", "Must contain explaination for 'NOT PERF' in Block 30")
-                End If
-            ElseIf dc = "NOT REQ" Then
-                If Not IsDBNull(Counselor) Then
-                    If Len(Trim(CStr(Counselor))) > 0 Then
-                        Call LogMsg("31", "Failed", "", "", "Cannot contain a value if Block 30 is 'NOT REQ'")
-                    End If
+        End If
+        ' A missing or blank counselor fails when Block 30 is "NOT PERF", and any value fails
+        ' when Block 30 is "NOT REQ".
+        If dc = "NOT PERF" Then
+            If IsDBNull(Counselor) OrElse Len(Trim(CStr(Counselor))) = 0 Then
+                Call LogMsg("31", "Failed", "", "", "Must contain explaination for 'NOT PERF' in Block 30")
+            End If
+        ElseIf dc = "NOT REQ" Then
+            If Not IsDBNull(Counselor) Then
+                If Len(Trim(CStr(Counselor))) > 0 Then
+                    Call LogMsg("31", "Failed", "", "", "Cannot contain a value if Block 30 is 'NOT REQ'")
                 End If
             End If
         End If
@@ -173,16 +175,17 @@ Partial Module Validation
                     If InStr(LName, " ") > 0 Then
                         Call LogMsg("42", "Failed", "", "", "Last name contains a space")
                     End If
-                    If InStr(Rater, ", ") = 0 Then
+                    If Mid(Rater, InStr(Rater, ",") + 1, 1) <> " " Then
                         Call LogMsg("42", "Failed", "", "", "A space is required following the comma")
                     End If
-                    Dim tmpStr As String = Mid(Rater, InStr(Rater, ", ") + 2)
-                    ' With no space after the first comma there is only a single token, so only
-                    ' its length is checked. "DOE, J" passes without any rate/grade check.
+                    Dim tmpStr As String = Trim(Mid(Rater, InStr(Rater, ",") + 1))
+                    ' With no space after the first comma there is only a single token, so no
+                    ' rate/grade can follow it. "DOE, J" fails for the missing rate/grade.
                     If InStr(tmpStr, " ") = 0 Then
                         If Len(tmpStr) > 1 Then
                             Call LogMsg("42", "Failed", "", "", "Only the initial of the first and middle name is allowed")
                         End If
+                        If InStr(tmpStr, ",") = 0 Then Call LogMsg("42", "Failed", "", "", "Rater name must be followed by a comma and the rate/grade of the rater")
                     Else
                         ' A second comma must separate the initials from the rate/grade, as in
                         ' "DOE, J Q, CDR". A space with no second comma falls through to the
@@ -240,9 +243,8 @@ Partial Module Validation
         Dim pp As String = IIf(rpttype = "Eval", "43", "41")
         ' comments
         Dim count As Integer = 0
-        ' The checks run only when comments are DBNull. Any non-null value, even an empty string,
-        ' skips them all.
-        If IsDBNull(comments) Then
+        ' The checks run only when comments are DBNull or hold only whitespace.
+        If IsDBNull(comments) OrElse Len(Trim(CStr(comments))) = 0 Then
             If trait1 = CInt(1) Or trait2 = CInt(1) Or trait3 = CInt(1) Or _
                     trait4 = CInt(1) Or trait5 = CInt(1) Or trait6 = CInt(1) Or _
                     trait7 = CInt(1) Then

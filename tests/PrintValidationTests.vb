@@ -35,7 +35,7 @@ Public Class PrintValidationTests
     End Function
 
     ' An evaluation that passes every report check unless a test changes a field.
-    Private Shared Function SaveEval(ByVal name As String, Optional ByVal rate As String = "ET2", Optional ByVal fromDate As Date = #1/16/2024#, Optional ByVal uic As String = "12345") As String
+    Private Shared Function SaveEval(ByVal name As String, Optional ByVal rate As String = "ET2", Optional ByVal fromDate As Date = #1/16/2024#, Optional ByVal uic As String = "12345", Optional ByVal change As Action = Nothing) As String
         Dim f As NF_Eval = Forms.NF_Eval
         Return Save("Eval", f, Sub()
                                    f.tbEName1.Text = name
@@ -73,6 +73,7 @@ Public Class PrintValidationTests
                                    f.tbESummaryProm.Text = "1"
                                    f.cbERetentionYes.Checked = True
                                    f.tbERSAddress.Text = "COMMANDING OFFICER"
+                                   If change IsNot Nothing Then change()
                                End Sub, f.SaveEvaluationToolStripMenuItem, f.CloseToolStripMenuItem)
     End Function
 
@@ -303,11 +304,18 @@ Public Class PrintValidationTests
     Public Sub ValidateReportListsEachFaultWithItsBlock()
         OpenNewDatabase()
         Dim clean As String = SaveEval("DOE, JOHN A")
-        Dim faulty As String = SaveEval("DOE JOHN", rate:="XYZ", fromDate:=#12/1/2024#)
+        Dim faulty As String = SaveEval("DOE JOHN", rate:="XYZ", fromDate:=#12/1/2024#,
+                                        change:=Sub()
+                                                    Forms.NF_Eval.tbERSGrade.Text = "X"
+                                                    Forms.NF_Eval.cbEProf1.Checked = True
+                                                    Forms.NF_Eval.tbEComments.Text = ""
+                                                End Sub)
         Dim result As String = Validate(faulty)
         Assert.Contains("Block 1: Requires a comma following the last name", result)
         Assert.Contains("Block 2: Grade/Rate is not valid", result)
         Assert.Contains("Block 14: From date cannot be later than the date in Block 15", result)
+        Assert.Contains("Block 23: Grade is not valid", result)
+        Assert.Contains("Block 43: Comments are required to justify any Performance Trait = 1.0", result)
         Assert.DoesNotContain("No errors found", result)
         Forms.NF_Validate.cmdDone.PerformClick()
         result = Validate(clean)
