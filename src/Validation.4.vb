@@ -125,6 +125,11 @@ Partial Module Validation
                (pr = 3 And prom = 0) Or (pr = 4 And mp = 0) Or (pr = 5 And ep = 0) Then LogMsg(sMSG, "Failed", "", "", "Summary line conflict with promotion recommendation")
 
             'check NPC level for Early Promote
+            If sp < 0 Then sp = 0
+            If prog < 0 Then prog = 0
+            If prom < 0 Then prom = 0
+            If mp < 0 Then mp = 0
+            If ep < 0 Then ep = 0
             Dim iTotal As Integer = sp + prog + prom + mp + ep
 
             'if less than 3 marked, cannot have more than one EP
