@@ -42,8 +42,8 @@ Partial Module Validation
                     strRS_name = Mid$(RSInfo, 1, InStr(RSInfo, ",") - 1)
                     If InStr(strRS_name, " ") > 0 Then LogMsg(Field, "Failed", "", "", "Last name contains a space")
                     '   Check for first and middle name
-                    If InStr(RSInfo, ", ") = 0 Then LogMsg(Field, "Failed", "", "", "A space is required following the comma")
-                    strRS_name = Mid$(RSInfo, InStr(RSInfo, ", ") + 2)
+                    If Mid$(RSInfo, InStr(RSInfo, ",") + 1, 1) <> " " Then LogMsg(Field, "Failed", "", "", "A space is required following the comma") : Exit Sub
+                    strRS_name = Mid$(RSInfo, InStr(RSInfo, ",") + 2)
                     If InStr(strRS_name, " ") = 0 Then
                         ' With no space in the text after the comma there is only one given-name
                         ' token, and anything longer than one letter is treated as a full name.
@@ -140,6 +140,7 @@ Partial Module Validation
             'we will go through each of these records and then check for errors. 
             strSQL = "Select * from Reports where Parent = 'a " & CInt(Trim(NF_Main.tbFolderSelection.Text)) & "'"
             cn = New OleDbConnection(strUS)
+            Try
             cn.Open()
             cmdObj.Connection = cn
 
@@ -271,6 +272,9 @@ Partial Module Validation
             Else
                 LogLine("No reports in folder")
             End If
+            Finally
+                cn.Dispose()
+            End Try
         End If
         LogLine("--------------------------")
         LogLine("Finished Validation")
