@@ -340,11 +340,11 @@ Partial Module Validation
                 End If
             End If
 
-            ' ATADSW and Inactive differences add an entry only when the TAR/Active test above has
-            ' already logged this row.
-            If ATADSW <> rs("ATADSW") Then If ErrorOcc = True Then LogMsg("5", "Failed", rs("SSN"), rs("Name"), "Not consistent within group")
+            ' ATADSW and Inactive differences add an entry only when no entry has yet been
+            ' logged for this row.
+            If ATADSW <> rs("ATADSW") Then If ErrorOcc = False Then ErrorOcc = True : LogMsg("5", "Failed", rs("SSN"), rs("Name"), "Not consistent within group")
 
-            If Inactive <> rs("Inactive") Then If ErrorOcc = True Then LogMsg("5", "Failed", rs("SSN"), rs("Name"), "Not consistent within group")
+            If Inactive <> rs("Inactive") Then If ErrorOcc = False Then ErrorOcc = True : LogMsg("5", "Failed", rs("SSN"), rs("Name"), "Not consistent within group")
 
         End While
         rs.Close()
