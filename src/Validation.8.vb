@@ -153,11 +153,11 @@ Partial Module Validation
             ' Eval reports log under ID 46 and all other types log under 43.
             reportID = IIf(rs("reporttype") = "Eval", "46", "43")
             ' Val turns non-numeric text into 0 instead of throwing, so such a box compares as 0.
-            sumSP = IIf(IsDBNull(rs("SummarySP")), 0, Val(rs("SummarySP")))
-            sumProg = IIf(IsDBNull(rs("SummaryProg")), 0, Val(rs("SummaryProg")))
-            sumProm = IIf(IsDBNull(rs("SummaryProm")), 0, Val(rs("SummaryProm")))
-            sumMP = IIf(IsDBNull(rs("SummaryMP")), 0, Val(rs("SummaryMP")))
-            sumEP = IIf(IsDBNull(rs("SummaryEP")), 0, Val(rs("SummaryEP")))
+            sumSP = If(IsDBNull(rs("SummarySP")), 0, Val(rs("SummarySP")))
+            sumProg = If(IsDBNull(rs("SummaryProg")), 0, Val(rs("SummaryProg")))
+            sumProm = If(IsDBNull(rs("SummaryProm")), 0, Val(rs("SummaryProm")))
+            sumMP = If(IsDBNull(rs("SummaryMP")), 0, Val(rs("SummaryMP")))
+            sumEP = If(IsDBNull(rs("SummaryEP")), 0, Val(rs("SummaryEP")))
             If cSP <> sumSP Or cProg <> sumProg Or cProm <> sumProm Or _
                 cMP <> sumMP Or cEP <> sumEP Then LogMsg(reportID, "Failed", rs("SSN"), rs("Name"), "Group promotion recommendations do not match Summary Line")
         End While
@@ -179,11 +179,11 @@ Public Sub FolderCheckSummaryconsistency(ByVal rs As OleDbDataReader)
         ' A member who was on board must have summary boxes matching the group counts. Their sum
         ' must also equal the group size. For example, counts 1,2,3,1,1 require a total of 8.
         If Not rs("nob") Then 'Only check the summary if the member was on board
-            sumSP = IIf(IsDBNull(rs("SummarySP")), 0, CInt(rs("SummarySP")))
-            sumProg = IIf(IsDBNull(rs("SummaryProg")), 0, CInt(rs("SummaryProg")))
-            sumProm = IIf(IsDBNull(rs("SummaryProm")), 0, CInt(rs("SummaryProm")))
-            sumMP = IIf(IsDBNull(rs("SummaryMP")), 0, CInt(rs("SummaryMP")))
-            sumEP = IIf(IsDBNull(rs("SummaryEP")), 0, CInt(rs("SummaryEP")))
+            sumSP = If(IsDBNull(rs("SummarySP")), 0, Val(rs("SummarySP")))
+            sumProg = If(IsDBNull(rs("SummaryProg")), 0, Val(rs("SummaryProg")))
+            sumProm = If(IsDBNull(rs("SummaryProm")), 0, Val(rs("SummaryProm")))
+            sumMP = If(IsDBNull(rs("SummaryMP")), 0, Val(rs("SummaryMP")))
+            sumEP = If(IsDBNull(rs("SummaryEP")), 0, Val(rs("SummaryEP")))
             If cSP <> sumSP _
                 Or cProg <> sumProg _
                 Or cProm <> sumProm _
@@ -196,9 +196,9 @@ Public Sub FolderCheckSummaryconsistency(ByVal rs As OleDbDataReader)
         Else 'the sailor was not on board, make sure nothing is entered in the summary boxes
             ' A member not on board must leave every summary box empty or zero. Any nonzero total
             ' is logged.
-            If (IIf(IsDBNull(rs("SummarySP")), 0, rs("SummarySP")) + IIf(IsDBNull(rs("SummaryProg")), 0, rs("SummaryProg")) + _
-                IIf(IsDBNull(rs("SummaryProm")), 0, rs("SummaryProm")) + IIf(IsDBNull(rs("SummaryMP")), 0, rs("SummaryMP")) + _
-                IIf(IsDBNull(rs("SummaryEP")), 0, rs("SummaryEP"))) <> 0 Then
+            If (If(IsDBNull(rs("SummarySP")), 0, Val(rs("SummarySP"))) + If(IsDBNull(rs("SummaryProg")), 0, Val(rs("SummaryProg"))) + _
+                If(IsDBNull(rs("SummaryProm")), 0, Val(rs("SummaryProm"))) + If(IsDBNull(rs("SummaryMP")), 0, Val(rs("SummaryMP"))) + _
+                If(IsDBNull(rs("SummaryEP")), 0, Val(rs("SummaryEP")))) <> 0 Then
                 LogMsg(reportID, "Failed", rs("SSN"), rs("Name"), "Summary total not same as group size")
             End If
         End If
@@ -228,14 +228,14 @@ Public Sub FolderCheckSummaryNumbers(ByVal rs As OleDbDataReader)
             cSum = 0
             ' The sum of the five summary boxes is the size of the group this report claims, and
             ' every percentage limit below is taken from it.
-            cSum += IIf(IsDBNull(rs("SummarySP")), 0, rs("SummarySP"))
-            cSum += IIf(IsDBNull(rs("SummaryProg")), 0, rs("SummaryProg"))
-            cSum += IIf(IsDBNull(rs("SummaryProm")), 0, rs("SummaryProm"))
-            cSum += IIf(IsDBNull(rs("SummaryMP")), 0, rs("SummaryMP"))
-            cSum += IIf(IsDBNull(rs("SummaryEP")), 0, rs("SummaryEP"))
+            cSum += If(IsDBNull(rs("SummarySP")), 0, Val(rs("SummarySP")))
+            cSum += If(IsDBNull(rs("SummaryProg")), 0, Val(rs("SummaryProg")))
+            cSum += If(IsDBNull(rs("SummaryProm")), 0, Val(rs("SummaryProm")))
+            cSum += If(IsDBNull(rs("SummaryMP")), 0, Val(rs("SummaryMP")))
+            cSum += If(IsDBNull(rs("SummaryEP")), 0, Val(rs("SummaryEP")))
 
-            pNoPromote = IIf(IsDBNull(rs("SummaryMP")), 0, rs("SummaryMP"))
-            pEP = IIf(IsDBNull(rs("SummaryEP")), 0, rs("SummaryEP"))
+            pNoPromote = If(IsDBNull(rs("SummaryMP")), 0, Val(rs("SummaryMP")))
+            pEP = If(IsDBNull(rs("SummaryEP")), 0, Val(rs("SummaryEP")))
 
             ' Reset for each row so that one report's failure is not logged again against later
             ' reports.

@@ -331,6 +331,12 @@ Public Class PrintValidationTests
         Forms.NF_Validate.cmdDone.PerformClick()
         SaveEval("DOE, JOHN A")
         SaveEval("ROE JANE B", uic:="54321")
+        ' A summary box the user has emptied counts as 0.
+        Dim f As NF_Eval = Forms.NF_Eval
+        Save("Eval", f, Sub()
+                            f.tbEName1.Text = "POE, EDGAR A"
+                            f.tbESummarySP.Text = ""
+                        End Sub, f.SaveEvaluationToolStripMenuItem, f.CloseToolStripMenuItem)
         Dim result As String = Validate()
         Forms.NF_Validate.cmdDone.PerformClick()
         Assert.Contains("Block 1:  ROE JANE B (123-45-6789) Requires a comma following the last name", result)
