@@ -17,6 +17,7 @@ Partial Module Validation
     Public Sub ReportCheckPromotionRecom(nob As Boolean, RATE As Object, prt As Object, trait1 As Object, trait2 As Object, trait3 As Object, trait4 As Object, trait5 As Object, trait6 As Object, trait7 As Object, pr As Object, DESIG As Object, rpttype As Object)
         Dim sMSG As String = Nothing
         Dim i As Integer = 0
+        If IsDBNull(RATE) Then RATE = ""
 
         ' A database null becomes -1, meaning not marked. Val turns text with no leading number
         ' into 0, so it is read as NOB.
@@ -115,6 +116,7 @@ Partial Module Validation
         If IsDBNull(prom) Then prom = -1 Else prom = Val(prom)
         If IsDBNull(mp) Then mp = -1 Else mp = Val(mp)
         If IsDBNull(ep) Then ep = -1 Else ep = Val(ep)
+        If IsDBNull(RATE) Then RATE = ""
 
         If nob Then
             ' Unmarked entries are -1, so they also fail this check.

@@ -70,6 +70,7 @@ Partial Module Validation
       ' throws here, before the connection opens.
       strSQL = "Select * from Reports where reportid = " & CInt(Trim(RptId))
       cnn = New OleDbConnection(ConString)
+      Try
       cnn.Open()
       cmd.Connection = cnn
 
@@ -199,8 +200,10 @@ Partial Module Validation
         LogLine(txt)
 
       End While
-      rdr.Close()
-      cnn.Close()
+      Finally
+        If rdr IsNot Nothing Then rdr.Close()
+        cnn.Close()
+      End Try
 
     End If
 
@@ -258,7 +261,7 @@ Partial Module Validation
 
     Dim n As Integer
     Dim haderror As String = Nothing
-    If Len(Trim(RATE)) > 0 Then
+    If Not IsDBNull(RATE) AndAlso Len(Trim(RATE)) > 0 Then
       For n = 1 To Len(RATE)
         ' A rate may hold uppercase letters and the digits 1 to 5 only.
         If InStr("ABCDEFGHIJKLMNOPQRSTUVWXYZ12345", Mid(RATE, n, 1)) = 0 Then
