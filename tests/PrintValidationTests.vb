@@ -1,7 +1,7 @@
 Imports System.Drawing.Printing
 Imports NAVFIT98A
 
-' Printing, the summary letter, Print Folder and validation (issue "Printing"). Reports get into
+' Printing, the summary letter, Print Folder and validation. Reports get into
 ' the database through the editors' own Create / File > Save / File > Close; each print job is
 ' set up by the program's own print routine (its print dialog answered Cancel), then its pages
 ' are drawn as the PrintDocument would: NF_PrtUnits, then the job's page handler, while
