@@ -793,7 +793,7 @@ Partial Public Class NF_Chief
 	
 	Private Sub tbCRate2_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles tbCRate2.Leave
 		' As with the name, an empty rank is not copied and not validated.
-		If Len(tbCRate2.Text) > 0 Then
+		If Len(Trim(tbCRate2.Text)) > 0 Then
 			'set file changed flag
 			bIsDirty = True
 			'convert to all caps

@@ -171,7 +171,7 @@ Partial Public Class NF_Chief
 
     Private Sub tbCRate1_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbCRate1.Leave
 
-        If Len(tbCRate1.Text) > 0 Then
+        If Len(Trim(tbCRate1.Text)) > 0 Then
             bIsDirty = True
             tbCRate1.Text = UCase(Trim(tbCRate1.Text))
             tbCRate2.Text = tbCRate1.Text

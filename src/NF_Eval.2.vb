@@ -188,7 +188,7 @@ Partial Public Class NF_Eval
     Private Sub tbERate1_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbERate1.Leave
         Dim lastchar As String = ""
 
-        If Len(tbERate1.Text) > 0 Then
+        If Len(Trim(tbERate1.Text)) > 0 Then
             bIsDirty = True
             tbERate1.Text = UCase(Trim(tbERate1.Text))
             tbERate2.Text = tbERate1.Text

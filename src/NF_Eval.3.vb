@@ -664,7 +664,7 @@ Partial Public Class NF_Eval
 
         Dim tmpVal As String
 
-        If Len(tbERate2.Text) > 0 Then
+        If Len(Trim(tbERate2.Text)) > 0 Then
             bIsDirty = True
 
             'convert all characters to UPPERCASE

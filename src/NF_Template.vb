@@ -164,7 +164,7 @@ Partial Public Class NF_Template
     ''' </summary>
     Private Sub tbTRate_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbTRate.Leave
         'Check to see if there is any data in the TextBox, if not, exit Sub on Leave
-        If Len(tbTRate.Text) > 0 Then
+        If Len(Trim(tbTRate.Text)) > 0 Then
             'Field contains data
             bIsDirty = True
             'Make sure field is upper case

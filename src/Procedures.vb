@@ -128,9 +128,8 @@ Partial Module Procedures
             Do While objRdr.Read()
                 If NF_Search.cbSName.Checked Then
                     If Not IsDBNull(objRdr("Name")) Then
-                        ' The criteria are upper-cased and InStr compares case-sensitively here,
-                        ' so a name matches only where it holds the criteria in upper case.
-                        If InStr(CType(objRdr("Name"), String), UCase(Trim(NF_Search.tbSCriteria.Text))) > 0 Then
+                        ' Both the name and the criteria are upper-cased, so the match ignores case.
+                        If InStr(UCase(CType(objRdr("Name"), String)), UCase(Trim(NF_Search.tbSCriteria.Text))) > 0 Then
                             ' Only the first matching row is taken. The reader still runs to the
                             ' end, but FirstPass stays False for the rest.
                             If FirstPass = True Then

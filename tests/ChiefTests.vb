@@ -131,6 +131,8 @@ Public Class ChiefTests
             Dim f As NF_Chief = Ch
             Assert.Equal(0, Answering({"OK"}, Sub() Type(f.tbCRate1, " etcs ")))
             Assert.Equal("ETCS", f.tbCRate2.Text)
+            Assert.Equal(0, Answering({"OK"}, Sub() Type(f.tbCRate1, "   ")))
+            Assert.Equal(0, Answering({"OK"}, Sub() Type(f.tbCRate2, "   ")))
             Assert.Equal(0, Answering({"OK"}, Sub() Type(f.tbCRate1, "HMCM")))
             Assert.Equal(1, Answering({"OK"}, Sub() Type(f.tbCRate1, "BM1")))
             Assert.Equal(1, Answering({"OK"}, Sub() Type(f.tbCRate1, "LT")))

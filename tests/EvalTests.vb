@@ -162,6 +162,8 @@ Public Class EvalTests
 
             Assert.Equal(0, Answering({"OK"}, Sub() Type(f.tbERate1, "et2")))
             Assert.Equal("ET2", f.tbERate2.Text)
+            Assert.Equal(0, Answering({"OK"}, Sub() Type(f.tbERate1, "   ")))
+            Assert.Equal(0, Answering({"OK"}, Sub() Type(f.tbERate2, "   ")))
             Assert.Equal(1, Answering({"OK"}, Sub() Type(f.tbERate1, "xyz")))
             Answering({"No"}, Sub() f.CloseToolStripMenuItem.PerformClick())
         Finally

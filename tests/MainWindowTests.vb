@@ -118,7 +118,7 @@ Public Class MainWindowTests
         Try
             StartMain(NewDatabase())
             SaveEvals({"DOE, JANE", "111223333", "2024-01-31"}, {"ROE, RICHARD", "123456789", "2024-01-31"},
-                      {"DOE, JOHN", "", "2024-01-31"})
+                      {"DOE, JOHN", "", "2024-01-31"}, {"Doe, Mary", "", "2024-01-31"})
             Main.FindReportToolStripMenuItem.PerformClick()
             search = NAVFIT98A.My.MyProject.Forms.NF_Search
             Dim selected = Function() Main.ListView1.SelectedItems.Cast(Of ListViewItem).Single().SubItems(1).Text
@@ -133,6 +133,8 @@ Public Class MainWindowTests
             Assert.Equal("Find Next", search.cmdSFind.Text)
             Assert.Equal(0, find())
             Assert.Equal("DOE, JOHN", selected())
+            Assert.Equal(0, find())
+            Assert.Equal("Doe, Mary", selected())
 
             search.cbSSSN.Checked = True
             search.cbSName.Checked = False

@@ -129,6 +129,7 @@ Public Class TemplateTests
         Try
             Main.AddFolder.PerformClick()
             Assert.False(Main.Visible)
+            Assert.Equal(0, Answering({"OK"}, Sub() Type(Tp.tbTRate, "   ")))
             Type(Tp.tbTRate, "et2")
             Assert.Equal(1, Answering({"OK"}, Sub() Tp.cmdSave.PerformClick()))
             Assert.True(Tp.Visible)
